@@ -1,0 +1,56 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Guna2GradientButton30 As Guna.UI2.WinForms.Guna2GradientButton
+    Friend WithEvents BtbRecerch_rapport As Guna.UI2.WinForms.Guna2GradientButton
+    Friend WithEvents GB_Choix_Caisse As Guna.UI2.WinForms.Guna2GroupBox
+    Friend WithEvents Check_Tout As Guna.UI2.WinForms.Guna2RadioButton
+    Friend WithEvents Check_Annuel As Guna.UI2.WinForms.Guna2RadioButton
+    Friend WithEvents Check_Mensuel As Guna.UI2.WinForms.Guna2RadioButton
+    Friend WithEvents Rb_par_classe As Guna.UI2.WinForms.Guna2RadioButton
+    Friend WithEvents TabPage27 As System.Windows.Forms.TabPage
+    Friend WithEvents Report_caisse_R As Microsoft.Reporting.WinForms.ReportViewer
+    Friend WithEvents coRaison_ As Guna.UI2.WinForms.Guna2ComboBox
+    Friend WithEvents Label117 As System.Windows.Forms.Label
+    Friend WithEvents Guna2GradientButton33 As Guna.UI2.WinForms.Guna2GradientButton
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents Panel7 As System.Windows.Forms.Panel
+    Friend WithEvents Panel8 As System.Windows.Forms.Panel
+    Friend WithEvents RB_journalier_F As System.Windows.Forms.RadioButton
+    Friend WithEvents Rb_Mensuel_F As System.Windows.Forms.RadioButton
+    Friend WithEvents Guna2GroupBox11 As Guna.UI2.WinForms.Guna2GroupBox
+    Friend WithEvents Label82 As System.Windows.Forms.Label
+    Friend WithEvents R_Tout_caisse As Guna.UI2.WinForms.Guna2CustomRadioButton
+    Friend WithEvents GB_Specifier_Caisse As Guna.UI2.WinForms.Guna2GroupBox
+    Friend WithEvents Guna2GradientButton31 As Guna.UI2.WinForms.Guna2GradientButton
+    Friend WithEvents BtnRechercher_Rapport_caisse As Guna.UI2.WinForms.Guna2GradientButton
+    Friend WithEvents date_du As Guna.UI2.WinForms.Guna2DateTimePicker
+    Friend WithEvents date_au As Guna.UI2.WinForms.Guna2DateTimePicker
+    Friend WithEvents Date_caisse As Guna.UI2.WinForms.Guna2DateTimePicker
+    Friend WithEvents Label100 As System.Windows.Forms.Label
+    Friend WithEvents Label101 As System.Windows.Forms.Label
+    Friend WithEvents Label102 As System.Windows.Forms.Label
+    Friend WithEvents Guna2GroupBox12 As Guna.UI2.WinForms.Guna2GroupBox
+    Friend WithEvents Check_Tout_R As Guna.UI2.WinForms.Guna2RadioButton
+    Friend WithEvents Check_periodique As Guna.UI2.WinForms.Guna2RadioButton
+    Friend WithEvents Check_mensuel_R As Guna.UI2.WinForms.Guna2RadioButton
+    Friend WithEvents Check_journalier As Guna.UI2.WinForms.Guna2RadioButton
+    Friend WithEvents Menu_Procl As Guna.UI2.WinForms.Guna2TabControl
+    Friend WithEvents T_Deliberation_Sec As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage6 As System.Windows.Forms.TabPage
+    Friend WithEvents Guna2GradientButton37 As Guna.UI2.WinForms.Guna2GradientButton
+    Friend WithEvents Report_Liste_procl As Microsoft.Reporting.WinForms.ReportViewer
+    Friend WithEvents Guna2GradientButton34 As Guna.UI2.WinForms.Guna2GradientButton
+    Friend WithEvents TabPage7 As System.Windows.Forms.TabPage
+    Friend WithEvents Guna2GroupBox13 As Guna.UI2.WinForms.Guna2GroupBox
+    Friend WithEvents RB_Tout_Ecole_I As System.Windows.Forms.RadioButton
+    Friend WithEvents RB_ParClasse_I As System.Windows.Forms.RadioButton
+    Friend WithEvents BtnRechercher_I As Guna.UI2.WinForms.Guna2GradientButton
+    Friend WithEvents CoTranche_I As Guna.UI2.WinForms.Guna2ComboBox
+    Friend WithEvents Label107 As System.Windows.Forms.Label
+    Friend WithEvents CoClasse_I As Guna.UI2.WinForms.Guna2ComboBox
+    Friend WithEvents Label108 As System.Windows.Forms.Label
+    Friend WithEvents CoType_Frais_I As Guna.UI2.WinForms.Guna2ComboBox
+    Friend WithEvents Label99 As Label
+    Friend WithEvents RB_Totalite_I As RadioButton
+End Class
