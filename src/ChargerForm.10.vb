@@ -289,7 +289,6 @@ Partial Module ChargerForm
                     Idecole.Text = IdEcoleLu
                     LabEcole.Text = reader("Nom_Ecole").ToString()
                     Cycle.Text = cyc
-                    FrmChoix_Ecole.Close()
                     ' Sleep blocks the UI thread for one second before the login screen opens.
                     System.Threading.Thread.Sleep(1000)
                     Form1.Openchildreform(New FrmConnexion())
@@ -332,7 +331,6 @@ Partial Module ChargerForm
                     Idecole.Text = IdEcoleLu
                     LabEcole.Text = reader("Nom_Ecole").ToString()
                     Cycle.Text = cyc
-                    FrmChoix_Ecole.Close()
                     System.Threading.Thread.Sleep(1000)
                     Form1.Openchildreform(New FrmConnexion())
                 Else

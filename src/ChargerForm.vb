@@ -22,7 +22,7 @@ Partial Module ChargerForm
 
         Dim result As Boolean
 
-        Dim URL As New Uri("https://www.google.com/")
+        Dim URL As New Uri(My.Settings.UrlInternet)
 
         Dim request As System.Net.WebRequest = System.Net.WebRequest.Create(URL)
 

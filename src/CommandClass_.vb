@@ -2357,7 +2357,7 @@ Public Class CommandClass_
     Public Sub EnregistrerPointage(ByVal codeScanne As String, ByVal anneeEnCours As String, ByVal Ecole As String)
         Try
             ' On récupère la fenêtre principale pour afficher les résultats
-            Dim frm As Form1 = My.Application.OpenForms.OfType(Of Form1)().FirstOrDefault()
+            Dim frm As Form1 = Application.OpenForms.OfType(Of Form1)().FirstOrDefault()
 
             ' 1. Identification
             Dim dtIdent As DataTable = GetIdentiteParCode(codeScanne.Trim(), anneeEnCours, Ecole)

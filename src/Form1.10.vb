@@ -23,7 +23,7 @@ Partial Public Class Form1
         Try
             ' The form is cleared first, so an unmatched or failed scan never leaves the previous
             ' pupil's details on screen.
-            annuler(Me)
+            cc.annuler(Me)
 
             ' One verifier and one result object serve every template; each Verify call overwrites
             ' myResult, so it is read right after the call.
@@ -128,13 +128,13 @@ VerificationControl4.Height + 5, 3000)
     End Sub
 
     Private Sub Guna2ImageButton21_Click(sender As Object, e As EventArgs) Handles Guna2ImageButton21.Click
-        annuler(TabPage19)
+        cc.annuler(TabPage19)
         chargement()
 
     End Sub
 
     Private Sub Guna2GradientButton45_Click(sender As Object, e As EventArgs) Handles Guna2GradientButton45.Click
-        annuler(Me)
+        cc.annuler(Me)
     End Sub
 
     Private Sub CoPromotion_Ad_Reor_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CoPromotion_Ad_Reor.SelectedIndexChanged
@@ -162,12 +162,12 @@ VerificationControl4.Height + 5, 3000)
             Dim idPromotion_actuelle = chercherIdpromotion(CoPromotion_Ad_Reor.Text, lab_IdEcole.Text)
             Dim idPromotion_former = chercherIdpromotion(txtPromotion_Ad_Reor.Text, lab_IdEcole.Text)
 
-            forcer_Admission_Eleve(txtidEleve_Ad_reor.Text, txtidEleve_Ad_reor.Text, idPromotion_actuelle, idPromotion_former, lab_IdEcole.Text, Now.ToString("yyyy-MM-dd"), Lab_annee.Text, Lab_idUtilisateur.Text, coSexe_Ad_Reor.Text)
+            cc.forcer_Admission_Eleve(txtidEleve_Ad_reor.Text, txtidEleve_Ad_reor.Text, idPromotion_actuelle, idPromotion_former, lab_IdEcole.Text, Now.ToString("yyyy-MM-dd"), Lab_annee.Text, Lab_idUtilisateur.Text, coSexe_Ad_Reor.Text)
 
             ' The trace reads the form fields, so it must run before annuler below clears them.
-            trace(Lab_idUtilisateur.Text, Lab_nom_user.Text, "Forcement de l'admission de l'eleve " & txtRchercher_E_Ad_Reor.Text & " pour la classe  " & txtPromotion_Ad_Reor.Text & " vers la classe " & CoPromotion_Ad_Reor.Text, Now.ToShortTimeString, Now.ToString("yyyy-MM-dd"), lab_IdEcole.Text, Lab_Cycle.Text)
-            annuler(Me)
-            Annuler_checked(Me)
+            cc.trace(Lab_idUtilisateur.Text, Lab_nom_user.Text, "Forcement de l'admission de l'eleve " & txtRchercher_E_Ad_Reor.Text & " pour la classe  " & txtPromotion_Ad_Reor.Text & " vers la classe " & CoPromotion_Ad_Reor.Text, Now.ToShortTimeString, Now.ToString("yyyy-MM-dd"), lab_IdEcole.Text, Lab_Cycle.Text)
+            cc.annuler(Me)
+            cc.Annuler_checked(Me)
             Photo_E_Reor.Image = My.Resources.graduating_student
             Dim syncsilence As New SyncManager
             ' The change is synced at once and the lists are reloaded afterwards.
@@ -181,8 +181,8 @@ VerificationControl4.Height + 5, 3000)
     End Sub
 
     Private Sub Guna2GradientButton47_Click(sender As Object, e As EventArgs) Handles Guna2GradientButton47.Click
-        annuler(Me)
-        Annuler_checked(Me)
+        cc.annuler(Me)
+        cc.Annuler_checked(Me)
         Photo_E_Reor.Image = My.Resources.graduating_student
         txtDenom_Option_Program.Enabled = False
         CoSection_progr.Enabled = False
@@ -265,12 +265,12 @@ VerificationControl4.Height + 5, 3000)
                 Dim pre_ As New Previlege
                 Dim idUser As String = Lab_id_user_acces_beltarix.Text
 
-                Connect()
+                cc.Connect()
 
                 Dim query As String
                 ' Only rows with is_deleted=0 are counted, so a user whose row is soft-deleted
                 ' gets a new row instead of the old one.
-                Using checkCmd As New SQLite.SQLiteCommand("SELECT COUNT(*) FROM previlege_user WHERE idUser=@IdUser  AND is_deleted=0", con)
+                Using checkCmd As New SQLite.SQLiteCommand("SELECT COUNT(*) FROM previlege_user WHERE idUser=@IdUser  AND is_deleted=0", CommandClass_.con)
                     With checkCmd.Parameters
                         .Clear()
                         .AddWithValue("@IdUser", idUser)
@@ -291,7 +291,7 @@ VerificationControl4.Height + 5, 3000)
                                updated_at=CURRENT_TIMESTAMP WHERE IdUser=@IdUser AND is_deleted=0"
                     End If
                     ' Both the INSERT and the UPDATE use the same parameter set, @IdUser included.
-                    Using cmd As New SQLite.SQLiteCommand(query, con)
+                    Using cmd As New SQLite.SQLiteCommand(query, CommandClass_.con)
                         With cmd.Parameters
                             .AddWithValue("@Recensement", check_Recensement.Checked)
                             .AddWithValue("@F_User", check_F_user.Checked)
@@ -491,7 +491,7 @@ VerificationControl4.Height + 5, 3000)
                 End If
 
                 ' Tracage 
-                trace(Lab_idUtilisateur.Text, Lab_nom_user.Text, "Envoie de communiquer ", Now.ToShortTimeString, Now.ToString("yyyy-MM-dd"), lab_IdEcole.Text, Lab_Cycle.Text)
+                cc.trace(Lab_idUtilisateur.Text, Lab_nom_user.Text, "Envoie de communiquer ", Now.ToShortTimeString, Now.ToString("yyyy-MM-dd"), lab_IdEcole.Text, Lab_Cycle.Text)
                 Guna2ProgressBar2.Value = 0
                 Guna2ProgressBar2.Visible = False
 
@@ -528,8 +528,8 @@ VerificationControl4.Height + 5, 3000)
         dtgv_comm.Rows.Clear()
         panel_txtmessage.Enabled = False
         panel_txtmessage.FillColor = Color.WhiteSmoke
-        annuler(T_communication)
-        Annuler_checked(T_communication)
+        cc.annuler(T_communication)
+        cc.Annuler_checked(T_communication)
     End Sub
 
     Private Sub ChkTiteur_CheckedChanged(sender As Object, e As EventArgs) Handles ChkTiteur.CheckedChanged
@@ -550,11 +550,11 @@ VerificationControl4.Height + 5, 3000)
 
     Private Sub ChargerInfosParentUnique(idp As String)
         Try
-            Connect()
+            cc.Connect()
             ' Soft-deleted parents are never loaded.
             Dim Query As String = "SELECT pere, mere,  contact, adresse FROM parent WHERE idparent = @id AND is_deleted = 0"
 
-            Using cmd As New SQLite.SQLiteCommand(Query, con)
+            Using cmd As New SQLite.SQLiteCommand(Query, CommandClass_.con)
                 cmd.Parameters.AddWithValue("@id", idp)
 
                 Using reader As SQLite.SQLiteDataReader = cmd.ExecuteReader()

@@ -501,6 +501,7 @@ Partial Public Class Form1
 
 
                 ' Attacher l'événement de vérification pour DigitalPersona
+                RemoveHandler VerificationControl5.OnComplete, AddressOf Me.VerificationControl5_OnComplete ' also wired by Handles: attach once
                 AddHandler VerificationControl5.OnComplete, AddressOf Me.VerificationControl5_OnComplete
 
                 resetTimer.Stop()

@@ -34,7 +34,7 @@ Partial Public Class Form1
     Private Sub VerificationControl6_OnComplete(Control As Object, FeatureSet As FeatureSet, ByRef EventHandlerStatus As DPFP.Gui.EventHandlerStatus) Handles VerificationControl6.OnComplete
         Try
             ' 1. Préparation de l'interface
-            annuler(Me)
+            cc.annuler(Me)
             Report_CarteAgent.Reset()
 
             ' 2. Initialisation de l'outil de vérification
@@ -125,8 +125,8 @@ Partial Public Class Form1
         End Try
     End Sub
     Private Sub Guna2ImageButton27_Click(sender As Object, e As EventArgs) Handles Guna2ImageButton27.Click
-        annuler(T_agent)
-        Enabled_true(T_agent)
+        cc.annuler(T_agent)
+        cc.Enabled_true(T_agent)
         txtIdAgent.Text = GenererIdAgent14()
         txtnoms_Agent.Enabled = False
         btnEnregistrerAgent.Enabled = True
@@ -164,7 +164,7 @@ Partial Public Class Form1
     Private Sub Check_Fp5_CheckedChanged(sender As Object, e As EventArgs) Handles Check_Fp5.CheckedChanged
         Try
             If Check_Fp5.Checked = True Then
-                annuler(Me)
+                cc.annuler(Me)
                 Check_fp.Checked = False
                 Check_fp1.Checked = False
                 Check_fp2.Checked = False
@@ -176,6 +176,7 @@ Partial Public Class Form1
                 RemoveHandler VerificationControl4.OnComplete, AddressOf VerificationControl4_OnComplete
                 RemoveHandler VerificationControl2.OnComplete, AddressOf VerificationControl2_OnComplete
                 RemoveHandler VerificationControl5.OnComplete, AddressOf VerificationControl5_OnComplete
+                RemoveHandler VerificationControl6.OnComplete, AddressOf VerificationControl6_OnComplete ' also wired by Handles: attach once
                 AddHandler VerificationControl6.OnComplete, AddressOf VerificationControl6_OnComplete
                 resetTimer.Stop()
                 ' This interval is what sets the 2-second colour reset used by
@@ -447,7 +448,7 @@ Partial Public Class Form1
                             Observations = "Délibération " & Type & " effectuée."
                         End If
                         '==================================================================
-                        GenererQRCode("Id : " & row.Cells(0).Value & vbCrLf & row.Cells(1).Value & vbCrLf &
+                        cc.GenererQRCode("Id : " & row.Cells(0).Value & vbCrLf & row.Cells(1).Value & vbCrLf &
                                            "Classe : " & CoPromotion_Procl_Primaire.Text & vbCrLf & Observations, Pic_QR_E)
 
                         Dim Image As Byte()
@@ -461,7 +462,7 @@ Partial Public Class Form1
 
                         ' If the first cell is empty this throws; rows already processed stay
                         ' saved, and the Catch skips the sync and the button disabling.
-                        deliberation(row.Cells(0).Value.ToString(), Now.ToShortDateString,
+                        cc.deliberation(row.Cells(0).Value.ToString(), Now.ToShortDateString,
                                      Lab_annee.Text,
                                      lab_IdEcole.Text, IdPromotion, Observations, Image)
                         '===================================================================
@@ -473,7 +474,7 @@ Partial Public Class Form1
                         If cpt = dtgv_procl_primaire.Rows.Count Then
                             MessageBox.Show("Opération réussie !", "Succès", MessageBoxButtons.OK, MessageBoxIcon.Information)
                             ' CDate of the "yyyy-MM-dd" text drops the time of day.
-                            trace(Lab_idUtilisateur.Text, Lab_nom_user.Text, "Délibération pour la " & CoPromotion_Procl_Primaire.Text & " Pour " & Type, Now.ToShortTimeString, CDate(Now.ToString("yyyy-MM-dd")), lab_IdEcole.Text, Lab_Cycle.Text)
+                            cc.trace(Lab_idUtilisateur.Text, Lab_nom_user.Text, "Délibération pour la " & CoPromotion_Procl_Primaire.Text & " Pour " & Type, Now.ToShortTimeString, CDate(Now.ToString("yyyy-MM-dd")), lab_IdEcole.Text, Lab_Cycle.Text)
                         End If
                     End If
                 Next
@@ -526,9 +527,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub btnTerminer_Click(sender As Object, e As EventArgs) Handles btnTerminer.Click
-        annuler(T_Carte_E)
-        Annuler_checked(T_Carte_E)
-        Reset_ReportViewer(T_Carte_E)
+        cc.annuler(T_Carte_E)
+        cc.Annuler_checked(T_Carte_E)
+        cc.Reset_ReportViewer(T_Carte_E)
         picPhoto.Image = My.Resources._6
     End Sub
 
@@ -541,9 +542,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Guna2GradientButton13_Click_1(sender As Object, e As EventArgs) Handles Guna2GradientButton13.Click
-        Reset_ReportViewer(Report_CarteAgent)
-        annuler(T_Carte_agent)
-        Annuler_checked(T_Carte_agent)
+        cc.Reset_ReportViewer(Report_CarteAgent)
+        cc.annuler(T_Carte_agent)
+        cc.Annuler_checked(T_Carte_agent)
         Photo_agent_C.Image = My.Resources._6
     End Sub
 
@@ -571,7 +572,7 @@ Partial Public Class Form1
         Try
             Dim mois As Date = dtpAlerteMois.Value
             Dim typeAlerte As String = cmbTypeAlerte.Text
-            Dim dt As DataTable = GetMisesEnGardeParDate(lab_IdEcole.Text, typeAlerte, mois)
+            Dim dt As DataTable = cc.GetMisesEnGardeParDate(lab_IdEcole.Text, typeAlerte, mois)
 
             dgvAlertes.DataSource = dt
             ' The month name is formatted with the current culture.

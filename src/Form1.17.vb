@@ -6,7 +6,7 @@ Partial Public Class Form1
 
             ' Exceptions from the background sync come back through the Await and are shown
             ' here; an Async Sub has no caller to pass them to.
-            Await Task.Run(Sub() FULL_SYNC_METHODE())
+            Await Task.Run(Sub() SyncManager.SyncManuelle())
 
         Catch ex As Exception
             MsgBox("Erreur : " & ex.Message, MsgBoxStyle.Information, "Erreur")

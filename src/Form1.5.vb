@@ -68,7 +68,7 @@ Partial Public Class Form1
             ' must be generated before any Save_Paiement call because every branch passes
             ' qrImageByte. If Pic_QR_E.Image is still empty here, the exception is caught below
             ' and nothing is saved.
-            Call GenererQRCode(txtIdPaiement_F.Text, Pic_QR_E)
+            Call cc.GenererQRCode(txtIdPaiement_F.Text, Pic_QR_E)
 
             Dim qrImageByte As Byte()
             Dim memoryStream1 As New MemoryStream()
@@ -80,11 +80,11 @@ Partial Public Class Form1
             ' Partial payment: the full amount typed is saved as an instalment on this tranche.
             If SafeToDouble(txtMontantPaye_F.Text) < SafeToDouble(txtReste_A_Payer_F.Text) Then
 
-                Save_Paiement(txtIdPaiement_F.Text, txtIdE_F.Text, CoTypefrais_F.Text, typem, cotranche_F.Text, SafeToDouble(txtMontantPaye_F.Text), txtdevise_F.Text, Now.ToString("yyyy-MM-dd"), Lab_annee.Text, lab_IdEcole.Text, Lab_Cycle.Text, oo, Lab_idUtilisateur.Text, qrImageByte)
+                cc.Save_Paiement(txtIdPaiement_F.Text, txtIdE_F.Text, CoTypefrais_F.Text, typem, cotranche_F.Text, SafeToDouble(txtMontantPaye_F.Text), txtdevise_F.Text, Now.ToString("yyyy-MM-dd"), Lab_annee.Text, lab_IdEcole.Text, Lab_Cycle.Text, oo, Lab_idUtilisateur.Text, qrImageByte)
                 Call Imprimer_recu_eleve(lab_IdEcole.Text, oo, Lab_annee.Text, txtIdE_F.Text, Now.ToString("yyyy-MM-dd"), txtIdPaiement_F.Text, Report_Recu)
                 ' The form is cleared and the inputs and button disabled, so the same payment ID
                 ' cannot be saved a second time by another click.
-                Call annuler(Me)
+                Call cc.annuler(Me)
                 cotranche_F.Enabled = False
                 txtMontantPaye_F.Enabled = False
                 BtnValider_Paiement.Enabled = False
@@ -92,10 +92,10 @@ Partial Public Class Form1
 
             ElseIf SafeToDouble(txtMontantPaye_F.Text) = SafeToDouble(txtReste_A_Payer_F.Text) Then
 
-                Save_Paiement(txtIdPaiement_F.Text, txtIdE_F.Text, CoTypefrais_F.Text, typem, cotranche_F.Text, SafeToDouble(txtMontantPaye_F.Text), txtdevise_F.Text, Now.ToString("yyyy-MM-dd"), Lab_annee.Text, lab_IdEcole.Text, Lab_Cycle.Text, oo, Lab_idUtilisateur.Text, qrImageByte)
+                cc.Save_Paiement(txtIdPaiement_F.Text, txtIdE_F.Text, CoTypefrais_F.Text, typem, cotranche_F.Text, SafeToDouble(txtMontantPaye_F.Text), txtdevise_F.Text, Now.ToString("yyyy-MM-dd"), Lab_annee.Text, lab_IdEcole.Text, Lab_Cycle.Text, oo, Lab_idUtilisateur.Text, qrImageByte)
                 Call Imprimer_recu_eleve(lab_IdEcole.Text, oo, Lab_annee.Text, txtIdE_F.Text, Now.ToString("yyyy-MM-dd"), txtIdPaiement_F.Text, Report_Recu)
-                Call trace(Lab_idUtilisateur.Text, Lab_nom_user.Text, "Perception de frais de l'Elève  : " + f + " de " + txtPromotionE_F.Text + " pour le " + CoType_frais.Text + " : " + txtMontantPaye_F.Text + " " + txtdevise_F.Text, Now.ToShortTimeString, Now.ToString("yyyy-MM-dd"), lab_IdEcole.Text, Lab_Cycle.Text)
-                Call annuler(Me)
+                Call cc.trace(Lab_idUtilisateur.Text, Lab_nom_user.Text, "Perception de frais de l'Elève  : " + f + " de " + txtPromotionE_F.Text + " pour le " + CoType_frais.Text + " : " + txtMontantPaye_F.Text + " " + txtdevise_F.Text, Now.ToShortTimeString, Now.ToString("yyyy-MM-dd"), lab_IdEcole.Text, Lab_Cycle.Text)
+                Call cc.annuler(Me)
                 cotranche_F.Enabled = False
                 txtMontantPaye_F.Enabled = False
                 BtnValider_Paiement.Enabled = False
@@ -109,8 +109,8 @@ Partial Public Class Form1
                     ' Reste caps the saved amount at what was due, so the tranche is closed
                     ' exactly and never over-credited.
                     Reste = SafeToDouble(txtReste_A_Payer_F.Text)
-                    Save_Paiement(txtIdPaiement_F.Text, txtIdE_F.Text, CoTypefrais_F.Text, typem, cotranche_F.Text, SafeToDouble(Reste), txtdevise_F.Text, Now.ToString("yyyy-MM-dd"), Lab_annee.Text, lab_IdEcole.Text, Lab_Cycle.Text, oo, Lab_idUtilisateur.Text, qrImageByte)
-                    Call trace(Lab_idUtilisateur.Text, Lab_nom_user.Text, "Perception de frais de l'Elève  : " + f + " de " + txtPromotionE_F.Text + " pour le " + CoType_frais.Text + " : " & Reste & " " + txtdevise_F.Text, Now.ToShortTimeString, Now.ToString("yyyy-MM-dd"), lab_IdEcole.Text, Lab_Cycle.Text)
+                    cc.Save_Paiement(txtIdPaiement_F.Text, txtIdE_F.Text, CoTypefrais_F.Text, typem, cotranche_F.Text, SafeToDouble(Reste), txtdevise_F.Text, Now.ToString("yyyy-MM-dd"), Lab_annee.Text, lab_IdEcole.Text, Lab_Cycle.Text, oo, Lab_idUtilisateur.Text, qrImageByte)
+                    Call cc.trace(Lab_idUtilisateur.Text, Lab_nom_user.Text, "Perception de frais de l'Elève  : " + f + " de " + txtPromotionE_F.Text + " pour le " + CoType_frais.Text + " : " & Reste & " " + txtdevise_F.Text, Now.ToShortTimeString, Now.ToString("yyyy-MM-dd"), lab_IdEcole.Text, Lab_Cycle.Text)
 
                     ' Loads this student's fees for the year into the tranche chooser, so the
                     ' leftover amount can be applied to another tranche in the dialog.
@@ -122,10 +122,10 @@ Partial Public Class Form1
                     ' The user declined to reuse the excess. The tranche is still closed at the
                     ' amount due, and the receipt is printed for that amount.
                     Reste = SafeToDouble(txtReste_A_Payer_F.Text)
-                    Save_Paiement(txtIdPaiement_F.Text, txtIdE_F.Text, CoTypefrais_F.Text, typem, cotranche_F.Text, SafeToDouble(Reste), txtdevise_F.Text, Now.ToString("yyyy-MM-dd"), Lab_annee.Text, lab_IdEcole.Text, Lab_Cycle.Text, oo, Lab_idUtilisateur.Text, qrImageByte)
-                    Call trace(Lab_idUtilisateur.Text, Lab_nom_user.Text, "Perception de frais de l'Elève  : " + f + " de " + txtPromotionE_F.Text + " pour le " + CoType_frais.Text + " : " & Reste & " " + txtdevise_F.Text, Now.ToShortTimeString, Now.ToString("yyyy-MM-dd"), lab_IdEcole.Text, Lab_Cycle.Text)
+                    cc.Save_Paiement(txtIdPaiement_F.Text, txtIdE_F.Text, CoTypefrais_F.Text, typem, cotranche_F.Text, SafeToDouble(Reste), txtdevise_F.Text, Now.ToString("yyyy-MM-dd"), Lab_annee.Text, lab_IdEcole.Text, Lab_Cycle.Text, oo, Lab_idUtilisateur.Text, qrImageByte)
+                    Call cc.trace(Lab_idUtilisateur.Text, Lab_nom_user.Text, "Perception de frais de l'Elève  : " + f + " de " + txtPromotionE_F.Text + " pour le " + CoType_frais.Text + " : " & Reste & " " + txtdevise_F.Text, Now.ToShortTimeString, Now.ToString("yyyy-MM-dd"), lab_IdEcole.Text, Lab_Cycle.Text)
                     Call Imprimer_recu_eleve(lab_IdEcole.Text, oo, Lab_annee.Text, txtIdE_F.Text, Now.ToString("yyyy-MM-dd"), txtIdPaiement_F.Text, Report_Recu)
-                    Call annuler(Me)
+                    Call cc.annuler(Me)
                     cotranche_F.Enabled = False
                     txtMontantPaye_F.Enabled = False
 
@@ -179,7 +179,7 @@ Partial Public Class Form1
     Private Sub VerificationControl2_OnComplete(ByVal Control As Object, ByVal FeatureSet As DPFP.FeatureSet, ByRef EventHandlerStatus As DPFP.Gui.EventHandlerStatus) Handles VerificationControl2.OnComplete
         Try
             ' Réinitialise le rapport et l'outil de vérification
-            Call annuler(Me)
+            Call cc.annuler(Me)
 
             Report_Recu.Reset()
 
@@ -298,12 +298,12 @@ Partial Public Class Form1
                 End Using
 
                 ' Enregistrer dans la base de données
-                SauvegarderBulletinPDF(Guid.NewGuid.ToString, lab_IdEcole.Text, Lab_annee.Text, pdfBytes, "Bulletin", pageCount, Lab_Cycle.Text, qq, Lab_idUtilisateur.Text, Now().ToShortDateString)
+                cc.SauvegarderBulletinPDF(Guid.NewGuid.ToString, lab_IdEcole.Text, Lab_annee.Text, pdfBytes, "Bulletin", pageCount, Lab_Cycle.Text, qq, Lab_idUtilisateur.Text, Now().ToShortDateString)
                 MsgBox("Transfert effectué avec succès !", MsgBoxStyle.Information, "Info")
 
                 ' Traçabilité et réinitialisation
-                Call trace(Lab_idUtilisateur.Text, Lab_nom_user.Text, "Transfert de bulletin de la " + copromotion_p.Text + "a centre d'impression", Now.ToShortTimeString, Now.ToString("yyyy-MM-dd"), lab_IdEcole.Text, Lab_Cycle.Text)
-                Call annuler(Me)
+                Call cc.trace(Lab_idUtilisateur.Text, Lab_nom_user.Text, "Transfert de bulletin de la " + copromotion_p.Text + "a centre d'impression", Now.ToShortTimeString, Now.ToString("yyyy-MM-dd"), lab_IdEcole.Text, Lab_Cycle.Text)
+                Call cc.annuler(Me)
                 ReportViewer1.Reset()
 
                 ' Désactiver le bouton après l'action
@@ -341,6 +341,7 @@ Partial Public Class Form1
                 RemoveHandler VerificationControl4.OnComplete, AddressOf VerificationControl4_OnComplete
                 RemoveHandler VerificationControl5.OnComplete, AddressOf VerificationControl5_OnComplete
                 RemoveHandler VerificationControl6.OnComplete, AddressOf VerificationControl6_OnComplete
+                RemoveHandler VerificationControl1.OnComplete, AddressOf VerificationControl1_OnComplete ' also wired by Handles: attach once
                 AddHandler VerificationControl1.OnComplete, AddressOf VerificationControl1_OnComplete
 
 
@@ -372,7 +373,7 @@ Partial Public Class Form1
     Private Sub Check_fp1_CheckedChanged(sender As Object, e As EventArgs) Handles Check_fp1.CheckedChanged
         Try
             If Check_fp1.Checked = True Then
-                Call annuler(Me)
+                Call cc.annuler(Me)
                 Check_fp.Checked = False
                 Check_fp2.Checked = False
                 Check_fp3.Checked = False
@@ -387,6 +388,7 @@ Partial Public Class Form1
                 RemoveHandler VerificationControl4.OnComplete, AddressOf VerificationControl4_OnComplete
                 RemoveHandler VerificationControl5.OnComplete, AddressOf VerificationControl5_OnComplete
                 RemoveHandler VerificationControl6.OnComplete, AddressOf VerificationControl6_OnComplete
+                RemoveHandler VerificationControl2.OnComplete, AddressOf VerificationControl2_OnComplete ' also wired by Handles: attach once
                 AddHandler VerificationControl2.OnComplete, AddressOf VerificationControl2_OnComplete
 
 
@@ -487,7 +489,7 @@ Partial Public Class Form1
 
             End If
 
-            Call trace(Lab_idUtilisateur.Text, Lab_nom_user.Text, "Suivi de pours de l'Elève ", Now.ToShortTimeString, Now.ToString("yyyy-MM-dd"), lab_IdEcole.Text, Lab_Cycle.Text)
+            Call cc.trace(Lab_idUtilisateur.Text, Lab_nom_user.Text, "Suivi de pours de l'Elève ", Now.ToShortTimeString, Now.ToString("yyyy-MM-dd"), lab_IdEcole.Text, Lab_Cycle.Text)
             ' The button stays disabled until a different class is chosen in coPromotion_palm.
             Guna2GradientButton23.Enabled = False 'Désactiver le bouton
 

@@ -34,6 +34,7 @@ Partial Public Class Form1
                 RemoveHandler VerificationControl4.OnComplete, AddressOf VerificationControl4_OnComplete
                 RemoveHandler VerificationControl5.OnComplete, AddressOf VerificationControl5_OnComplete
                 RemoveHandler VerificationControl6.OnComplete, AddressOf VerificationControl6_OnComplete
+                RemoveHandler VerificationControl3.OnComplete, AddressOf VerificationControl3_OnComplete ' also wired by Handles: attach once
                 AddHandler VerificationControl3.OnComplete, AddressOf VerificationControl3_OnComplete
                 resetTimer.Stop() 'desactivons l'autre timer
                 resetTimer1.Interval = 2000
@@ -60,7 +61,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub VerificationControl3_OnComplete(Control As Object, FeatureSet As FeatureSet, ByRef EventHandlerStatus As DPFP.Gui.EventHandlerStatus) Handles VerificationControl3.OnComplete
         Try
-            annuler(Me)
+            cc.annuler(Me)
 
             Dim verificator As New Verification.Verification
             Dim result As New Verification.Verification.Result()
@@ -98,7 +99,7 @@ Partial Public Class Form1
                                         WHERE IdEleve=@IdEleve
                                                    "
 
-                Using cmd As New SQLiteCommand(sql, con)
+                Using cmd As New SQLiteCommand(sql, CommandClass_.con)
 
 
                     cmd.Parameters.AddWithValue("@IdEleve", verifiedId)
@@ -384,14 +385,14 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Guna2GradientButton5_Click(sender As Object, e As EventArgs) Handles Guna2GradientButton5.Click
-        annuler(Me)
+        cc.annuler(Me)
 
     End Sub
 
 
     Private Sub Guna2GradientButton24_Click(sender As Object, e As EventArgs) Handles Guna2GradientButton24.Click
-        annuler(Me)
-        Annuler_checked(Me)
+        cc.annuler(Me)
+        cc.Annuler_checked(Me)
         CheckBox1.Checked = False
         listeB_Eleve.Items.Clear()
 
@@ -448,7 +449,7 @@ Partial Public Class Form1
                         If Not IsNumeric(row.Cells(2).Value) Then
                             count += 1
                         Else
-                            Cotation_conduite(row.Cells(0).Value.ToString(), IdPromotion, lab_IdEcole.Text, Lab_annee.Text,
+                            cc.Cotation_conduite(row.Cells(0).Value.ToString(), IdPromotion, lab_IdEcole.Text, Lab_annee.Text,
                                       Lab_idUtilisateur.Text, SafeToDouble(row.Cells(2).Value), coperiode_Disc.Text)
 
                             count += 1
@@ -461,7 +462,7 @@ Partial Public Class Form1
 
                     End If
                 Next
-                trace(Lab_idUtilisateur.Text, Lab_nom_user.Text, "Cotation des conduites d'élèves", Now.ToShortTimeString, CDate(Now.ToString("yyyy-MM-dd")), lab_IdEcole.Text, Lab_Cycle.Text)
+                cc.trace(Lab_idUtilisateur.Text, Lab_nom_user.Text, "Cotation des conduites d'élèves", Now.ToShortTimeString, CDate(Now.ToString("yyyy-MM-dd")), lab_IdEcole.Text, Lab_Cycle.Text)
 
                 Timer2.Enabled = False
                 ProgressBar1.Value = ProgressBar1.Maximum
@@ -471,7 +472,7 @@ Partial Public Class Form1
 
                 MsgBox("Cotation effectuée avec succès", vbInformation, "Réussite")
                 dtgv__disc.Rows.Clear()
-                annuler(Me)
+                cc.annuler(Me)
 
                 Dim sync As New SyncManager
                 SyncManager.SyncManuelle_instantane()
@@ -506,7 +507,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Guna2GradientButton20_Click_1(sender As Object, e As EventArgs) Handles Guna2GradientButton20.Click
-        annuler(Me)
+        cc.annuler(Me)
         Report_Recu.Reset()
     End Sub
 
@@ -516,7 +517,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Guna2GradientButton27_Click(sender As Object, e As EventArgs) Handles Guna2GradientButton27.Click
-        annuler(Me)
+        cc.annuler(Me)
         ReportViewer2.Reset()
     End Sub
 

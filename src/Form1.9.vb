@@ -363,6 +363,7 @@ Partial Public Class Form1
                 RemoveHandler VerificationControl2.OnComplete, AddressOf VerificationControl2_OnComplete
                 RemoveHandler VerificationControl1.OnComplete, AddressOf VerificationControl1_OnComplete
                 ' S'abonner au VerificationControl
+                RemoveHandler VerificationControl4.OnComplete, AddressOf VerificationControl4_OnComplete ' also wired by Handles: attach once
                 AddHandler VerificationControl4.OnComplete, AddressOf VerificationControl4_OnComplete
                 resetTimer1.Stop()
                 resetTimer.Interval = 2000

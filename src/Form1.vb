@@ -42,7 +42,13 @@ Partial Public Class Form1
     Dim newpoint As New System.Drawing.Point
     Public currentForm As Form = Nothing
 
-    Dim pdfTempStream As MemoryStream = Nothing
+    Public pdfTempStream As MemoryStream = Nothing
+    Public frmListe As FrmShowListeEleve
+    ''' <summary>
+    ''' Photo or logo bytes that serializeByte_User / serializeByte_Ecole fill for the saves.
+    ''' </summary>
+    Public imgs_user As Byte()
+    Private Const WM_SETREDRAW As Integer = 11
 
     Private myToolTip As New ToolTip()
     Private WithEvents resetTimer As New Timer()
@@ -52,7 +58,7 @@ Partial Public Class Form1
 
 #Region "Form Load"
     Private menuReduced As Boolean = False
-    Private Rest As Double = 0
+    Public Rest As Double = 0
     Private fadingOut As Boolean = False
     Private fadingIn As Boolean = False
 

@@ -86,7 +86,7 @@ Public Class FrmModifier_PassWord
     End Sub
     Public Sub deconnecter()
 
-        CC.trace(Form1.Lab_idUtilisateur.Text, Form1.Lab_nom_user.Text, "CONNEXION AU SYSTEME ", Now.ToShortTimeString, CDate(Now.ToString("yyyy-MM-dd")), Form1.lab_IdEcole.Text, Form1.Lab_Cycle.Text)
+        CC.trace(Form1.Lab_idUtilisateur.Text, Form1.Lab_nom_user.Text, "DECONNEXION AU SYSTEME ", Now.ToShortTimeString, CDate(Now.ToString("yyyy-MM-dd")), Form1.lab_IdEcole.Text, Form1.Lab_Cycle.Text)
 
         Form1.Lab_nom_user.Text = ""
         Form1.Lab_idUtilisateur.Text = ""

@@ -30,7 +30,7 @@ Public Class FrmVerificarion_fp_User_beltarix
             ChargerForm.cc.Connect()
 
             ' Requête optimisée : ne récupère que les champs nécessaires
-            Dim sql As String = "SELECT IdUser, fp_user FROM Users WHERE is_deleted=0"
+            Dim sql As String = "SELECT IdUser, fp_user FROM Users WHERE is_deleted=0 AND fp_user IS NOT NULL"
 
             Using cmd As New SQLiteCommand(sql, CommandClass_.con)
                 Using reader As SQLiteDataReader = cmd.ExecuteReader()
@@ -145,8 +145,7 @@ Public Class FrmVerificarion_fp_User_beltarix
     End Sub
 
     Private Sub FrmVerificarion_fp_User_beltarix_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' Réactiver le contrôle
-        AddHandler VerificationControl1.OnComplete, AddressOf VerificationControl1_OnComplete
+        ' Réactiver le contrôle (OnComplete is wired once, by its Handles clause)
         VerificationControl1.Active = True
 
     End Sub
@@ -214,11 +213,15 @@ Public Class FrmVerificarion_fp_User_beltarix
                                        ' Records the login under the selected user's id and name,
                                        ' with a short time and a yyyy-MM-dd date.
                                        ChargerForm.cc.trace_Users(Form1.Lab_idUtilisateur_beltarix.Text, Form1.Lab_nom_user_beltarix.Text, "CONNEXION AU SYSTEME ", Now.ToShortTimeString, Now.ToString("yyyy-MM-dd"))
+                                       FrmConnexion_Admin.Ouvrir_Session_Admin()
                                        ' SAPI Speak is synchronous by default, so the UI thread
                                        ' waits until the greeting finishes.
-                                       With CreateObject("sapi.spvoice")
-                                           .Speak("Merci ! et Bienvenue.")
-                                       End With
+                                       Try ' no speech engine (e.g. under Mono) must not stop the sync below
+                                           With CreateObject("sapi.spvoice")
+                                               .Speak("Merci ! et Bienvenue.")
+                                           End With
+                                       Catch
+                                       End Try
 
                                        Dim sync = New SyncManager()
                                        SyncManager.Initialize(Form1.Guna2ProgressBar1, 3)

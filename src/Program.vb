@@ -15,7 +15,7 @@ Friend Module Program_
 
         Application.EnableVisualStyles()
         Application.SetCompatibleTextRenderingDefault(False)
-        Application.Run(New Form1())
+        Application.Run(Form1)
 
         ' Released only after the main form has closed.
         appMutex.ReleaseMutex()

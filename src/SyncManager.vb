@@ -28,23 +28,23 @@ Public Class SyncManager
     Public Shared Sub SyncManuelle_instantane()
         ' Fire-and-forget: the caller does not wait, and errors are handled inside
         ' InitSync_instantane.
-        Task.Run(Async Function() Await InitSync_instantane())
+        Task.Run(Function() InitSync_instantane())
     End Sub
 
     Public Shared Sub SyncManuelle()
         SynchronisationManager.EffacerDerniereSync()
-        Task.Run(Async Function() Await InitSync())
+        Task.Run(Function() InitSync())
     End Sub
     Public Shared Sub SyncManuelle_close_form()
         syncEnCours = False
-        Task.Run(Async Function() Await InitSync_close_form())
+        Task.Run(Function() InitSync_close_form())
     End Sub
 
     Public Shared Sub NettoyerServeurAutomatique()
         Try
             Task.Run(Sub()
                          Try
-                             Dim urlNettoyage As String = "https://sync-server.example/barreau/nettoyeur_images.php?token=YOUR_CLEANUP_TOKEN"
+                             Dim urlNettoyage As String = My.Settings.UrlNettoyage
                              Using client As New Net.WebClient()
                                  client.DownloadString(urlNettoyage)
                              End Using

@@ -10,12 +10,12 @@ Module VonageMultiChannelVB
     Dim apiKey As String = "YOUR_VONAGE_API_KEY"
     Dim apiSecret As String = "YOUR_VONAGE_API_SECRET"
     Dim vonageNumber As String = "+15550100000" ' Ton numéro Vonage
-    Private emailFrom As String = "contact@mail.example"
+    Private emailFrom As String = My.Settings.EmailFrom
     Private emailFromName As String = "Scolaris RDC"
-    Private smtpHost As String = "smtp.mail.example"
-    Private smtpPort As Integer = 587
-    Private smtpUser As String = "contact@mail.example"
-    Private smtpPass As String = "YOUR_SMTP_PASSWORD" ' ← mot de passe de la boîte
+    Private smtpHost As String = My.Settings.SmtpHost
+    Private smtpPort As Integer = My.Settings.SmtpPort
+    Private smtpUser As String = My.Settings.SmtpUser
+    Private smtpPass As String = My.Settings.SmtpPass ' ← mot de passe de la boîte
 
     ''' <summary>
     ''' Errors are shown to the user and not rethrown, so the caller cannot tell whether the mail
@@ -24,21 +24,21 @@ Module VonageMultiChannelVB
     Public Sub EnvoyerEmail(toEmail As String, subject As String, body As String)
         Try
             ' ===== ADAPTE CES PARAMÉTRAGES =====
-            Dim smtpHost As String = "smtp.mail.example"
-            Dim smtpPort As Integer = 587 ' ou 465/2525 si besoin
-            Dim smtpUser As String = "contact@mail.example"
-            Dim smtpPass As String = "YOUR_SMTP_PASSWORD" ' ← mot de passe de la boîte
+            Dim smtpHost As String = My.Settings.SmtpHost
+            Dim smtpPort As Integer = My.Settings.SmtpPort ' ou 465/2525 si besoin
+            Dim smtpUser As String = My.Settings.SmtpUser
+            Dim smtpPass As String = My.Settings.SmtpPass ' ← mot de passe de la boîte
             ' ===================================
 
             Dim smtp As New SmtpClient(smtpHost)
             smtp.Port = smtpPort
             ' With port 587, EnableSsl upgrades the connection through STARTTLS.
-            smtp.EnableSsl = True
+            smtp.EnableSsl = My.Settings.SmtpSsl
 
             smtp.Credentials = New NetworkCredential(smtpUser, smtpPass)
 
             Dim message As New MailMessage()
-            message.From = New MailAddress(smtpUser, "Scolaris")
+            message.From = New MailAddress(emailFrom, "Scolaris")
             ' An empty or malformed address throws here, so nothing is sent and the error goes to
             ' the message box.
             message.To.Add(toEmail)
