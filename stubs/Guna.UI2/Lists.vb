@@ -60,22 +60,27 @@ Namespace Guna.UI2.WinForms
         ''' FirstDisplayedScrollingRowIndex up to date).</summary>
         Friend Function FirstShownRow() As Integer
             Dim y = 0
+            If VerticalScrollingOffset = 0 Then Return 0
             For i = 0 To RowCount - 1
-                If Rows(i).Visible Then
-                    y += Rows(i).Height
-                    If y > VerticalScrollingOffset Then Return i
-                End If
+                y += ShownHeight(i)
+                If y > VerticalScrollingOffset Then Return i
             Next
             Return 0
+        End Function
+
+        ''' <summary>Height of row i, 0 when hidden (read without unsharing the row).</summary>
+        Private Function ShownHeight(i As Integer) As Integer
+            If (Rows.GetRowState(i) And DataGridViewElementStates.Visible) = 0 Then Return 0
+            Return Rows.SharedRow(i).Height
         End Function
 
         ''' <summary>Scrolls so that row i is the first shown. Where FirstDisplayedScrollingRowIndex
         ''' does not move the view (Mono), the grid's own, hidden, vertical scroll bar is scrolled.</summary>
         Friend Sub ShowRow(i As Integer)
-            If i < 0 OrElse i >= RowCount OrElse Not Rows(i).Visible Then Return
+            If i < 0 OrElse i >= RowCount OrElse ShownHeight(i) = 0 Then Return
             Dim target = 0
             For j = 0 To i - 1
-                If Rows(j).Visible Then target += Rows(j).Height
+                target += ShownHeight(j)
             Next
             FirstDisplayedScrollingRowIndex = i
             If VerticalScrollingOffset = target Then Return
