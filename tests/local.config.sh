@@ -5,15 +5,15 @@ SMTP_PORT=${RENNEREX_SMTP_PORT:-12525}
 API_KEY=${RENNEREX_API_KEY:-cle-locale}
 point_settings() {
   python3 - "$1" "$HTTP_PORT" "$SMTP_PORT" "$API_KEY" <<'PY'
-import sys, xml.etree.ElementTree as ET
+import re, sys
 path, http, smtp, key = sys.argv[1:]
 values = {'UrlInternet': f'http://127.0.0.1:{http}/', 'BaseURL': f'http://127.0.0.1:{http}/barreau/',
           'ApiKey': key, 'UrlNettoyage': f'http://127.0.0.1:{http}/barreau/nettoyeur_images.php?token={key}',
           'SmtpHost': '127.0.0.1', 'SmtpPort': smtp, 'SmtpSsl': 'False', 'UrlCartes': f'http://127.0.0.1:{http}/cartes/'}
-tree = ET.parse(path)
-for s in tree.getroot().iter('setting'):
-    if s.get('name') in values:
-        s.find('value').text = values[s.get('name')]
-tree.write(path, encoding='utf-8', xml_declaration=True)
+text = open(path, encoding='utf-8').read()
+for name, value in values.items():
+    text = re.sub(r'(<setting name="%s" serializeAs="String">\s*<value>)[^<]*(</value>)' % name,
+                  lambda m: m.group(1) + value + m.group(2), text)
+open(path, 'w', encoding='utf-8').write(text)
 PY
 }

@@ -14,7 +14,7 @@ Public Module Programme
 
     Public ReadOnly Property F As Form1
         Get
-            Return My.MyProject.Forms.Form1
+            Return Global.RENNEREX.My.MyProject.Forms.Form1
         End Get
     End Property
 
@@ -32,10 +32,12 @@ Public Module Programme
             End While
             If fenetre Is Nothing Then Throw New TimeoutException("la fenêtre principale ne s'ouvre pas")
             fenetre.Invoke(Sub()
-                               Dim minuterie As New Timer With {.Interval = 100}
+                               Dim minuterie As New System.Windows.Forms.Timer With {.Interval = 100}
                                AddHandler minuterie.Tick, AddressOf RepondreMessages
                                minuterie.Start()
                            End Sub)
+            ' The school choice creates the database when it loads.
+            Attendre(Function() TypeOf F.currentForm Is FrmChoix_Ecole)
         End SyncLock
     End Sub
 
@@ -91,10 +93,14 @@ Public Module Programme
         Next
     End Sub
 
+    Private Function CheminBase() As String
+        Return Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "RENNEREX", "bd_Ecole.db")
+    End Function
+
     ''' <summary>Runs SQL on the program's own database file, for a test's set-up and checks.</summary>
     Public Function Sql(requete As String, ParamArray valeurs() As Object) As DataTable
-        Dim chemin = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "RENNEREX", "bd_Ecole.db")
-        Using cn As New SQLiteConnection($"Data Source={chemin};Version=3;")
+        Demarrer()
+        Using cn As New SQLiteConnection($"Data Source={CheminBase()};Version=3;")
             cn.Open()
             Using cmd As New SQLiteCommand(requete, cn)
                 For i = 0 To valeurs.Length - 1
