@@ -5,8 +5,8 @@ Public Class DemarrageTests
     <Fact>
     Public Sub Le_demarrage_cree_la_base_et_montre_le_choix_de_l_ecole()
         Programme.Demarrer()
-        Attendre(Function() TypeOf F.currentForm Is FrmChoix_Ecole)
-        Assert.True(Sur(Function() F.Visible AndAlso F.PanelchildreenForm.Controls.Contains(F.currentForm)))
+        Assert.True(ChoixAuDemarrage)
+        Assert.True(Sur(Function() F.Visible))
         Dim tables = Sql("SELECT name FROM sqlite_master WHERE type='table'").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString()).ToList()
         For Each t In {"ecole", "eleve", "admission", "utilisateur", "paiement", "presence"}
             Assert.Contains(t, tables)

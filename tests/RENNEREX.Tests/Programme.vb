@@ -11,6 +11,8 @@ Public Module Programme
     Private ReadOnly verrou As New Object
     Public ReadOnly Messages As New List(Of String)
     Public Property Reponse As DialogResult = DialogResult.OK
+    ''' <summary>Whether the school choice showed inside the main window at the start.</summary>
+    Public Property ChoixAuDemarrage As Boolean
 
     Public ReadOnly Property F As Form1
         Get
@@ -38,6 +40,7 @@ Public Module Programme
                            End Sub)
             ' The school choice creates the database when it loads.
             Attendre(Function() TypeOf F.currentForm Is FrmChoix_Ecole)
+            ChoixAuDemarrage = Sur(Function() F.currentForm.Visible AndAlso F.PanelchildreenForm.Controls.Contains(F.currentForm))
         End SyncLock
     End Sub
 
