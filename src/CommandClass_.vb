@@ -1894,7 +1894,7 @@ Public Class CommandClass_
     Public Sub Save_Paiement(ByVal IdPaiement As String, ByVal IdEleve As String, ByVal Denom As String, ByVal Description As String, ByVal Tranche As String, ByVal Montant As Double, ByVal Devise As String,
                              ByVal Date_ As Date, ByVal Annee_scolaire As String, ByVal IdEcole As String, ByVal Cycle As String, ByVal IdPromotion As String, ByVal IdUtilisateur As String,
                              ByVal Qr As Byte())
-
+        Call Connect()
         Dim idfrais As String = Nothing
         Dim CheckQuery As String = "SELECT f.IdFrais, f.Devise 
                          FROM Frais f 

@@ -62,7 +62,7 @@ Partial Public Class Form1
                 typem = " Solde de " + cotranche_F.Text + " Pour " + CoTypefrais_F.Text
             End If
 
-            Dim f As String = txtnomE_F.Text + " " + txtpostnomE_F.Text + " " + txtPrenomE_Ad.Text
+            Dim f As String = txtnomE_F.Text + " " + txtpostnomE_F.Text + " " + txtprenomE_F.Text
 
             ' The QR code encodes the payment ID and is stored as PNG bytes with the payment. It
             ' must be generated before any Save_Paiement call because every branch passes
@@ -94,7 +94,7 @@ Partial Public Class Form1
 
                 cc.Save_Paiement(txtIdPaiement_F.Text, txtIdE_F.Text, CoTypefrais_F.Text, typem, cotranche_F.Text, SafeToDouble(txtMontantPaye_F.Text), txtdevise_F.Text, Now.ToString("yyyy-MM-dd"), Lab_annee.Text, lab_IdEcole.Text, Lab_Cycle.Text, oo, Lab_idUtilisateur.Text, qrImageByte)
                 Call Imprimer_recu_eleve(lab_IdEcole.Text, oo, Lab_annee.Text, txtIdE_F.Text, Now.ToString("yyyy-MM-dd"), txtIdPaiement_F.Text, Report_Recu)
-                Call cc.trace(Lab_idUtilisateur.Text, Lab_nom_user.Text, "Perception de frais de l'Elève  : " + f + " de " + txtPromotionE_F.Text + " pour le " + CoType_frais.Text + " : " + txtMontantPaye_F.Text + " " + txtdevise_F.Text, Now.ToShortTimeString, Now.ToString("yyyy-MM-dd"), lab_IdEcole.Text, Lab_Cycle.Text)
+                Call cc.trace(Lab_idUtilisateur.Text, Lab_nom_user.Text, "Perception de frais de l'Elève  : " + f + " de " + txtPromotionE_F.Text + " pour le " + CoTypefrais_F.Text + " : " + txtMontantPaye_F.Text + " " + txtdevise_F.Text, Now.ToShortTimeString, Now.ToString("yyyy-MM-dd"), lab_IdEcole.Text, Lab_Cycle.Text)
                 Call cc.annuler(Me)
                 cotranche_F.Enabled = False
                 txtMontantPaye_F.Enabled = False
@@ -110,7 +110,7 @@ Partial Public Class Form1
                     ' exactly and never over-credited.
                     Reste = SafeToDouble(txtReste_A_Payer_F.Text)
                     cc.Save_Paiement(txtIdPaiement_F.Text, txtIdE_F.Text, CoTypefrais_F.Text, typem, cotranche_F.Text, SafeToDouble(Reste), txtdevise_F.Text, Now.ToString("yyyy-MM-dd"), Lab_annee.Text, lab_IdEcole.Text, Lab_Cycle.Text, oo, Lab_idUtilisateur.Text, qrImageByte)
-                    Call cc.trace(Lab_idUtilisateur.Text, Lab_nom_user.Text, "Perception de frais de l'Elève  : " + f + " de " + txtPromotionE_F.Text + " pour le " + CoType_frais.Text + " : " & Reste & " " + txtdevise_F.Text, Now.ToShortTimeString, Now.ToString("yyyy-MM-dd"), lab_IdEcole.Text, Lab_Cycle.Text)
+                    Call cc.trace(Lab_idUtilisateur.Text, Lab_nom_user.Text, "Perception de frais de l'Elève  : " + f + " de " + txtPromotionE_F.Text + " pour le " + CoTypefrais_F.Text + " : " & Reste & " " + txtdevise_F.Text, Now.ToShortTimeString, Now.ToString("yyyy-MM-dd"), lab_IdEcole.Text, Lab_Cycle.Text)
 
                     ' Loads this student's fees for the year into the tranche chooser, so the
                     ' leftover amount can be applied to another tranche in the dialog.
@@ -123,7 +123,7 @@ Partial Public Class Form1
                     ' amount due, and the receipt is printed for that amount.
                     Reste = SafeToDouble(txtReste_A_Payer_F.Text)
                     cc.Save_Paiement(txtIdPaiement_F.Text, txtIdE_F.Text, CoTypefrais_F.Text, typem, cotranche_F.Text, SafeToDouble(Reste), txtdevise_F.Text, Now.ToString("yyyy-MM-dd"), Lab_annee.Text, lab_IdEcole.Text, Lab_Cycle.Text, oo, Lab_idUtilisateur.Text, qrImageByte)
-                    Call cc.trace(Lab_idUtilisateur.Text, Lab_nom_user.Text, "Perception de frais de l'Elève  : " + f + " de " + txtPromotionE_F.Text + " pour le " + CoType_frais.Text + " : " & Reste & " " + txtdevise_F.Text, Now.ToShortTimeString, Now.ToString("yyyy-MM-dd"), lab_IdEcole.Text, Lab_Cycle.Text)
+                    Call cc.trace(Lab_idUtilisateur.Text, Lab_nom_user.Text, "Perception de frais de l'Elève  : " + f + " de " + txtPromotionE_F.Text + " pour le " + CoTypefrais_F.Text + " : " & Reste & " " + txtdevise_F.Text, Now.ToShortTimeString, Now.ToString("yyyy-MM-dd"), lab_IdEcole.Text, Lab_Cycle.Text)
                     Call Imprimer_recu_eleve(lab_IdEcole.Text, oo, Lab_annee.Text, txtIdE_F.Text, Now.ToString("yyyy-MM-dd"), txtIdPaiement_F.Text, Report_Recu)
                     Call cc.annuler(Me)
                     cotranche_F.Enabled = False

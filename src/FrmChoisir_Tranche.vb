@@ -121,17 +121,6 @@ Public Class FrmChoisir_Tranche
             ' The surplus is carried forward: paying 150 with 100 remaining leaves Rest at 50.
             Form1.Rest = ChargerForm.SafeToDouble(txtMontantPaye_F.Text) - ChargerForm.SafeToDouble(txtReste_A_Payer_F.Text)
 
-            '------------- Choisir Accompte ou solde ----------------------------
-            If Form1.Rest < ChargerForm.SafeToDouble(txtReste_A_Payer_F.Text) Then
-                TypeOpe = " Accompte de " & cotranche_F.Text & " Pour " & Form1.CoTypefrais_F.Text
-
-            ElseIf Form1.Rest >= ChargerForm.SafeToDouble(txtReste_A_Payer_F.Text) Then
-                TypeOpe = " Solde de " & cotranche_F.Text & " Pour " & Form1.CoTypefrais_F.Text
-
-            End If
-
-            '------------- Choisir Accompte ou solde ----------------------------
-
             If ChargerForm.SafeToDouble(Form1.Rest) <= ChargerForm.SafeToDouble(txtReste_A_Payer_F.Text) Then
                 Montant_Solde = ChargerForm.SafeToDouble(Form1.Rest)
             Else
