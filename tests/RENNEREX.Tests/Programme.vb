@@ -14,9 +14,10 @@ Public Module Programme
     ''' <summary>Whether the school choice showed inside the main window at the start.</summary>
     Public Property ChoixAuDemarrage As Boolean
 
+    ''' <summary>The program's main window, the default instance of its own thread.</summary>
     Public ReadOnly Property F As Form1
         Get
-            Return Global.RENNEREX.My.MyProject.Forms.Form1
+            Return CType(fenetre, Form1)
         End Get
     End Property
 

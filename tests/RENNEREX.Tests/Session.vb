@@ -51,9 +51,9 @@ Public Module Session
     Public Sub OuvrirSession(Optional cycle As String = "Sécondaire")
         CreerEcole("EC0001", "Lycée Test")
         CreerUtilisateur("US0001", "EC0001", cycle, "directeur", "secret")
-        If Sur(Function() F.Lab_idUtilisateur.Text = "US0001" AndAlso F.Lab_Cycle.Text = cycle AndAlso Not TypeOf F.currentForm Is FrmConnexion) Then Return
+        If Sur(Function() F.Lab_idUtilisateur.Text = "US0001" AndAlso F.Lab_Cycle.Text = cycle AndAlso Not F.currentForm.Visible) Then Return
         ChoisirEcole("Lycée Test", cycle)
         Connecter("directeur", "secret")
-        Attendre(Function() F.Lab_idUtilisateur.Text = "US0001" AndAlso Not TypeOf F.currentForm Is FrmConnexion)
+        Attendre(Function() F.Lab_idUtilisateur.Text = "US0001" AndAlso Not F.currentForm.Visible)
     End Sub
 End Module
