@@ -42,7 +42,7 @@ Partial Module ChargerForm
                 IFNULL(e.Nom,'') || ' ' || 
                 IFNULL(e.Postnom,'') || ' ' || 
                 IFNULL(e.Prenom,'')
-          )) = @noms
+          )) = LOWER(@noms)
     "
 
         ' Both grids are cleared before the query runs. With no match they stay empty behind the
@@ -59,10 +59,10 @@ Partial Module ChargerForm
         Dim aObtenuResultats As Boolean = False
 
         Using cmd As New SQLiteCommand(selectCmds, CommandClass_.con)
-            ' The typed name is trimmed, lower-cased and stripped of accents, then compared for
-            ' exact equality with the rebuilt database name. Every pupil with that same full name
-            ' matches, and all their rows go into the grid and the totals.
-            Dim nomNormalise As String = RemoveDiacritics(noms.Trim().ToLower()) ' supprime les accents + lower
+            ' The typed name is trimmed and lower-cased by SQLite as the rebuilt database name is
+            ' (ASCII letters only, accents kept), then compared for exact equality. Every pupil
+            ' with that same full name matches, and all their rows go into the grid and the totals.
+            Dim nomNormalise As String = noms.Trim()
             cmd.Parameters.AddWithValue("@IdEcole", ecole)
             cmd.Parameters.AddWithValue("@noms", nomNormalise)
             cmd.Parameters.AddWithValue("@An_sc", Annee_scolaire)
@@ -124,12 +124,11 @@ Partial Module ChargerForm
             Dim pctEx2 As Double = Math.Round((totalExam2 * 100) / (totalPond * 2), 1)
             Dim thud2 As Double = Math.Round(((totalP3 + totalP4 + totalExam2) * 100) / (totalPond * 4), 1)
 
-            Dim periode1 As Double = Math.Round((totalExam1 * 100) / (totalPond * 2), 1)
             ' The year covers two semesters, so its maximum is 8 × totalPond.
             Dim moy_annuelle As Double = Math.Round(((totalP1 + totalP2 + totalP3 + totalP4 + totalExam1 + totalExam2) * 100) / (totalPond * 8), 1)
 
-            ' The label comes first, then ten values whose order must match the columns of c1.
-            c1.Rows.Add("Pourcentage", Pr_(pctP1), Pr_(pctp2), Pr_(pctEx1), Pr_(thud1), Pr_(pctP3), Pr_(pctp4), Pr_(pctEx2), Pr_(thud2), Pr_(periode1), Pr_(moy_annuelle))
+            ' The label comes first, then nine values whose order must match the columns of c1.
+            c1.Rows.Add("Pourcentage", Pr_(pctP1), Pr_(pctp2), Pr_(pctEx1), Pr_(thud1), Pr_(pctP3), Pr_(pctp4), Pr_(pctEx2), Pr_(thud2), Pr_(moy_annuelle))
         End If
         Return autreEleves
     End Function
@@ -383,7 +382,6 @@ Partial Module ChargerForm
                         Math.Round(totalP4 * 100 / ponderation, 1),
                         Math.Round((totalEx2 * 100) / (ponderation * 2), 1),
                         Math.Round(((totalP3 + totalP4 + totalEx2) * 100) / (ponderation * 4), 1),
-                        Math.Round((totalEx1 * 100) / (ponderation * 2), 1),
                         Math.Round(((totalP1 + totalP2 + totalP3 + totalP4 + totalEx1 + totalEx2) * 100) / (ponderation * 8), 1))
                     End If
                 End While

@@ -266,11 +266,12 @@ Partial Module ChargerForm
     End Sub
 
     ''' <summary>
-    ''' This never calls cc.Connect, so con must already be open. The join with Cotation gives one
-    ''' row per grade row, so the same name can be added several times.
+    ''' The join with Cotation gives one row per grade row, so the same name can be added several
+    ''' times.
     ''' </summary>
     Public Sub autocompleteNom_eleve_delibe(ByVal an_sc As String, ByVal ecole As String, ByVal Idpromotion As String, ByVal t As Guna2TextBox)
         Try
+            cc.Connect()
 
 
             Dim suggestions As New AutoCompleteStringCollection()

@@ -1127,7 +1127,7 @@ Public Class CommandClass_
             End If
         ElseIf periode.StartsWith("Repêchage") Then
             Dim numRepechage As Integer
-            If Integer.TryParse(periode.Replace("Repêchage", "").Trim(), numRepechage) AndAlso numRepechage >= 1 AndAlso numRepechage <= 3 Then
+            If periode.Trim() = "Repêchage" OrElse (Integer.TryParse(periode.Replace("Repêchage", "").Trim(), numRepechage) AndAlso numRepechage >= 1 AndAlso numRepechage <= 3) Then
                 semestreperiode = "Repechage"
             End If
         End If
@@ -1212,7 +1212,8 @@ Public Class CommandClass_
                     cmdInsertconduite.Parameters.AddWithValue("@updated_at", DateTime.Now)
                     cmdInsertconduite.Parameters.AddWithValue("@cote", conduite)
 
-                    cmdInsertconduite.ExecuteNonQuery()
+                    ' Conduite has no Repechage column: a repêchage mark leaves the conduct as it is.
+                    If semestreperiode <> "Repechage" Then cmdInsertconduite.ExecuteNonQuery()
                 End Using
             End If
 
@@ -1373,6 +1374,7 @@ Public Class CommandClass_
 
     Public Sub Deliberer_elever(ByVal IdEleve As String, ByVal Cours As String, ByVal Idpromotion As String, ByVal IdEcole As String, ByVal Annee_scolaire As String, ByVal IdUtilisateur As String,
                                 ByVal P1 As Double, ByVal P2 As Double, ByVal P3 As Double, ByVal P4 As Double, ByVal Exam1 As Double, ByVal Exam2 As Double)
+        Call Connect()
         Dim updatevaluescolum As New List(Of String)
 
         updatevaluescolum.Add($"P1={If(P1 > 0, "@P1", "NULL")}")

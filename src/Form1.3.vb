@@ -71,8 +71,8 @@ Partial Public Class Form1
                             appreciation = $"A obtenu {ValueP.ToString("0.0")}% à la 4è Période"
 
                         Case "2è Semestre"
-                            If row.Cells(8).Value IsNot Nothing Then
-                                Double.TryParse(row.Cells(8).Value.ToString(), ValueP)
+                            If row.Cells(9).Value IsNot Nothing Then
+                                Double.TryParse(row.Cells(9).Value.ToString(), ValueP)
                             End If
                             appreciation = $"A achevé le 2è Semestre avec {ValueP.ToString("0.0")}%"
 

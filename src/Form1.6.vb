@@ -425,7 +425,7 @@ Partial Public Class Form1
         Try
 
 
-            If CoPromotion_Disc.Text = "" Or txtidE_Ad.Text = "" Then
+            If CoPromotion_Disc.Text = "" Then
                 MsgBox("Veuillez choisir une Classe", vbCritical, "Averitssent")
             Else
 
