@@ -645,12 +645,12 @@ Partial Module ChargerForm
     End Sub
 
     ''' <summary>
-    ''' Connect is never called here, so the shared connection must already be open before this is
-    ''' used. Returns an empty string when no fee matches. When several fees share the Denom, the
-    ''' last row read wins.
+    ''' Returns an empty string when no fee matches. When several fees share the Denom, the last
+    ''' row read wins.
     ''' </summary>
     Public Function ChercherIdFrais_dans_Insolvable(ecole As String, annee_scolaire As String, cycle As String, Denom As String) As String
         Dim Idfrais As String = ""
+        cc.Connect()
         Dim q1 As String = "SELECT  f.IdFrais, f.Devise From Frais f 
                                 WHERE  f.Denom=@Denom  AND f.Annee_scolaire=@An_sc
                                             AND f.IdEcole=@IdEcole 

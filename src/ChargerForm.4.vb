@@ -148,7 +148,7 @@ Partial Module ChargerForm
                 If Integer.TryParse(periode.Replace("Examen", "").Trim(), n) Then
                     pctExpr = $"(SUM(IFNULL(c.Examen{n},0)) * 100.0) / NULLIF(SUM(IFNULL(c.ponderation,0))*2,0)"
                 End If
-            ElseIf periode.StartsWith("Semestre", StringComparison.OrdinalIgnoreCase) Then
+            ElseIf periode.EndsWith("Semestre", StringComparison.OrdinalIgnoreCase) Then
                 ' "1" is tested before "2", so a label containing both digits takes the first
                 ' half.
                 If periode.Contains("1") Then
@@ -156,7 +156,7 @@ Partial Module ChargerForm
                 ElseIf periode.Contains("2") Then
                     pctExpr = $"((SUM(IFNULL(c.P3,0)) + SUM(IFNULL(c.P4,0)) + SUM(IFNULL(c.Examen2,0))) * 100.0) / NULLIF(SUM(IFNULL(c.ponderation,0))*4,0)"
                 End If
-            ElseIf periode.StartsWith("Trimestre", StringComparison.OrdinalIgnoreCase) Then
+            ElseIf periode.EndsWith("Trimestre", StringComparison.OrdinalIgnoreCase) Then
                 If periode.Contains("1") Then
                     pctExpr = $"((SUM(IFNULL(c.P1,0)) + SUM(IFNULL(c.P2,0)) + SUM(IFNULL(c.Examen1,0))) * 100.0) / NULLIF(SUM(IFNULL(c.ponderation,0))*4,0)"
                 ElseIf periode.Contains("2") Then

@@ -271,6 +271,7 @@ Partial Module ChargerForm
     ''' </summary>
     Public Sub autocompleteNom_eleve_delibe(ByVal an_sc As String, ByVal ecole As String, ByVal Idpromotion As String, ByVal t As Guna2TextBox)
         Try
+            cc.Connect()
 
 
             Dim suggestions As New AutoCompleteStringCollection()

@@ -11,6 +11,9 @@ dotnet build tests/RENNEREX.Tests -c Release -nologo -v q
 out=tests/RENNEREX.Tests/bin/Release/net48
 cp "$out/RENNEREX.exe.config" "$out/RENNEREX.Tests.dll.config"
 point_settings "$out/RENNEREX.Tests.dll.config"
+# The runner runs from beside RENNEREX.exe, so that Application.StartupPath is the program's own
+# folder, where it finds its .rdlc reports.
+cp "$nuget"/xunit.runner.console/2.9.3/tools/net48/xunit.* "$out/"
 work=$(mktemp -d)
 export MONO_IOMAP=all XDG_CONFIG_HOME=$work/config XDG_DATA_HOME=$work/data
 export RENNEREX_SERVER_DATA=$work/server
@@ -19,7 +22,7 @@ server=$!
 trap 'kill $server 2>/dev/null || true' EXIT
 sleep 1
 set +e
-mono "$nuget/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" "$out/RENNEREX.Tests.dll" \
+mono "$out/xunit.console.exe" "$out/RENNEREX.Tests.dll" \
   -parallel none -noshadow 2>&1 | tee "$work/xunit.log"
 code=${PIPESTATUS[0]}
 set -e
