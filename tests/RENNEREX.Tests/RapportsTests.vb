@@ -224,5 +224,12 @@ Public Class RapportsTests
                                                                                              F.RB_Totalite_I.Checked = True
                                                                                              F.CoClasse_I.SelectedItem = "8C-VIDES"
                                                                                          End Sub))
+        ' The proclamation list covers the whole school: a school without marks.
+        CreerEcole("EC0C01", "Institut Vide C")
+        CreerUtilisateur("USC001", "EC0C01", "Sécondaire", "videc", "secret")
+        ChoisirEcole("Institut Vide C", "Sécondaire")
+        Connecter("videc", "secret")
+        Attendre(Function() F.Lab_idUtilisateur.Text = "USC001")
+        Assert.Contains("Aucun rapport ne correspond", Cliquer(Function() F.Guna2GradientButton34, Sub() F.CoPeriode_Liste_P.SelectedItem = "Période 1"))
     End Sub
 End Class
