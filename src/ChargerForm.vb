@@ -107,7 +107,7 @@ Partial Module ChargerForm
         FROM Eleve e
             LEFT JOIN admission a ON e.IdEleve = a.IdEleve
             LEFT JOIN promotion p ON a.Idpromotion = p.Idpromotion
-            WHERE a.annee_scolaire = @An_sc AND a.IdEcole=@IdEcole  AND a.cycle=@cycle AND p.IdPromotion=@Idpromotion AND e.is_deleted = 0
+            WHERE a.annee_scolaire = @An_sc AND a.IdEcole=@IdEcole  AND a.cycle=@cycle AND p.IdPromotion=@Idpromotion AND e.is_deleted = 0 AND a.is_deleted = 0
         "
 
             sqlCmd.CommandText = sql
@@ -151,7 +151,7 @@ Partial Module ChargerForm
         FROM Eleve e
             LEFT JOIN admission a ON e.IdEleve = a.IdEleve
             LEFT JOIN promotion p ON a.Idpromotion = p.Idpromotion
-            WHERE a.annee_scolaire = @An_sc AND a.IdEcole=@IdEcole  AND a.cycle=@cycle AND NomComplet=@NomComplet AND e.is_deleted = 0
+            WHERE a.annee_scolaire = @An_sc AND a.IdEcole=@IdEcole  AND a.cycle=@cycle AND NomComplet=@NomComplet AND e.is_deleted = 0 AND a.is_deleted = 0
         "
 
             sqlCmd.CommandText = sql
@@ -193,7 +193,7 @@ Partial Module ChargerForm
         FROM Eleve e
             LEFT JOIN admission a ON e.IdEleve = a.IdEleve
             LEFT JOIN promotion p ON a.Idpromotion = p.Idpromotion
-            WHERE a.annee_scolaire = @An_sc AND a.IdEcole=@IdEcole  AND a.cycle=@cycle  AND e.is_deleted = 0
+            WHERE a.annee_scolaire = @An_sc AND a.IdEcole=@IdEcole  AND a.cycle=@cycle  AND e.is_deleted = 0 AND a.is_deleted = 0
         "
 
             sqlCmd.CommandText = sql

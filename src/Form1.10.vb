@@ -464,12 +464,11 @@ VerificationControl4.Height + 5, 3000)
                 If RB_classe.Checked Then
                     If Check_notification.Checked Then
                         ' code de l'envoie de notification et enregistrement de message à la boite de reception 
-                        For Each R2 As DataGridViewRow In dtgv_comm.Rows
+                        For Each Sigle In dtgv_comm.Rows.Cast(Of DataGridViewRow).Select(Function(R2) R2.Cells(2).Value.ToString()).Distinct()
 
-                            ' One notice per grid row, so several rows from the same class send
-                            ' that class's notice several times.
-                            Idprom = chercherIdpromotion(R2.Cells(2).Value.ToString(), lab_IdEcole.Text)
-                            PushNotificationDirect(lab_IdEcole.Text, "", Idprom, txtObjet.Text, Message_content, Lab_repoort_mail)
+                            ' One notice per class listed, however many of its pupils the grid holds.
+                            Idprom = chercherIdpromotion(Sigle, lab_IdEcole.Text)
+                            PushNotificationDirect(lab_IdEcole.Text, "", Idprom, txt_Objet_message.Text, Message_content, Lab_repoort_mail)
 
 
                         Next
@@ -478,14 +477,14 @@ VerificationControl4.Height + 5, 3000)
                     If Check_notification.Checked Then
                         ' code de l'envoie de notification et enregistrement de message à la boite de reception 
                         For Each R2 As DataGridViewRow In dtgv_comm.Rows
-                            PushNotificationDirect(lab_IdEcole.Text, R2.Cells(0).Value.ToString(), "", txtObjet.Text, Message_content, Lab_repoort_mail)
+                            PushNotificationDirect(lab_IdEcole.Text, R2.Cells(0).Value.ToString(), "", txt_Objet_message.Text, Message_content, Lab_repoort_mail)
                         Next
                     End If
                 ElseIf RB_Tous.Checked Then
                     If Check_notification.Checked Then
                         ' code de l'envoie de notification et enregistrement de message à la boite de reception 
 
-                        PushNotificationDirect(lab_IdEcole.Text, "", "", txtObjet.Text, Message_content, Lab_repoort_mail)
+                        PushNotificationDirect(lab_IdEcole.Text, "", "", txt_Objet_message.Text, Message_content, Lab_repoort_mail)
 
                     End If
                 End If

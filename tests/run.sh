@@ -9,8 +9,12 @@ nuget=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')
 dotnet build stubs/SchoolServer -c Release -nologo -v q
 dotnet build tests/RENNEREX.Tests -c Release -nologo -v q
 out=tests/RENNEREX.Tests/bin/Release/net48
-cp "$out/RENNEREX.exe.config" "$out/RENNEREX.Tests.dll.config"
-point_settings "$out/RENNEREX.Tests.dll.config"
+# The program reads its files (reports, dictionaries) beside the program started and, under
+# Mono, its settings from that program's .config: the runner is started from the tests' output
+# folder, in its own application domain, with the program's settings as its .config.
+cp "$nuget"/xunit.runner.console/2.9.3/tools/net48/xunit.{console.exe,runner.reporters.net452.dll,runner.utility.net452.dll} "$out/"
+cp "$out/RENNEREX.exe.config" "$out/xunit.console.exe.config"
+point_settings "$out/xunit.console.exe.config"
 work=$(mktemp -d)
 export MONO_IOMAP=all XDG_CONFIG_HOME=$work/config XDG_DATA_HOME=$work/data
 export RENNEREX_SERVER_DATA=$work/server
@@ -19,8 +23,8 @@ server=$!
 trap 'kill $server 2>/dev/null || true' EXIT
 sleep 1
 set +e
-mono "$nuget/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" "$out/RENNEREX.Tests.dll" \
-  -parallel none -noshadow 2>&1 | tee "$work/xunit.log"
+mono "$out/xunit.console.exe" "$out/RENNEREX.Tests.dll" \
+  -parallel none -noshadow -noappdomain 2>&1 | tee "$work/xunit.log"
 code=${PIPESTATUS[0]}
 set -e
 total=$(grep -o 'Total: [0-9]*' "$work/xunit.log" | tail -1 | grep -o '[0-9]*' || echo 0)
