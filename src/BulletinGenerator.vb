@@ -154,12 +154,13 @@ Public Class BulletinGenerator
                ct.P3, ct.P4, ct.Examen2,
                ct.P5, ct.P6, ct.Examen3
         FROM cotation ct 
-        INNER JOIN cours cr ON ct.cours = cr.cours 
+        INNER JOIN cours cr ON ct.cours = cr.cours AND cr.Idpromotion = ct.IdPromotion
         WHERE ct.IdEleve = @id AND ct.IdPromotion = @idp AND ct.Annee_scolaire = @an AND IFNULL(ct.is_deleted, 0) = 0
         ORDER BY cr.Categorie ASC, ct.cours ASC"
 
         ' The values are bound as parameters, not concatenated into the SQL. Rows with is_deleted
-        ' NULL or 0 are kept. The INNER JOIN drops marks whose course has no row in cours.
+        ' NULL or 0 are kept. The INNER JOIN drops marks whose course has no row in cours for the
+        ' class.
         Using cmd As New SQLiteCommand(sql, CommandClass_.con)
             cmd.Parameters.AddWithValue("@id", idEleve)
             cmd.Parameters.AddWithValue("@idp", idPromotion)
