@@ -14,4 +14,6 @@ mono stubs/SchoolServer/bin/Release/net48/SchoolServer.exe "$HTTP_PORT" "$SMTP_P
 server=$!
 trap 'kill $server 2>/dev/null || true' EXIT
 export MONO_IOMAP=all
-if [ -n "${DISPLAY:-}" ]; then mono "$exe"; else xvfb-run -a mono "$exe"; fi
+# The program starts in its own folder, where it finds its reports and dictionaries.
+cd "$(dirname "$exe")"
+if [ -n "${DISPLAY:-}" ]; then mono RENNEREX.exe; else xvfb-run -a mono RENNEREX.exe; fi
