@@ -19,8 +19,12 @@ server=$!
 trap 'kill $server 2>/dev/null || true' EXIT
 sleep 1
 set +e
-mono "$nuget/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" "$out/RENNEREX.Tests.dll" \
-  -parallel none -noshadow 2>&1 | tee "$work/xunit.log"
+# Mono reads application settings from the entry assembly's config only (in a test AppDomain it
+# falls back to the compiled defaults, the outside addresses): the runner runs from $out, in the
+# default domain, with the pointed config as its own.
+cp "$nuget"/xunit.runner.console/2.9.3/tools/net48/xunit.{console.exe,runner.utility.net452.dll,runner.reporters.net452.dll} "$out/"
+cp "$out/RENNEREX.Tests.dll.config" "$out/xunit.console.exe.config"
+mono "$out/xunit.console.exe" "$out/RENNEREX.Tests.dll" -parallel none -noshadow -appdomains denied 2>&1 | tee "$work/xunit.log"
 code=${PIPESTATUS[0]}
 set -e
 total=$(grep -o 'Total: [0-9]*' "$work/xunit.log" | tail -1 | grep -o '[0-9]*' || echo 0)
