@@ -75,13 +75,14 @@ Public Class SyncManager
         End If
 
         If syncEnCours Then Exit Function
+        ' Marked before the wait, so that another request during the wait does not run a second sync.
+        syncEnCours = True
 
         ' 🔀 1. Attente aléatoire entre 1 et 10 secondes
         Dim rnd As New Random()
         ' Random.Next excludes its upper bound, so the wait is 1000 to 9999 ms.
         Await Task.Delay(rnd.Next(1000, 10000))  ' attend entre 1000ms et 10000ms
 
-        syncEnCours = True
         Try
             Await Task.Run(Sub() SynchronisationManager.LancerSynchronisationAvecProgression(progressBar))
 
@@ -116,12 +117,12 @@ Public Class SyncManager
         End If
 
         If syncEnCours Then Exit Function
+        syncEnCours = True
 
         ' 🔀 1. Attente aléatoire entre 1 et 10 secondes
         Dim rnd As New Random()
         Await Task.Delay(rnd.Next(1000, 10000))  ' attend entre 1000ms et 10000ms
 
-        syncEnCours = True
         Try
             Await Task.Run(Sub() SynchronisationManager.LancerSynchronisationAvecProgression(progressBar))
 
@@ -191,13 +192,13 @@ Public Class SyncManager
         Dim fenetreSync As FrmSyncWait
 
         If syncEnCours Then Return
+        syncEnCours = True
 
         Dim rnd As New Random()
 
         ' 🔀 Attente aléatoire obligatoire
         Await Task.Delay(rnd.Next(1000, 8000))
 
-        syncEnCours = True
         fenetreSync = Nothing
         Try
             ' 🧩 Synchronisation avec fenêtre de progression

@@ -90,9 +90,11 @@ Public Class SynchronisationManager
 
                 ' SyncTableViaAPI renvoie maintenant le latestServerTime in-situ depuis le JSON du Pull !
                 Dim serverTimeSuivant As String = SyncTableViaAPI(t, sqliteConn, lastSync, progressBar)
-                ' Every table pulls with the same lastSync loaded at start. The last non-empty
-                ' server_time wins. If no pull succeeds, the cursor stays unchanged.
-                If Not String.IsNullOrEmpty(serverTimeSuivant) Then
+                ' Every table pulls with the same lastSync loaded at start. The first non-empty
+                ' server_time is kept: a row written on the server during this run, after its
+                ' table was pulled, is newer than it and comes with the next run. If no pull
+                ' succeeds, the cursor stays unchanged.
+                If String.IsNullOrEmpty(tempLatestServerTime) Then
                     tempLatestServerTime = serverTimeSuivant
                 End If
 

@@ -1,0 +1,241 @@
+Imports System.Reflection
+Imports Newtonsoft.Json.Linq
+
+''' <summary>
+''' J33, J36: sync with the school server (the stand-in started by tests/run.sh). The other machine
+''' that shares the server is played by the program's own client (ApiHelper), as that machine's
+''' sync would push and pull.
+''' </summary>
+Public Class SyncTests
+    Private Shared ReadOnly Journal As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "RENNEREX", "sync_log.txt")
+
+    Private Shared Function EnCours() As Boolean
+        Return CBool(GetType(SyncManager).GetField("syncEnCours", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing))
+    End Function
+
+    ''' <summary>Waits for any running sync to end, starts one and waits for its end.</summary>
+    Private Shared Sub Synchroniser(declencher As Action)
+        Attendre(Function() Not EnCours(), 180)
+        Sur(declencher)
+        Attendre(Function() EnCours(), 30)
+        Attendre(Function() Not EnCours(), 180)
+    End Sub
+
+    Private Shared Function Heure(d As Date) As String
+        Return d.ToString("yyyy-MM-dd HH:mm:ss")
+    End Function
+
+    Private Shared Function Eleve(id As String, nom As String, maj As Date) As Dictionary(Of String, Object)
+        Return New Dictionary(Of String, Object) From {{"ideleve", id}, {"Nom", nom}, {"Prenom", "Test"}, {"IdEcole", "ECB001"}, {"updated_at", Heure(maj)}, {"is_deleted", 0}}
+    End Function
+
+    ''' <summary>A pupil saved on this machine, not yet sent.</summary>
+    Private Shared Sub EleveLocal(id As String, nom As String, maj As Date)
+        Sql("INSERT OR REPLACE INTO eleve (ideleve, Nom, Prenom, IdEcole, updated_at, is_deleted, synced) VALUES (@p0, @p1, 'Test', 'ECB001', @p2, 0, 0)", id, nom, Heure(maj))
+    End Sub
+
+    ''' <summary>The other machine's push.</summary>
+    Private Shared Sub Envoyer(table As String, ParamArray lignes() As Dictionary(Of String, Object))
+        Assert.True(New ApiHelper().SendBatchToAPI(table, lignes.ToList()))
+    End Sub
+
+    ''' <summary>A row as the other machine pulls it from the server, or Nothing.</summary>
+    Private Shared Function AuServeur(table As String, cle As String, valeur As String) As JObject
+        Dim reponse = JObject.Parse(New ApiHelper().GetRawJson(table, "1970-01-01 00:00:00"))
+        Return reponse("data").Children(Of JObject)().FirstOrDefault(Function(r) CStr(r(cle)) = valeur)
+    End Function
+
+    Private Shared Function NomLocal(id As String) As String
+        Dim t = Sql("SELECT Nom FROM eleve WHERE ideleve = @p0", id)
+        Return If(t.Rows.Count = 0, Nothing, CStr(t.Rows(0)(0)))
+    End Function
+
+    Private Shared Function Attente() As Form
+        Return Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) TypeOf x Is FrmSyncWait AndAlso x.Visible)
+    End Function
+
+    <Fact>
+    Public Sub Le_demarrage_amene_ce_qu_une_autre_machine_a_enregistre()
+        Programme.Demarrer()
+        Dim photo As Byte() = {1, 2, 3, 250}
+        Envoyer("ecole", New Dictionary(Of String, Object) From {{"idecole", "ECB900"}, {"Nom_Ecole", "Lycée du Nord B"}, {"updated_at", Heure(Date.UtcNow)}, {"is_deleted", 0}})
+        Dim pupille = Eleve("ELB900", "Kabila", Date.UtcNow)
+        pupille("Photo") = Convert.ToBase64String(photo)
+        Envoyer("eleve", pupille)
+        Sur(Sub() F.Openchildreform(New FrmChoix_Ecole()))
+        Attendre(Function() TypeOf F.currentForm Is FrmChoix_Ecole AndAlso F.currentForm.Visible)
+        Dim nettoyages = Function() File.ReadAllLines(Journal).Count(Function(l) l.Contains("Nettoyage du serveur lancé"))
+        Dim avant = nettoyages()
+
+        ' As at the program's start (Form1_Load): Timer3 fades the window out, then runs the sync.
+        Attendre(Function() Not EnCours(), 180)
+        Sur(Sub()
+                GetType(Form1).GetField("fadingOut", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(F, True)
+                F.Timer3.Start()
+            End Sub)
+        Attendre(Function() Attente() IsNot Nothing, 30)
+        Attendre(Function() Not EnCours() AndAlso Attente() Is Nothing, 180)
+
+        Assert.Equal("Lycée du Nord B", Sql("SELECT Nom_Ecole FROM ecole WHERE idecole = 'ECB900'").Rows(0)(0))
+        Assert.Equal(photo, CType(Sql("SELECT Photo FROM eleve WHERE ideleve = 'ELB900'").Rows(0)(0), Byte()))
+        Assert.Contains("Lycée du Nord B", Sur(Function() CType(F.currentForm, FrmChoix_Ecole).coEcole.AutoCompleteCustomSource.Cast(Of String).ToList()))
+        Attendre(Function() nettoyages() > avant)
+        Attendre(Function() F.Opacity = 1 AndAlso Not F.Timer3.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub Serveur_arrete_le_programme_le_dit_continue_et_envoie_l_eleve_ensuite()
+        Programme.Demarrer()
+        Dim url = Global.RENNEREX.My.Settings.UrlInternet, base = Global.RENNEREX.My.Settings.BaseURL
+        Dim port As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        port.Start()
+        Dim arrete = $"http://127.0.0.1:{CType(port.LocalEndpoint, Net.IPEndPoint).Port}/"
+        port.Stop()
+        Attendre(Function() Not EnCours(), 180)
+        Try
+            Global.RENNEREX.My.Settings("UrlInternet") = arrete
+            Global.RENNEREX.My.Settings("BaseURL") = arrete & "barreau/"
+            EleveLocal("ELB901", "Tshisekedi", Date.UtcNow)
+            SyncManager.SyncManuelle_instantane()
+            ViderMessages()
+            Sur(Sub() F.BtnSync_manager.PerformClick())
+            Assert.Contains("pas d’internet", DernierMessage())
+            Assert.False(EnCours())
+            Assert.Equal(0L, Sql("SELECT synced FROM eleve WHERE ideleve = 'ELB901'").Rows(0)(0))
+        Finally
+            Global.RENNEREX.My.Settings("UrlInternet") = url
+            Global.RENNEREX.My.Settings("BaseURL") = base
+        End Try
+        ' The next saves send the pupil that waited; two saves close together run one sync.
+        Dim debuts = Function() File.ReadAllLines(Journal).Count(Function(l) l.Contains("DÉMARRAGE SYNCHRONISATION"))
+        Attendre(Function() Not EnCours(), 180)
+        Dim avant = debuts()
+        Synchroniser(Sub()
+                         SyncManager.SyncManuelle_instantane()
+                         Threading.Thread.Sleep(300)
+                         SyncManager.SyncManuelle_instantane()
+                     End Sub)
+        Assert.Equal(avant + 1, debuts())
+        Assert.Equal("Tshisekedi", CStr(AuServeur("eleve", "ideleve", "ELB901")("Nom")))
+        Assert.Equal(1L, Sql("SELECT synced FROM eleve WHERE ideleve = 'ELB901'").Rows(0)(0))
+    End Sub
+
+    <Fact>
+    Public Sub La_connexion_admin_lance_la_synchronisation_toutes_les_trois_minutes()
+        Programme.Demarrer()
+        Dim empreinte = Text.Encoding.UTF8.GetBytes("DPFP-STAND-IN-TEMPLATE:adminb-index")
+        Sql("INSERT OR REPLACE INTO users (iduser, Prenom, Nom, Login_, Password_, Etat, fp_User, updated_at, is_deleted) VALUES ('USB900', 'Admin', 'Sync', 'adminb', 'pwb', 'actif', @p0, datetime('now'), 0)", empreinte)
+        EleveLocal("ELB902", "Lumumba", Date.UtcNow)
+        Sur(Sub() F.Openchildreform(Global.RENNEREX.My.MyProject.Forms.FrmConnexion_Admin))
+        Attendre(Function() TypeOf F.currentForm Is FrmConnexion_Admin AndAlso F.currentForm.Visible)
+        Sur(Sub()
+                Dim admin = CType(F.currentForm, FrmConnexion_Admin)
+                admin.txtLogin.Text = "adminb"
+                admin.txtPassword.Text = "pwb"
+                admin.btnConnecter.PerformClick()
+            End Sub)
+        Attendre(Function() TypeOf F.currentForm Is FrmVerificarion_fp_User_beltarix AndAlso F.currentForm.Visible)
+        Sur(Sub() CType(F.currentForm, FrmVerificarion_fp_User_beltarix).VerificationControl1.PlaceFinger("adminb-index"))
+        Dim minuterie = CType(GetType(SyncManager).GetField("syncTimer", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), Timer)
+        Attendre(Function() minuterie.Enabled)
+        Assert.Equal(3 * 60 * 1000, minuterie.Interval)
+
+        ViderMessages()
+        Synchroniser(Sub() minuterie.GetType().GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(minuterie, {EventArgs.Empty}))
+        Assert.NotNull(AuServeur("eleve", "ideleve", "ELB902"))
+        Assert.Equal("", DernierMessage())
+    End Sub
+
+    <Fact>
+    Public Sub Une_synchronisation_suit_le_curseur_et_garde_la_derniere_ecriture()
+        Programme.Demarrer()
+        Synchroniser(Sub() SyncManager.SyncManuelle_instantane())
+        Dim fin = Date.UtcNow
+        ' Written on the server during the sync that just ended, after its pupils were pulled.
+        Envoyer("eleve", Eleve("ELB903", "Pendant", fin.AddSeconds(-2)), Eleve("ELB904", "Avant", fin.AddDays(-1)),
+                Eleve("ELB905", "Serveur ancien", fin.AddHours(-1)), Eleve("ELB906", "Serveur récent", fin))
+        EleveLocal("ELB905", "Local récent", fin)
+        EleveLocal("ELB906", "Local ancien", fin.AddHours(-1))
+
+        Synchroniser(Sub() SyncManager.SyncManuelle_instantane())
+        Assert.Equal("Pendant", NomLocal("ELB903"))
+        Assert.Null(NomLocal("ELB904"))
+        Assert.Equal("Local récent", NomLocal("ELB905"))
+        Assert.Equal("Local récent", CStr(AuServeur("eleve", "ideleve", "ELB905")("Nom")))
+        Assert.Equal("Serveur récent", NomLocal("ELB906"))
+        Assert.Equal("Serveur récent", CStr(AuServeur("eleve", "ideleve", "ELB906")("Nom")))
+
+        ' The full sync (inscription tab) clears the cursor and brings the older row too.
+        CreerEcole("ECB001", "Lycée Sync")
+        CreerUtilisateur("USB001", "ECB001", "Sécondaire", "synchro", "secret")
+        If Not Sur(Function() F.Lab_idUtilisateur.Text = "USB001") Then
+            ChoisirEcole("Lycée Sync", "Sécondaire")
+            Connecter("synchro", "secret")
+            Attendre(Function() F.Lab_idUtilisateur.Text = "USB001")
+        End If
+        ViderMessages()
+        Synchroniser(Sub()
+                         F.Menu_.SelectedTab = F.T_Administration
+                         F.Menu_S.SelectedTab = F.T_Inscription
+                         F.Guna2ImageButton8.PerformClick()
+                     End Sub)
+        Assert.Equal("Avant", NomLocal("ELB904"))
+        Attendre(Function() DernierMessage().Contains("Synchronisation terminée avec succès"))
+    End Sub
+
+    <Fact>
+    Public Sub La_notification_arrive_au_serveur()
+        Programme.Demarrer()
+        Dim etiquette = Sur(Function() New Label())
+        Sur(Sub() VonageMultiChannelVB.PushNotificationDirect("ECB001", "ELB900", "", "Réunion B", "Les parents sont invités.", etiquette))
+        Assert.Equal("notification envoyé avec succès !", etiquette.Text)
+        Assert.Equal("Les parents sont invités.", CStr(AuServeur("notification", "titre", "Réunion B")("message")))
+    End Sub
+
+    <Fact>
+    Public Sub Une_cle_API_refusee_n_envoie_ni_ne_recoit_rien()
+        Programme.Demarrer()
+        Dim cle = ApiHelper.ApiKey
+        Dim etiquette = Sur(Function() New Label())
+        Try
+            ApiHelper.ApiKey = "cle-refusee"
+            Assert.False(New ApiHelper().SendBatchToAPI("eleve", {Eleve("ELB907", "Refusé", Date.UtcNow)}.ToList()))
+            Assert.Contains("401", Assert.ThrowsAny(Of Exception)(Function() New ApiHelper().GetRawJson("eleve", "1970-01-01 00:00:00")).Message)
+            Sur(Sub() VonageMultiChannelVB.PushNotificationDirect("ECB001", "", "", "Refus B", "-", etiquette))
+            Assert.Equal("notification non envoyé avec succès !", etiquette.Text)
+        Finally
+            ApiHelper.ApiKey = cle
+        End Try
+        Assert.Null(AuServeur("eleve", "ideleve", "ELB907"))
+        Assert.Null(AuServeur("notification", "titre", "Refus B"))
+    End Sub
+
+    <Fact>
+    Public Sub Quitter_synchronise_puis_ferme()
+        Programme.Demarrer()
+        EleveLocal("ELB908", "Mobutu", Date.UtcNow)
+        Dim fermeture As Boolean, attenteVue As Boolean
+        ' The test refuses the program's exit, so that the other tests keep their program.
+        Dim refuser As FormClosingEventHandler = Sub(s, e)
+                                                      If e.CloseReason <> CloseReason.ApplicationExitCall Then Return
+                                                      fermeture = True
+                                                      e.Cancel = True
+                                                  End Sub
+        Attendre(Function() Not EnCours(), 180)
+        Sur(Sub() AddHandler F.FormClosing, refuser)
+        Try
+            Programme.Reponse = DialogResult.Yes
+            Sur(Sub() F.BtnCloseForm.PerformClick())
+            Attendre(Function()
+                         attenteVue = attenteVue OrElse Attente() IsNot Nothing
+                         Return fermeture
+                     End Function, 180)
+        Finally
+            Programme.Reponse = DialogResult.OK
+            Sur(Sub() RemoveHandler F.FormClosing, refuser)
+        End Try
+        Assert.True(attenteVue)
+        Assert.Null(Sur(Function() Attente()))
+        Assert.Equal("Mobutu", CStr(AuServeur("eleve", "ideleve", "ELB908")("Nom")))
+    End Sub
+End Class
