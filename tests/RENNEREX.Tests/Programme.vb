@@ -24,6 +24,8 @@ Public Module Programme
     Public Sub Demarrer()
         SyncLock verrou
             If fenetre IsNot Nothing Then Return
+            Dim syncFinie As Boolean = False
+            AddHandler SyncManager.SyncTerminee, Sub() syncFinie = True
             Dim t As New Thread(Sub() Program_.Main())
             t.SetApartmentState(ApartmentState.STA)
             t.IsBackground = True
@@ -42,6 +44,11 @@ Public Module Programme
             ' The school choice creates the database when it loads.
             Attendre(Function() TypeOf F.currentForm Is FrmChoix_Ecole)
             ChoixAuDemarrage = Sur(Function() F.currentForm.Visible AndAlso F.PanelchildreenForm.Controls.Contains(F.currentForm))
+            ' The start-up sync rewrites the local rows it pulls: the tests begin once it is over.
+            limite = Date.Now.AddSeconds(90)
+            While Not syncFinie AndAlso Date.Now < limite
+                Thread.Sleep(200)
+            End While
         End SyncLock
     End Sub
 
