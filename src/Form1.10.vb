@@ -162,7 +162,10 @@ VerificationControl4.Height + 5, 3000)
             Dim idPromotion_actuelle = chercherIdpromotion(CoPromotion_Ad_Reor.Text, lab_IdEcole.Text)
             Dim idPromotion_former = chercherIdpromotion(txtPromotion_Ad_Reor.Text, lab_IdEcole.Text)
 
-            cc.forcer_Admission_Eleve(txtidEleve_Ad_reor.Text, txtidEleve_Ad_reor.Text, idPromotion_actuelle, idPromotion_former, lab_IdEcole.Text, Now.ToString("yyyy-MM-dd"), Lab_annee.Text, Lab_idUtilisateur.Text, coSexe_Ad_Reor.Text)
+            ' The pupil's admission of this year and cycle is the one moved.
+            Dim admission = cc.ChercherAdmissionActive(txtidEleve_Ad_reor.Text, Lab_annee.Text, Lab_Cycle.Text)
+            Dim idAdmission As String = If(admission.Rows.Count > 0, admission.Rows(0)("IdAdmission").ToString(), "")
+            cc.forcer_Admission_Eleve(idAdmission, txtidEleve_Ad_reor.Text, idPromotion_actuelle, idPromotion_former, lab_IdEcole.Text, Now.ToString("yyyy-MM-dd"), Lab_annee.Text, Lab_idUtilisateur.Text, coSexe_Ad_Reor.Text)
 
             ' The trace reads the form fields, so it must run before annuler below clears them.
             cc.trace(Lab_idUtilisateur.Text, Lab_nom_user.Text, "Forcement de l'admission de l'eleve " & txtRchercher_E_Ad_Reor.Text & " pour la classe  " & txtPromotion_Ad_Reor.Text & " vers la classe " & CoPromotion_Ad_Reor.Text, Now.ToShortTimeString, Now.ToString("yyyy-MM-dd"), lab_IdEcole.Text, Lab_Cycle.Text)

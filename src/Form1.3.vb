@@ -378,10 +378,10 @@ Partial Public Class Form1
                 Exit Sub
             Else
 
-                ChargerForm.ParcourEleve(txtidE_Ad.Text, FrmPacoursEleve.dtgv_eleve)
-                FrmPacoursEleve.lab_nom.Text = txtnomE_Ad.Text & " " & txtPostnom_Ad.Text & " " & txtPrenomE_Ad.Text
-
                 Dim FrmEl As New FrmPacoursEleve()
+                ChargerForm.ParcourEleve(txtidE_Ad.Text, FrmEl.dtgv_eleve)
+                FrmEl.lab_nom.Text = txtnomE_Ad.Text & " " & txtPostnom_Ad.Text & " " & txtPrenomE_Ad.Text
+
                 'Determiner l'unique instance
                 Openchildreform(FrmEl)
 

@@ -398,9 +398,9 @@ Partial Public Class Form1
                                 ' Essayer différents formats
                                 Dim dateResult As DateTime
                                 ' Exact formats are tried with the invariant culture. The
-                                ' month-first patterns come before "dd/MM/yyyy", so "03/04/2010"
-                                ' is read as 4 March 2010, not 3 April.
-                                Dim formats As String() = {"M/d/yyyy", "MM/dd/yyyy", "M/dd/yyyy", "MM/d/yyyy", "yyyy-MM-dd", "dd/MM/yyyy", "MM-dd-yyyy", "yyyy/MM/dd"}
+                                ' registration saves "dd/MM/yyyy", so it comes first and
+                                ' "03/04/2010" is read as 3 April 2010.
+                                Dim formats As String() = {"dd/MM/yyyy", "M/d/yyyy", "MM/dd/yyyy", "M/dd/yyyy", "MM/d/yyyy", "yyyy-MM-dd", "MM-dd-yyyy", "yyyy/MM/dd"}
 
                                 ' If no exact format fits, the value is parsed with en-US, then
                                 ' with the current culture, and finally falls back to 1 January

@@ -452,8 +452,8 @@ Partial Public Class Form1
             If dtgv_Ecole_p.CurrentRow Is Nothing Then
                 ' Si aucune ligne n'est sélectionnée, vérifiez si le DataGridView contient des lignes
                 If dtgv_Ecole_p.Rows.Count > 0 Then
-                    ' Sélectionne la première ligne
-                    dtgv_Ecole_p.Rows(0).Selected = True
+                    ' Sélectionne la première ligne (its first visible cell: the id column is hidden)
+                    dtgv_Ecole_p.CurrentCell = dtgv_Ecole_p.Rows(0).Cells(1)
                 Else
                     ' Si aucune classe n'est présente dans le DataGridView
                     MsgBox("Aucune classe n'est disponible dans la liste.", MsgBoxStyle.Exclamation, "Erreur")

@@ -379,7 +379,8 @@ Partial Public Class Form1
 
     Private Sub dtgv_Ecole_p_SelectionChanged(sender As Object, e As EventArgs) Handles dtgv_Ecole_p.SelectionChanged
         If dtgv_Ecole_p.CurrentRow IsNot Nothing Then
-            Dim idEcole = dtgv_Ecole_p.CurrentRow.Cells(0).Value.ToString()
+            ' Convert.ToString: a row being added can be current before its values are set.
+            Dim idEcole = Convert.ToString(dtgv_Ecole_p.CurrentRow.Cells(0).Value)
             ChargerForm.chargerpromotion(idEcole, coPromotion_palm)
         End If
     End Sub

@@ -436,10 +436,9 @@ Partial Public Class Form1
                             Dim strDate = dr("Date_nais").ToString()
                             Dim parsedDate As DateTime
 
-                            ' Formats are tried in order and the first match wins, so "03/04/2010"
-                            ' reads as 4 March (M/d/yyyy) while "13/04/2010" fails the month-first
-                            ' formats and reads as 13 April (dd/MM/yyyy).
-                            Dim formats = {"M/d/yyyy", "MM/dd/yyyy", "M/dd/yyyy", "MM/d/yyyy", "yyyy-MM-dd", "dd/MM/yyyy", "MM-dd-yyyy", "yyyy/MM/dd"}
+                            ' Formats are tried in order and the first match wins. The registration
+                            ' saves dd/MM/yyyy, so that comes first: "03/04/2010" reads as 3 April.
+                            Dim formats = {"dd/MM/yyyy", "M/d/yyyy", "MM/dd/yyyy", "M/dd/yyyy", "MM/d/yyyy", "yyyy-MM-dd", "MM-dd-yyyy", "yyyy/MM/dd"}
 
                             ' 1. Essayer le parsing format exact
                             If DateTime.TryParseExact(strDate, formats, CultureInfo.InvariantCulture, DateTimeStyles.None, parsedDate) Then
@@ -468,8 +467,11 @@ Partial Public Class Form1
                         txttelephone1_E_Ins.Text = dr("Contact1").ToString()
                         txttelephone2_E_Ins.Text = dr("Contact2").ToString()
 
-                        ' --- Promotion ---
-                        coPromotion_E_ins.Text = dr("IdPromotion").ToString()
+                        ' --- Promotion --- (the list shows the classes' sigles)
+                        Using cmdP As New SQLiteCommand("SELECT Sigle FROM promotion WHERE idpromotion = @id", CommandClass_.con)
+                            cmdP.Parameters.AddWithValue("@id", dr("IdPromotion").ToString())
+                            coPromotion_E_ins.Text = Convert.ToString(cmdP.ExecuteScalar())
+                        End Using
 
                         ' --- Parents ---
                         Dim idp As String = dr("idparent").ToString()

@@ -23,7 +23,9 @@ Public Class FrmShowListeEleve
                         .Nationalite = r("Nationalite").ToString, .Pere = r("Pere").ToString, .Mere = r("Mere").ToString,
                         .Email = r("Email").ToString, .Contact1 = r("Contact1").ToString, .Contact2 = r("Contact2").ToString}
                     Dim naissance As Date
-                    If Date.TryParse(r("Date_nais").ToString, naissance) Then el.Date_Nais = naissance
+                    ' The registration saves the date as dd/MM/yyyy, whatever the culture.
+                    If Date.TryParseExact(r("Date_nais").ToString, "dd/MM/yyyy", Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.None, naissance) OrElse
+                        Date.TryParse(r("Date_nais").ToString, naissance) Then el.Date_Nais = naissance
                     If Not IsDBNull(r("Photo")) Then el.photo = CType(r("Photo"), Byte())
                     If Not IsDBNull(r("Dossier")) Then el.Dossier = CType(r("Dossier"), Byte())
                     Dim item As New ListViewItem(el.IdEleve)
