@@ -208,6 +208,8 @@ Partial Public Class Form1
             photo.Image = My.Resources.Resources.image__2_
             Pic_QR_E.Image = Nothing
             Me.id_parent_temp = ""
+            ' The parent link ends here, so the names it locked can be typed again.
+            txtNomPere_E_ins.ReadOnly = False : txtNomMere_E_Ins.ReadOnly = False
             cc.Enabled_false(Panel_identité_E_Ins)
             txtid_E_Ins.Enabled = True
             btnAdd_Finger_E.Checked = False

@@ -196,6 +196,7 @@ Public Class ElevesTests
         Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM parent WHERE idparent = @p0", e1("idparent")).Rows(0)(0)))
         Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM admission WHERE IdEleve IN (@p0, @p1) AND IdPromotion = 'PRD21' AND Annee_scolaire = @p2", id1, id2, Annee).Rows(0)(0)))
         Assert.Equal("2 1 1", Effectif("PRD21"))
+        Assert.False(Sur(Function() F.txtNomPere_E_ins.ReadOnly), "the next pupil's parent names stay locked")
     End Sub
 
     <Fact>
@@ -305,6 +306,7 @@ Public Class ElevesTests
                                    F.VerificationControl1.PlaceFinger("d33-pouce")
                                End Sub)
                            Assert.Equal("KAHINDO", Sur(Function() F.txtnomE_Ad.Text))
+                           Assert.Equal(New Date(2009, 4, 3), Sur(Function() F.date_naisE_Ad.Value.Date))
                            Sur(Sub()
                                    F.btnNew_admission.PerformClick()
                                    F.coPromotionE_Ad.SelectedItem = "D33B"
