@@ -17,8 +17,8 @@ Partial Module ChargerForm
                 Using DR As SQLiteDataReader = SM1.ExecuteReader
                     While DR.Read
                         ' Rows are added by position, so the grid's column order must be id, name,
-                        ' manager, city, commune.
-                        dt.Rows.Add(DR("IdEcole"), DR("Nom_Ecole"), DR("Gerant"), DR("Ville"), DR("Commune"))
+                        ' manager, contact, city, commune.
+                        dt.Rows.Add(DR("IdEcole"), DR("Nom_Ecole"), DR("Gerant"), DR("Contact"), DR("Ville"), DR("Commune"))
                     End While
                 End Using
             End Using
@@ -43,7 +43,7 @@ Partial Module ChargerForm
                 SM1.Parameters.AddWithValue("@Nom_ecole", "%" & nom & "%")
                 Using DR As SQLiteDataReader = SM1.ExecuteReader
                     While DR.Read
-                        dt.Rows.Add(DR("IdEcole"), DR("Nom_Ecole"), DR("Gerant"), DR("Ville"), DR("Commune"))
+                        dt.Rows.Add(DR("IdEcole"), DR("Nom_Ecole"), DR("Gerant"), DR("Contact"), DR("Ville"), DR("Commune"))
                     End While
                 End Using
             End Using

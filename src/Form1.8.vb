@@ -18,7 +18,6 @@ Partial Public Class Form1
                     cc.Definir_parametre(txtIdUser_conf.Text, txtIdEcole_User_conf.Text)
                     cc.trace_Users(Lab_idUtilisateur_beltarix.Text, Lab_nom_user_beltarix.Text, "Création d'un First User " & txtNom_User_conf.Text & " " & txtPrenom_user_conf.Text & " Pour l'école " & txtRechercehe_ecole_User_conf.Text, Now.ToShortTimeString(), Now.ToString("yyyy-MM-dd"))
                     photo_user_conf.Image = My.Resources.image__2_
-                    lab_IdEcole.Text = txtIdUser_conf.Text
                     ChargerForm.afficher_Userconfig(dtgv_User_conf)
                     cc.annuler(Me)
                     ChargerForm.Afficher_les_Ecoles(txtnomEcole)

@@ -1,5 +1,6 @@
 ''' <summary>
-''' J2, J3: choice of school, year and cycle, then the school user's login and its rules.
+''' J2, J3, J4: choice of school, year and cycle (remembered), the school user's login and its rules,
+''' logout, change of password and photo.
 ''' </summary>
 Public Class ConnexionTests
     <Fact>
@@ -28,4 +29,91 @@ Public Class ConnexionTests
         Assert.Contains("bloqué", DernierMessage())
         Assert.NotEqual("US0102", Sur(Function() F.Lab_idUtilisateur.Text))
     End Sub
+
+    <Fact>
+    Public Sub Le_choix_retenu_sert_au_demarrage_suivant()
+        CreerEcole("EC0103", "Institut Memoire")
+        Try
+            ChoisirEcole("Institut Memoire", "Primaire", retenir:=True)
+            ' Next start: the saved settings are read again and the school choice opens as Form1_Load opens it.
+            Sur(Sub()
+                    Global.RENNEREX.My.MySettings.Default.Reload()
+                    F.lab_IdEcole.Text = "" : F.Lab_Cycle.Text = "" : F.Lab_annee.Text = ""
+                    F.Openchildreform(New FrmChoix_Ecole())
+                End Sub)
+            Attendre(Function() TypeOf F.currentForm Is FrmConnexion AndAlso F.currentForm.Visible)
+            Assert.Equal({"EC0103", "Primaire", Annee}, Sur(Function() {F.lab_IdEcole.Text, F.Lab_Cycle.Text, F.Lab_annee.Text}))
+        Finally
+            Sur(Sub() Global.RENNEREX.My.MySettings.Default.Reset())
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub La_deconnexion_ferme_la_session()
+        CreerEcole("EC0104", "Institut Sortie")
+        CreerUtilisateur("US0104", "EC0104", "Primaire", "sortant", "mdp4")
+        ChoisirEcole("Institut Sortie", "Primaire")
+        Connecter("sortant", "mdp4")
+        Attendre(Function() F.Lab_idUtilisateur.Text = "US0104" AndAlso F.T_Finance.Enabled)
+        Programme.Reponse = DialogResult.Yes
+        Try
+            Sur(Sub() F.Guna2GradientButton14.PerformClick())
+        Finally
+            Programme.Reponse = DialogResult.OK
+        End Try
+        Attendre(Function() TypeOf F.currentForm Is FrmChoix_Ecole)
+        Assert.False(Sur(Function() F.T_Finance.Enabled))
+        Assert.Equal("", Sur(Function() F.lab_IdEcole.Text))
+        Assert.Equal(1, Sql("SELECT COUNT(*) FROM trace WHERE idutilisateur = 'US0104' AND action LIKE 'DECONNEXION AU SYSTEME%'").Rows(0)(0))
+    End Sub
+
+    <Fact>
+    Public Sub Le_mot_de_passe_et_la_photo_changent_apres_l_ancien_mot_de_passe()
+        CreerEcole("EC0105", "Institut Passe")
+        CreerUtilisateur("US0105", "EC0105", "Primaire", "changeant", "ancien")
+        ChoisirEcole("Institut Passe", "Primaire")
+        Connecter("changeant", "ancien")
+        Attendre(Function() F.Lab_idUtilisateur.Text = "US0105" AndAlso Not F.currentForm.Visible)
+        Dim photo = Path.Combine(Path.GetTempPath(), "photo_a_0105.png")
+        Using b As New Bitmap(8, 8)
+            b.Save(photo, Imaging.ImageFormat.Png)
+        End Using
+        Cliquer(Function() F.Photo_profil_user)
+        Attendre(Function() TypeOf F.currentForm Is FrmModifier_PassWord AndAlso F.currentForm.Visible)
+        ViderMessages()
+        Dim modifier = Sub(ancien As String)
+                           Sur(Sub()
+                                   Dim m = CType(F.currentForm, FrmModifier_PassWord)
+                                   m.OpenFileDialog1.FileName = photo ' the file the user picks by clicking the photo
+                                   m.check_photo_user.Checked = True
+                                   m.txtAncien_PW.Text = ancien
+                                   m.txtNauveau_passwod_user.Text = "nouveau"
+                                   m.txtconfirm_Nouveau_PW_user.Text = "nouveau"
+                                   m.BtnValider1.PerformClick()
+                               End Sub)
+                       End Sub
+        modifier("faux")
+        Assert.Contains("ancien mot de passe incorrect", DernierMessage())
+        Programme.Reponse = DialogResult.Yes
+        Try
+            modifier("ancien")
+        Finally
+            Programme.Reponse = DialogResult.OK
+        End Try
+        Attendre(Function() TypeOf F.currentForm Is FrmChoix_Ecole)
+        Assert.Equal(File.ReadAllBytes(photo), CType(Sql("SELECT Photo FROM utilisateur WHERE idutilisateur = 'US0105'").Rows(0)(0), Byte()))
+        ChoisirEcole("Institut Passe", "Primaire")
+        Connecter("changeant", "ancien")
+        Assert.Contains("incorrect", DernierMessage())
+        Connecter("changeant", "nouveau")
+        Attendre(Function() F.Lab_idUtilisateur.Text = "US0105" AndAlso Not F.currentForm.Visible)
+    End Sub
 End Class
+
+''' <summary>Gestures of helper a's tests that the shared harness has no step for.</summary>
+Friend Module OutilsA
+    ''' <summary>A mouse click on a control that has no PerformClick (a picture, a label).</summary>
+    Public Sub Cliquer(c As Func(Of Control))
+        Sur(Sub() GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c(), {EventArgs.Empty}))
+    End Sub
+End Module
