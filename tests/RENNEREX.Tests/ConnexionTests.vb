@@ -57,7 +57,7 @@ Public Class ConnexionTests
         Attendre(Function() F.Lab_idUtilisateur.Text = "US0104" AndAlso F.T_Finance.Enabled)
         Programme.Reponse = DialogResult.Yes
         Try
-            Sur(Sub() F.Guna2GradientButton14.PerformClick())
+            Appuyer(Function() F.Guna2GradientButton14)
         Finally
             Programme.Reponse = DialogResult.OK
         End Try
@@ -74,10 +74,7 @@ Public Class ConnexionTests
         ChoisirEcole("Institut Passe", "Primaire")
         Connecter("changeant", "ancien")
         Attendre(Function() F.Lab_idUtilisateur.Text = "US0105" AndAlso Not F.currentForm.Visible)
-        Dim photo = Path.Combine(Path.GetTempPath(), "photo_a_0105.png")
-        Using b As New Bitmap(8, 8)
-            b.Save(photo, Imaging.ImageFormat.Png)
-        End Using
+        Dim photo = ImageA("photo_a_0105", Color.Green)
         Cliquer(Function() F.Photo_profil_user)
         Attendre(Function() TypeOf F.currentForm Is FrmModifier_PassWord AndAlso F.currentForm.Visible)
         ViderMessages()
@@ -114,6 +111,61 @@ End Class
 Friend Module OutilsA
     ''' <summary>A mouse click on a control that has no PerformClick (a picture, a label).</summary>
     Public Sub Cliquer(c As Func(Of Control))
-        Sur(Sub() GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c(), {EventArgs.Empty}))
+        Sur(Sub()
+                Montrer(c())
+                Appeler(c(), "OnClick", EventArgs.Empty)
+            End Sub)
+    End Sub
+
+    Private Sub Appeler(c As Control, methode As String, e As EventArgs)
+        Dim m = c.GetType().GetMethod(methode, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic, Nothing, {e.GetType()}, Nothing)
+        m.Invoke(c, {e})
+    End Sub
+
+    ''' <summary>Brings the control's tab pages to the front, as the user clicks their tabs.</summary>
+    Public Sub Montrer(c As Control)
+        Dim p = c.Parent
+        While p IsNot Nothing
+            If TypeOf p Is TabPage Then CType(p.Parent, TabControl).SelectedTab = CType(p, TabPage)
+            p = p.Parent
+        End While
+    End Sub
+
+    ''' <summary>Clicks a button on its tab; a button the user cannot reach (closed tab, disabled button) fails.</summary>
+    Public Sub Appuyer(b As Func(Of Button))
+        Sur(Sub()
+                Montrer(b())
+                Assert.True(b().CanSelect, b().Name & " ne peut pas être cliqué")
+                b().PerformClick()
+            End Sub)
+    End Sub
+
+    Public Sub Touche(c As Func(Of Control), k As Keys)
+        Sur(Sub() Appeler(c(), "OnKeyDown", New KeyEventArgs(k)))
+    End Sub
+
+    ''' <summary>A click on a row of a grid.</summary>
+    Public Sub CliquerLigne(g As Func(Of DataGridView), ligne As Integer)
+        Sur(Sub()
+                Montrer(g())
+                g().CurrentCell = g().Rows(ligne).Cells(0)
+                Appeler(g(), "OnCellMouseClick", New DataGridViewCellMouseEventArgs(0, ligne, 1, 1, New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0)))
+            End Sub)
+    End Sub
+
+    ''' <summary>A picture file of one colour, as the user picks it in the file dialog.</summary>
+    Public Function ImageA(nom As String, couleur As Color) As String
+        Dim chemin = Path.Combine(Path.GetTempPath(), nom & ".png")
+        Using b As New Bitmap(16, 16)
+            Using g = Graphics.FromImage(b)
+                g.Clear(couleur)
+            End Using
+            b.Save(chemin, Imaging.ImageFormat.Png)
+        End Using
+        Return chemin
+    End Function
+
+    Public Sub Ecran(nom As String)
+        Threading.Thread.Sleep(800) : Diagnostics.Process.Start("import", "-window root /tmp/a_" & nom & ".png").WaitForExit()
     End Sub
 End Module

@@ -1,0 +1,188 @@
+''' <summary>
+''' J5: the admin's login (password, then fingerprint), and J6-J11: the admin tabs of an admin
+''' session.
+''' </summary>
+Public Class AdminTests
+    ''' <summary>An admin of the Users table with the previlege_user rights named (column names).</summary>
+    Friend Shared Sub CreerAdmin(id As String, login As String, motDePasse As String, ParamArray droits() As String)
+        Sql("INSERT OR REPLACE INTO users (iduser, Prenom, Nom, Sexe, Contact, Login_, Password_, Profil, Date_, Etat, fp_User, updated_at, is_deleted) VALUES (@p0, 'Paul', @p1, 'M', '0990000002', @p1, @p2, 'Admin', date('now'), 'actif', NULL, datetime('now'), 0)", id, login, motDePasse)
+        Dim d = Function(n As String) If(droits.Contains(n), 1, 0)
+        Sql("INSERT OR REPLACE INTO previlege_user (iduser, Recensement, F_User, Reabonnement, Reglage, Utilisateur, Acces, Historique, Programme, updated_at, is_deleted) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, datetime('now'), 0)",
+            id, d("Recensement"), d("F_User"), d("Reabonnement"), d("Reglage"), d("Utilisateur"), d("Acces"), d("Historique"), d("Programme"))
+    End Sub
+
+    ''' <summary>
+    ''' Enrols a finger for the admin as the admin tab's button does it (Form1.8.vb
+    ''' btnAjouter_fp_user_beltarix): the admin id in txtId_user_beltarix, then FrmFp_User.
+    ''' </summary>
+    Friend Shared Sub Enroler(id As String, doigt As String)
+        Sur(Sub()
+                F.txtId_user_beltarix.Text = id
+                F.Openchildreform(Global.RENNEREX.My.MyProject.Forms.FrmFp_User)
+            End Sub)
+        Attendre(Function() TypeOf F.currentForm Is FrmFp_User AndAlso F.currentForm.Visible)
+        Sur(Sub() CType(F.currentForm, FrmFp_User).EnrollmentControl1.PlaceFinger(doigt))
+        Attendre(Function() Not F.currentForm.Visible)
+    End Sub
+
+    ''' <summary>Closes an open admin session through its logout link.</summary>
+    Friend Shared Sub DeconnecterAdmin()
+        If Not Sur(Function() F.CheckBox1.Checked) Then Return
+        If Not Sur(Function() F.LinkLabel1.Visible) Then
+            ' A login left half way: its close button gives the menu item back.
+            Sur(Sub() F.CheckBox1.Checked = False)
+            Return
+        End If
+        Programme.Reponse = DialogResult.Yes
+        Try
+            Sur(Sub() GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(F.LinkLabel1, {New LinkLabelLinkClickedEventArgs(F.LinkLabel1.Links(0))}))
+        Finally
+            Programme.Reponse = DialogResult.OK
+        End Try
+        Attendre(Function() Not F.LinkLabel1.Visible)
+    End Sub
+
+    ''' <summary>Alt+S menu, login and password, then the finger on the reader.</summary>
+    Friend Shared Sub ConnecterAdmin(login As String, motDePasse As String, doigt As String)
+        DeconnecterAdmin()
+        Sur(Sub() F.SeConnecterEntantQuAdminSeniorToolStripMenuItem.PerformClick())
+        Attendre(Function() TypeOf F.currentForm Is FrmConnexion_Admin AndAlso F.currentForm.Visible)
+        Sur(Sub()
+                Dim cnx = CType(F.currentForm, FrmConnexion_Admin)
+                cnx.txtLogin.Text = login
+                cnx.txtPassword.Text = motDePasse
+                cnx.btnConnecter.PerformClick()
+            End Sub)
+        If doigt Is Nothing Then Return
+        Attendre(Function() TypeOf F.currentForm Is FrmVerificarion_fp_User_beltarix AndAlso F.currentForm.Visible)
+        Sur(Sub() CType(F.currentForm, FrmVerificarion_fp_User_beltarix).VerificationControl1.PlaceFinger(doigt))
+    End Sub
+
+    ''' <summary>The admin session the tab tests work in: every admin right.</summary>
+    Friend Shared Sub OuvrirSessionAdmin()
+        If Sur(Function() F.LinkLabel1.Visible AndAlso F.Lab_idUtilisateur_beltarix.Text = "ADA001") Then Return
+        CreerAdmin("ADA001", "admina", "pwa", "Recensement", "F_User", "Reabonnement", "Reglage", "Utilisateur", "Acces", "Historique", "Programme")
+        If Sql("SELECT fp_User FROM users WHERE iduser = 'ADA001'").Rows(0)(0) Is DBNull.Value Then Enroler("ADA001", "admina-index")
+        ConnecterAdmin("admina", "pwa", "admina-index")
+        Attendre(Function() F.LinkLabel1.Visible AndAlso F.Lab_idUtilisateur_beltarix.Text = "ADA001" AndAlso Not F.currentForm.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub Un_admin_se_connecte_par_mot_de_passe_puis_empreinte()
+        CreerAdmin("ADA501", "admin5", "pw5", "Recensement", "Reglage", "Historique")
+        Enroler("ADA501", "admin5-index")
+        ConnecterAdmin("admin5", "pw5", Nothing)
+        Attendre(Function() TypeOf F.currentForm Is FrmVerificarion_fp_User_beltarix AndAlso F.currentForm.Visible)
+        Sur(Sub() CType(F.currentForm, FrmVerificarion_fp_User_beltarix).VerificationControl1.PlaceFinger("admin5-index"))
+        Attendre(Function() F.LinkLabel1.Visible AndAlso Not F.currentForm.Visible)
+        Assert.Equal("ADA501", Sur(Function() F.Lab_idUtilisateur_beltarix.Text))
+        Assert.True(Sur(Function() F.T_Recensement.Enabled AndAlso F.T_historique_beltarix.Enabled))
+        Assert.False(Sur(Function() F.T_Acces_beltarix.Enabled OrElse F.T_First_User.Enabled))
+        Assert.Equal(1, Sql("SELECT COUNT(*) FROM trace_users WHERE IdUser = 'ADA501' AND action LIKE 'CONNEXION AU SYSTEME%'").Rows(0)(0))
+        Dim journal = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "RENNEREX", "sync_log.txt")
+        Assert.Contains("Timer de synchronisation initialisé (3 min)", File.ReadAllText(journal))
+    End Sub
+
+    <Fact>
+    Public Sub Un_mauvais_mot_de_passe_ou_le_doigt_d_un_autre_admin_est_refuse()
+        CreerAdmin("ADA502", "admin52", "pw52", "Recensement")
+        CreerAdmin("ADA503", "admin53", "pw53", "Recensement")
+        Enroler("ADA502", "admin52-index")
+        Enroler("ADA503", "admin53-index")
+        ViderMessages()
+        ConnecterAdmin("admin52", "faux", Nothing)
+        Assert.Contains("incorrect", DernierMessage())
+        Assert.IsType(Of FrmConnexion_Admin)(Sur(Function() F.currentForm))
+        Sur(Sub()
+                Dim cnx = CType(F.currentForm, FrmConnexion_Admin)
+                cnx.txtLogin.Text = "admin52"
+                cnx.txtPassword.Text = "pw52"
+                cnx.btnConnecter.PerformClick()
+            End Sub)
+        Attendre(Function() TypeOf F.currentForm Is FrmVerificarion_fp_User_beltarix AndAlso F.currentForm.Visible)
+        Sur(Sub() CType(F.currentForm, FrmVerificarion_fp_User_beltarix).VerificationControl1.PlaceFinger("admin53-index"))
+        Threading.Thread.Sleep(500)
+        Assert.True(Sur(Function() TypeOf F.currentForm Is FrmVerificarion_fp_User_beltarix AndAlso F.currentForm.Visible AndAlso Not F.LinkLabel1.Visible))
+        Assert.Equal(0, Sql("SELECT COUNT(*) FROM trace_users WHERE IdUser IN ('ADA502', 'ADA503') AND action LIKE 'CONNEXION AU SYSTEME%'").Rows(0)(0))
+        ' The user gives up: back to the login, then out of it.
+        Sur(Sub() CType(F.currentForm, FrmVerificarion_fp_User_beltarix).BtnCloseForm.PerformClick())
+        Attendre(Function() TypeOf F.currentForm Is FrmConnexion_Admin AndAlso F.currentForm.Visible)
+        Sur(Sub() CType(F.currentForm, FrmConnexion_Admin).BtnCloseForm.PerformClick())
+        Attendre(Function() Not (TypeOf F.currentForm Is FrmConnexion_Admin AndAlso F.currentForm.Visible))
+    End Sub
+
+    <Fact>
+    Public Sub Une_ecole_est_enregistree_avec_son_logo_puis_retrouvee()
+        OuvrirSessionAdmin()
+        Dim fichier = ImageA("logo_a_601", Color.Red)
+        Appuyer(Function() F.Guna2GradientButton32)
+        Sur(Sub()
+                F.txtnomEcole.Text = "Complexe A601"
+                F.txtnomGeran_Ecole.Text = "Mme Kahindo"
+                F.txtcontact_Ecole.Text = "0991111601"
+                F.txtVille_Ecole.Text = "Bukavu"
+                F.txtCommune_Ecole.Text = "Ibanda"
+                F.OpenFileDialog2.FileName = fichier ' the logo picked by clicking the logo
+                F.check_photo_user.Checked = True
+            End Sub)
+        Dim id = Sur(Function() F.txtid_Ecole.Text)
+        Appuyer(Function() F.btnValide_shop)
+        Assert.Equal(File.ReadAllBytes(fichier), CType(Sql("SELECT Logo FROM ecole WHERE idecole = @p0", id).Rows(0)(0), Byte()))
+        Sur(Sub() F.txtrecherche_Shop.Text = "A601")
+        Assert.Equal({id, "Complexe A601", "Mme Kahindo", "0991111601", "Bukavu", "Ibanda"},
+                     Sur(Function() F.dtgv_Ecole_.Rows(0).Cells.Cast(Of DataGridViewCell).Select(Function(c) CStr(c.Value)).ToArray()))
+        CliquerLigne(Function() F.dtgv_Ecole_, 0)
+        Assert.Equal("Complexe A601", Sur(Function() F.txtnomEcole.Text))
+        Assert.Equal(Color.Red.ToArgb(), Sur(Function() CType(F.logo.Image, Bitmap).GetPixel(8, 8).ToArgb()))
+        Appuyer(Function() F.Guna2GradientButton39)
+        Assert.Equal("", Sur(Function() F.txtnomEcole.Text))
+        Appuyer(Function() F.Guna2ImageButton25)
+        Assert.Contains(id, Sur(Function() F.dtgv_Ecole_.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).Value)).ToList()))
+    End Sub
+
+    <Fact>
+    Public Sub Une_ecole_du_meme_nom_est_refusee()
+        OuvrirSessionAdmin()
+        CreerEcole("EC0602", "Complexe A602")
+        Appuyer(Function() F.Guna2GradientButton32)
+        Sur(Sub() F.txtnomEcole.Text = "Complexe A602")
+        ViderMessages()
+        Appuyer(Function() F.btnValide_shop)
+        Assert.Contains("existe déjà", DernierMessage())
+        Assert.Equal(1, Sql("SELECT COUNT(*) FROM ecole WHERE Nom_Ecole = 'Complexe A602'").Rows(0)(0))
+    End Sub
+
+    <Fact>
+    Public Sub Un_admin_est_cree_avec_photo_et_empreinte_puis_se_connecte()
+        OuvrirSessionAdmin()
+        Dim fichier = ImageA("photo_a_801", Color.Blue)
+        Appuyer(Function() F.Guna2GradientButton43)
+        Sur(Sub()
+                F.txtprenon_user_beltarix.Text = "Marc"
+                F.txtNom_user_beltarix.Text = "Admin801"
+                F.coSexe_user_beltarix.SelectedItem = "M"
+                F.txtcontact_user_beltarix.Text = "0992222801"
+                F.txtlogin_user_beltarix.Text = "admin801"
+                F.txtpw_user_beltarix.Text = "pw801"
+                F.txtconfirPw_user_beltarix.Text = "pw801"
+                F.coprofil_user_beltarix.SelectedItem = "Admin"
+                F.OpenFileDialog2.FileName = fichier ' the photo picked by clicking the photo
+                F.check_photo_user.Checked = True
+            End Sub)
+        Dim id = Sur(Function() F.txtId_user_beltarix.Text)
+        Appuyer(Function() F.btnAjouter_fp_user_beltarix)
+        Attendre(Function() TypeOf F.currentForm Is FrmFp_User AndAlso F.currentForm.Visible)
+        Sur(Sub() CType(F.currentForm, FrmFp_User).EnrollmentControl1.PlaceFinger("admin801-index"))
+        Attendre(Function() Not F.currentForm.Visible)
+        Appuyer(Function() F.btnValider_user_beltarix)
+        Assert.Equal("admin801", Sql("SELECT Login_ FROM users WHERE iduser = @p0 AND fp_User IS NOT NULL", id).Rows(0)(0))
+        Sur(Sub() F.Guna2TextBox26.Text = "Admin801")
+        Assert.Equal(id, Sur(Function() CStr(F.dtgv_user_beltarix.Rows(0).Cells(0).Value)))
+        Appuyer(Function() F.Guna2ImageButton12)
+        Dim n = Sur(Function() F.ListView2.Items.Cast(Of ListViewItem).First(Function(i) i.Text.StartsWith(id)).ImageIndex)
+        Dim pixel = Sur(Function() CType(F.ImageList5.Images(n), Bitmap).GetPixel(8, 8)) ' the photo, stored as JPEG
+        Assert.True(pixel.B > 200 AndAlso pixel.R < 50 AndAlso pixel.G < 50, pixel.ToString())
+        ConnecterAdmin("admin801", "pw801", "admin801-index")
+        Attendre(Function() F.LinkLabel1.Visible AndAlso F.Lab_idUtilisateur_beltarix.Text = id)
+    End Sub
+End Class
