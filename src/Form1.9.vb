@@ -29,6 +29,8 @@ Partial Public Class Form1
             check_stat.Checked = False
             check_Inscrip.Checked = False
             check_disc.Checked = False
+            Check_Carte.Checked = False
+            Check_Liste_presence.Checked = False
 
             Dim id As String = Lab_id_user_acces.Text.Trim()
             If id = "" Then Exit Sub
@@ -38,7 +40,7 @@ Partial Public Class Form1
             sql = "SELECT
                                    Administration, Finance, Communication, Cotation, Deliberation,
                                  parametres, Rapport, Inscription, Admission, Stat, Palmares,
-                                 Discipline 
+                                 Discipline, Carte_E, Liste_P 
                                 FROM Previlege
                               WHERE IdUser=@IdUser AND IdEcole=@IdEcole AND is_deleted=0"
 
@@ -63,6 +65,8 @@ Partial Public Class Form1
                         check_stat.Checked = (Convert.ToInt32(If(IsDBNull(reader("Stat")), 0, reader("Stat"))) = 1)
                         check_Inscrip.Checked = (Convert.ToInt32(If(IsDBNull(reader("Inscription")), 0, reader("Inscription"))) = 1)
                         check_disc.Checked = (Convert.ToInt32(If(IsDBNull(reader("Discipline")), 0, reader("Discipline"))) = 1)
+                        Check_Carte.Checked = (Convert.ToInt32(If(IsDBNull(reader("Carte_E")), 0, reader("Carte_E"))) = 1)
+                        Check_Liste_presence.Checked = (Convert.ToInt32(If(IsDBNull(reader("Liste_P")), 0, reader("Liste_P"))) = 1)
                     End If
                 End Using
             End Using

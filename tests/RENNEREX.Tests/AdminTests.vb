@@ -29,8 +29,12 @@ Public Class AdminTests
     Friend Shared Sub DeconnecterAdmin()
         If Not Sur(Function() F.CheckBox1.Checked) Then Return
         If Not Sur(Function() F.LinkLabel1.Visible) Then
-            ' A login left half way: its close button gives the menu item back.
-            Sur(Sub() F.CheckBox1.Checked = False)
+            ' A login left half way: its close buttons give the menu item back.
+            If Sur(Function() TypeOf F.currentForm Is FrmVerificarion_fp_User_beltarix AndAlso F.currentForm.Visible) Then
+                Sur(Sub() CType(F.currentForm, FrmVerificarion_fp_User_beltarix).BtnCloseForm.PerformClick())
+                Attendre(Function() TypeOf F.currentForm Is FrmConnexion_Admin AndAlso F.currentForm.Visible)
+            End If
+            Sur(Sub() CType(F.currentForm, FrmConnexion_Admin).BtnCloseForm.PerformClick())
             Return
         End If
         Programme.Reponse = DialogResult.Yes
@@ -61,8 +65,10 @@ Public Class AdminTests
     ''' <summary>The admin session the tab tests work in: every admin right.</summary>
     Friend Shared Sub OuvrirSessionAdmin()
         If Sur(Function() F.LinkLabel1.Visible AndAlso F.Lab_idUtilisateur_beltarix.Text = "ADA001") Then Return
-        CreerAdmin("ADA001", "admina", "pwa", "Recensement", "F_User", "Reabonnement", "Reglage", "Utilisateur", "Acces", "Historique", "Programme")
-        If Sql("SELECT fp_User FROM users WHERE iduser = 'ADA001'").Rows(0)(0) Is DBNull.Value Then Enroler("ADA001", "admina-index")
+        If Sql("SELECT COUNT(*) FROM users WHERE iduser = 'ADA001'").Rows(0)(0) = 0 Then
+            CreerAdmin("ADA001", "admina", "pwa", "Recensement", "F_User", "Reabonnement", "Reglage", "Utilisateur", "Acces", "Historique", "Programme")
+            Enroler("ADA001", "admina-index")
+        End If
         ConnecterAdmin("admina", "pwa", "admina-index")
         Attendre(Function() F.LinkLabel1.Visible AndAlso F.Lab_idUtilisateur_beltarix.Text = "ADA001" AndAlso Not F.currentForm.Visible)
     End Sub
@@ -184,5 +190,140 @@ Public Class AdminTests
         Assert.True(pixel.B > 200 AndAlso pixel.R < 50 AndAlso pixel.G < 50, pixel.ToString())
         ConnecterAdmin("admin801", "pw801", "admin801-index")
         Attendre(Function() F.LinkLabel1.Visible AndAlso F.Lab_idUtilisateur_beltarix.Text = id)
+    End Sub
+
+    <Fact>
+    Public Sub Le_premier_utilisateur_d_une_ecole_est_cree_et_se_connecte()
+        CreerEcole("EC0701", "Ecole Premier A7")
+        OuvrirSessionAdmin()
+        Dim ecoleAvant = Sur(Function() F.lab_IdEcole.Text)
+        Appuyer(Function() F.Guna2GradientButton38)
+        Sur(Sub()
+                F.txtPrenom_user_conf.Text = "Anne"
+                F.txtNom_User_conf.Text = "Premiere"
+                F.coSexe_user_config.SelectedItem = "F"
+                F.txtContact_user_conf.Text = "0993333701"
+                F.txtLogin_Config.Text = "premiere7"
+                F.txtPw_user_conf.Text = "pw7"
+                F.txtconfirmPW_user_conf.Text = "pw7"
+                F.coProfil_User_config.SelectedItem = "Admin"
+                F.CoCycle.SelectedItem = "Primaire"
+                F.txtRechercehe_ecole_User_conf.Text = "Ecole Premier A7"
+            End Sub)
+        Touche(Function() F.txtRechercehe_ecole_User_conf, Keys.Enter)
+        Assert.Equal("EC0701", Sur(Function() F.txtIdEcole_User_conf.Text))
+        Dim id = Sur(Function() F.txtIdUser_conf.Text)
+        ViderMessages()
+        Appuyer(Function() F.btnValider_User_conf)
+        Assert.Contains("succès", DernierMessage())
+        Assert.Equal(ecoleAvant, Sur(Function() F.lab_IdEcole.Text))
+        Assert.Equal("EC0701 Primaire actif", Sql("SELECT IdEcole || ' ' || Cycle || ' ' || Etat FROM utilisateur WHERE idutilisateur = @p0", id).Rows(0)(0))
+        ChoisirEcole("Ecole Premier A7", "Primaire")
+        Connecter("premiere7", "pw7")
+        Attendre(Function() F.Lab_idUtilisateur.Text = id AndAlso Not F.currentForm.Visible)
+        Assert.True(Sur(Function() F.T_Parametres.Enabled))
+        Assert.False(Sur(Function() F.T_Finance.Enabled OrElse F.T_Administration.Enabled))
+    End Sub
+
+    ''' <summary>Picks the admin in the access tab's list, as the user clicks it.</summary>
+    Private Shared Sub ChoisirAdminAcces(id As String)
+        Appuyer(Function() F.Guna2ImageButton12)
+        Sur(Sub()
+                F.ListView2.SelectedItems.Clear()
+                F.ListView2.Items.Cast(Of ListViewItem).First(Function(i) i.Text.StartsWith(id & " ")).Selected = True
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Les_droits_d_un_admin_sont_donnes_relus_et_ouvrent_ses_onglets()
+        CreerAdmin("ADA901", "admin9", "pw9")
+        Enroler("ADA901", "admin9-index")
+        OuvrirSessionAdmin()
+        ChoisirAdminAcces("ADA901")
+        Assert.Equal("ADA901", Sur(Function() F.Lab_id_user_acces_beltarix.Text))
+        Sur(Sub()
+                F.check_Recensement.Checked = True
+                F.check_Reglage.Checked = True
+                F.Check_Historique.Checked = True
+            End Sub)
+        Appuyer(Function() F.btnValider_Acces_beltarix)
+        Sur(Sub() F.check_Recensement.Checked = False)
+        ChoisirAdminAcces("ADA901")
+        Assert.Equal({True, False, True, True, False}, Sur(Function() {F.check_Recensement.Checked, F.check_F_user.Checked, F.check_Reglage.Checked, F.Check_Historique.Checked, F.Check_Acces.Checked}))
+        ConnecterAdmin("admin9", "pw9", "admin9-index")
+        Attendre(Function() F.LinkLabel1.Visible AndAlso F.Lab_idUtilisateur_beltarix.Text = "ADA901")
+        Assert.True(Sur(Function() F.T_Recensement.Enabled AndAlso F.T_historique_beltarix.Enabled))
+        Assert.False(Sur(Function() F.T_First_User.Enabled OrElse F.T_Acces_beltarix.Enabled))
+    End Sub
+
+    <Fact>
+    Public Sub Un_admin_bloque_ne_se_connecte_plus_jusqu_a_son_deblocage()
+        CreerAdmin("ADA902", "admin92", "pw92")
+        OuvrirSessionAdmin()
+        ChoisirAdminAcces("ADA902")
+        Assert.Equal("Bloquer", Sur(Function() F.BtnBloquer_user_beltarix.Text))
+        Appuyer(Function() F.BtnBloquer_user_beltarix)
+        ViderMessages()
+        ConnecterAdmin("admin92", "pw92", Nothing)
+        Assert.Contains("bloqué", DernierMessage())
+        OuvrirSessionAdmin()
+        ChoisirAdminAcces("ADA902")
+        Assert.Equal("Débloquer", Sur(Function() F.BtnBloquer_user_beltarix.Text))
+        Appuyer(Function() F.BtnBloquer_user_beltarix)
+        ConnecterAdmin("admin92", "pw92", Nothing)
+        Attendre(Function() TypeOf F.currentForm Is FrmVerificarion_fp_User_beltarix AndAlso F.currentForm.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub Le_journal_des_admins_se_lit_en_entier_par_nom_par_jour_et_par_mois()
+        OuvrirSessionAdmin()
+        Sql("INSERT INTO trace_users (idtrace, IdUser, nom, action, heure, date_, updated_at, is_deleted) VALUES ('TA1001', 'ADA001', 'Journal A10 ancien', 'essai', '08:00', '2020-03-05', datetime('now'), 0), ('TA1002', 'ADA001', 'Journal A10 recent', 'essai', '09:00', @p0, datetime('now'), 0)", Now.ToString("yyyy-MM-dd"))
+        Dim noms = Function() Sur(Function() F.dtgv_users_beltarix.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(2).Value)).Where(Function(n) n.StartsWith("Journal A10")).ToArray())
+        Appuyer(Function() F.Guna2ImageButton15)
+        Assert.Equal(2, noms().Length)
+        Sur(Sub() F.Guna2TextBox4.Text = "A10 anc")
+        Assert.Equal({"Journal A10 ancien"}, noms())
+        Sur(Sub()
+                F.RB_Journaliers_User_Beltarix_treace.Checked = True
+                F.Date_trace_beltarix.Value = Now
+            End Sub)
+        Appuyer(Function() F.Guna2ImageButton4)
+        Assert.Equal({"Journal A10 recent"}, noms())
+        Sur(Sub()
+                F.RB_Mensuel_U_beltarix_Trace.Checked = True
+                F.Date_trace_beltarix.Value = New Date(2020, 3, 20)
+            End Sub)
+        Appuyer(Function() F.Guna2ImageButton4)
+        Assert.Equal({"Journal A10 ancien"}, noms())
+    End Sub
+
+    <Fact>
+    Public Sub Une_section_une_option_et_un_cours_global_s_ajoutent_et_le_cours_se_supprime()
+        OuvrirSessionAdmin()
+        Appuyer(Function() F.Guna2ImageButton23)
+        Sur(Sub() F.txtdenom_section_program.Text = "Section A11")
+        Appuyer(Function() F.btnValider_Section)
+        Assert.Contains("Section A11", Sur(Function() F.ListBox_Section_prog.Items.Cast(Of String).ToList()))
+        Appuyer(Function() F.Guna2ImageButton22)
+        Sur(Sub()
+                F.CoSection_progr.SelectedItem = "Section A11"
+                F.txtDenom_Option_Program.Text = "Option A11"
+            End Sub)
+        Appuyer(Function() F.BtnValider_option_prog)
+        Assert.Contains("Option A11", Sur(Function() F.ListBox_Option_prog.Items.Cast(Of String).ToList()))
+        Assert.Equal("Section A11", Sql("SELECT Section FROM option_ WHERE Option_ = 'Option A11'").Rows(0)(0))
+        Appuyer(Function() F.Guna2ImageButton24)
+        Sur(Sub() F.txtCours_prog.Text = "Cours A11")
+        Appuyer(Function() F.btnAjouter_cours_prog)
+        Assert.Contains("Cours A11", Sur(Function() F.ListBox_cours_prog.Items.Cast(Of String).ToList()))
+        Sur(Sub() F.ListBox_cours_prog.SelectedItem = "Cours A11")
+        Programme.Reponse = DialogResult.Yes
+        Try
+            Appuyer(Function() F.btnSupprimer_cours_prog)
+        Finally
+            Programme.Reponse = DialogResult.OK
+        End Try
+        Assert.DoesNotContain("Cours A11", Sur(Function() F.ListBox_cours_prog.Items.Cast(Of String).ToList()))
+        Assert.Equal(1L, Sql("SELECT is_deleted FROM cours_global WHERE Cours = 'Cours A11'").Rows(0)(0))
     End Sub
 End Class
