@@ -234,6 +234,7 @@ Partial Public Class Form1
     End Sub
     Private Sub Guna2ImageButton23_Click(sender As Object, e As EventArgs) Handles Guna2ImageButton23.Click
         cc.annuler(Guna2GroupBox17)
+        txtidSection_.Text = "" ' a new section, not the one picked in the list
         txtdenom_section_program.Enabled = True
     End Sub
 
@@ -269,6 +270,7 @@ Partial Public Class Form1
 
     Private Sub Guna2ImageButton22_Click(sender As Object, e As EventArgs) Handles Guna2ImageButton22.Click
         cc.annuler(Guna2GroupBox16)
+        txtidoption_.Text = "" ' a new option, not the one picked in the list
         CoSection_progr.Enabled = True
     End Sub
 

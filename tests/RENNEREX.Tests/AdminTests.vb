@@ -326,4 +326,26 @@ Public Class AdminTests
         Assert.DoesNotContain("Cours A11", Sur(Function() F.ListBox_cours_prog.Items.Cast(Of String).ToList()))
         Assert.Equal(1L, Sql("SELECT is_deleted FROM cours_global WHERE Cours = 'Cours A11'").Rows(0)(0))
     End Sub
+
+    <Fact>
+    Public Sub Nouveau_apres_une_section_ou_une_option_choisie_en_ajoute_une_autre()
+        OuvrirSessionAdmin()
+        For Each nom In {"Section A11b", "Section A11c"}
+            Sur(Sub() F.ListBox_Section_prog.SelectedItem = F.ListBox_Section_prog.Items.Cast(Of String).FirstOrDefault(Function(x) x = "Section A11b"))
+            Appuyer(Function() F.Guna2ImageButton23)
+            Sur(Sub() F.txtdenom_section_program.Text = nom)
+            Appuyer(Function() F.btnValider_Section)
+        Next
+        For Each nom In {"Option A11b", "Option A11c"}
+            Sur(Sub() F.ListBox_Option_prog.SelectedItem = F.ListBox_Option_prog.Items.Cast(Of String).FirstOrDefault(Function(x) x = "Option A11b"))
+            Appuyer(Function() F.Guna2ImageButton22)
+            Sur(Sub()
+                    F.CoSection_progr.SelectedItem = "Section A11b"
+                    F.txtDenom_Option_Program.Text = nom
+                End Sub)
+            Appuyer(Function() F.BtnValider_option_prog)
+        Next
+        Assert.Equal(2, Sql("SELECT COUNT(*) FROM section WHERE Section IN ('Section A11b', 'Section A11c')").Rows(0)(0))
+        Assert.Equal(2, Sql("SELECT COUNT(*) FROM option_ WHERE Option_ IN ('Option A11b', 'Option A11c')").Rows(0)(0))
+    End Sub
 End Class
