@@ -147,15 +147,18 @@ Public Class AdminTests
     End Sub
 
     <Fact>
-    Public Sub Une_ecole_du_meme_nom_est_refusee()
+    Public Sub Une_ecole_sans_logo_s_enregistre_et_son_nom_ne_se_reprend_pas()
         OuvrirSessionAdmin()
-        CreerEcole("EC0602", "Complexe A602")
-        Appuyer(Function() F.Guna2GradientButton32)
-        Sur(Sub() F.txtnomEcole.Text = "Complexe A602")
-        ViderMessages()
-        Appuyer(Function() F.btnValide_shop)
+        For Each fois In {1, 2}
+            Appuyer(Function() F.Guna2GradientButton32)
+            Sur(Sub() F.txtnomEcole.Text = "Complexe A602")
+            ViderMessages()
+            Appuyer(Function() F.btnValide_shop)
+        Next
         Assert.Contains("existe déjà", DernierMessage())
-        Assert.Equal(1, Sql("SELECT COUNT(*) FROM ecole WHERE Nom_Ecole = 'Complexe A602'").Rows(0)(0))
+        Dim logos = Sql("SELECT Logo FROM ecole WHERE Nom_Ecole = 'Complexe A602'")
+        Assert.Equal(1, logos.Rows.Count)
+        Assert.Equal(New Byte() {&H89, &H50, &H4E, &H47}, CType(logos.Rows(0)(0), Byte()).Take(4).ToArray()) ' the logo shown, as PNG
     End Sub
 
     <Fact>

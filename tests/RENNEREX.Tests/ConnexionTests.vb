@@ -164,8 +164,4 @@ Friend Module OutilsA
         End Using
         Return chemin
     End Function
-
-    Public Sub Ecran(nom As String)
-        Threading.Thread.Sleep(800) : Diagnostics.Process.Start("import", "-window root /tmp/a_" & nom & ".png").WaitForExit()
-    End Sub
 End Module
