@@ -187,7 +187,6 @@ Public Class AdminTests
         Assert.Equal("admin801", Sql("SELECT Login_ FROM users WHERE iduser = @p0 AND fp_User IS NOT NULL", id).Rows(0)(0))
         Sur(Sub() F.Guna2TextBox26.Text = "Admin801")
         Assert.Equal(id, Sur(Function() CStr(F.dtgv_user_beltarix.Rows(0).Cells(0).Value)))
-        Appuyer(Function() F.Guna2ImageButton12)
         Dim n = Sur(Function() F.ListView2.Items.Cast(Of ListViewItem).First(Function(i) i.Text.StartsWith(id)).ImageIndex)
         Dim pixel = Sur(Function() CType(F.ImageList5.Images(n), Bitmap).GetPixel(8, 8)) ' the photo, stored as JPEG
         Assert.True(pixel.B > 200 AndAlso pixel.R < 50 AndAlso pixel.G < 50, pixel.ToString())
@@ -228,10 +227,11 @@ Public Class AdminTests
         Assert.False(Sur(Function() F.T_Finance.Enabled OrElse F.T_Administration.Enabled))
     End Sub
 
-    ''' <summary>Picks the admin in the access tab's list, as the user clicks it.</summary>
-    Private Shared Sub ChoisirAdminAcces(id As String)
-        Appuyer(Function() F.Guna2ImageButton12)
+    ''' <summary>Finds the admin by name in the access tab and clicks it in the list.</summary>
+    Private Shared Sub ChoisirAdminAcces(id As String, nom As String)
         Sur(Sub()
+                Montrer(F.Guna2TextBox28)
+                F.Guna2TextBox28.Text = nom
                 F.ListView2.SelectedItems.Clear()
                 F.ListView2.Items.Cast(Of ListViewItem).First(Function(i) i.Text.StartsWith(id & " ")).Selected = True
             End Sub)
@@ -242,7 +242,7 @@ Public Class AdminTests
         CreerAdmin("ADA901", "admin9", "pw9")
         Enroler("ADA901", "admin9-index")
         OuvrirSessionAdmin()
-        ChoisirAdminAcces("ADA901")
+        ChoisirAdminAcces("ADA901", "admin9")
         Assert.Equal("ADA901", Sur(Function() F.Lab_id_user_acces_beltarix.Text))
         Sur(Sub()
                 F.check_Recensement.Checked = True
@@ -251,7 +251,7 @@ Public Class AdminTests
             End Sub)
         Appuyer(Function() F.btnValider_Acces_beltarix)
         Sur(Sub() F.check_Recensement.Checked = False)
-        ChoisirAdminAcces("ADA901")
+        ChoisirAdminAcces("ADA901", "admin9")
         Assert.Equal({True, False, True, True, False}, Sur(Function() {F.check_Recensement.Checked, F.check_F_user.Checked, F.check_Reglage.Checked, F.Check_Historique.Checked, F.Check_Acces.Checked}))
         ConnecterAdmin("admin9", "pw9", "admin9-index")
         Attendre(Function() F.LinkLabel1.Visible AndAlso F.Lab_idUtilisateur_beltarix.Text = "ADA901")
@@ -263,14 +263,14 @@ Public Class AdminTests
     Public Sub Un_admin_bloque_ne_se_connecte_plus_jusqu_a_son_deblocage()
         CreerAdmin("ADA902", "admin92", "pw92")
         OuvrirSessionAdmin()
-        ChoisirAdminAcces("ADA902")
+        ChoisirAdminAcces("ADA902", "admin92")
         Assert.Equal("Bloquer", Sur(Function() F.BtnBloquer_user_beltarix.Text))
         Appuyer(Function() F.BtnBloquer_user_beltarix)
         ViderMessages()
         ConnecterAdmin("admin92", "pw92", Nothing)
         Assert.Contains("bloqué", DernierMessage())
         OuvrirSessionAdmin()
-        ChoisirAdminAcces("ADA902")
+        ChoisirAdminAcces("ADA902", "admin92")
         Assert.Equal("Débloquer", Sur(Function() F.BtnBloquer_user_beltarix.Text))
         Appuyer(Function() F.BtnBloquer_user_beltarix)
         ConnecterAdmin("admin92", "pw92", Nothing)
