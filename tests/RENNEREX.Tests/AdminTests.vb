@@ -77,9 +77,7 @@ Public Class AdminTests
     Public Sub Un_admin_se_connecte_par_mot_de_passe_puis_empreinte()
         CreerAdmin("ADA501", "admin5", "pw5", "Recensement", "Reglage", "Historique")
         Enroler("ADA501", "admin5-index")
-        ConnecterAdmin("admin5", "pw5", Nothing)
-        Attendre(Function() TypeOf F.currentForm Is FrmVerificarion_fp_User_beltarix AndAlso F.currentForm.Visible)
-        Sur(Sub() CType(F.currentForm, FrmVerificarion_fp_User_beltarix).VerificationControl1.PlaceFinger("admin5-index"))
+        ConnecterAdmin("admin5", "pw5", "admin5-index")
         Attendre(Function() F.LinkLabel1.Visible AndAlso Not F.currentForm.Visible)
         Assert.Equal("ADA501", Sur(Function() F.Lab_idUtilisateur_beltarix.Text))
         Assert.True(Sur(Function() F.T_Recensement.Enabled AndAlso F.T_historique_beltarix.Enabled))
@@ -275,6 +273,7 @@ Public Class AdminTests
         Appuyer(Function() F.BtnBloquer_user_beltarix)
         ConnecterAdmin("admin92", "pw92", Nothing)
         Attendre(Function() TypeOf F.currentForm Is FrmVerificarion_fp_User_beltarix AndAlso F.currentForm.Visible)
+        DeconnecterAdmin()
     End Sub
 
     <Fact>
