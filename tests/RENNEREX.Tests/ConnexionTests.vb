@@ -99,6 +99,7 @@ Public Class ConnexionTests
         End Try
         Attendre(Function() TypeOf F.currentForm Is FrmChoix_Ecole)
         Assert.Equal(File.ReadAllBytes(photo), CType(Sql("SELECT Photo FROM utilisateur WHERE idutilisateur = 'US0105'").Rows(0)(0), Byte()))
+        Assert.Equal(1, Sql("SELECT COUNT(*) FROM trace WHERE idutilisateur = 'US0105' AND action LIKE 'DECONNEXION AU SYSTEME%'").Rows(0)(0))
         ChoisirEcole("Institut Passe", "Primaire")
         Connecter("changeant", "ancien")
         Assert.Contains("incorrect", DernierMessage())
