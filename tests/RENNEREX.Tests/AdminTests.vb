@@ -210,7 +210,7 @@ Public Class AdminTests
                 F.CoCycle.SelectedItem = "Primaire"
                 F.txtRechercehe_ecole_User_conf.Text = "Ecole Premier A7"
             End Sub)
-        Touche(Function() F.txtRechercehe_ecole_User_conf, Keys.Enter)
+        OutilsA.Touche(Function() F.txtRechercehe_ecole_User_conf, Keys.Enter)
         Assert.Equal("EC0701", Sur(Function() F.txtIdEcole_User_conf.Text))
         Dim id = Sur(Function() F.txtIdUser_conf.Text)
         ViderMessages()
