@@ -2356,6 +2356,7 @@ Public Class CommandClass_
     ''' </summary>
     Public Sub EnregistrerPointage(ByVal codeScanne As String, ByVal anneeEnCours As String, ByVal Ecole As String)
         Try
+            Connect()
             ' On récupère la fenêtre principale pour afficher les résultats
             Dim frm As Form1 = Application.OpenForms.OfType(Of Form1)().FirstOrDefault()
 
@@ -2492,6 +2493,7 @@ Public Class CommandClass_
     ORDER BY p.HeureArrivee DESC"
 
         Try
+            Connect()
             Using cmd As New SQLiteCommand(query, con)
                 cmd.Parameters.AddWithValue("@idEcole", idEcole)
                 cmd.Parameters.AddWithValue("@date", dateJour)
@@ -2611,6 +2613,7 @@ Public Class CommandClass_
         End If
 
         Try
+            Connect()
             Using cmd As New SQLiteCommand(query, con)
                 cmd.Parameters.AddWithValue("@idEcole", idEcole)
                 cmd.Parameters.AddWithValue("@mois", moisFiltre)

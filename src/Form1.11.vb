@@ -205,7 +205,7 @@ Partial Public Class Form1
                 ' An opacity of 0.2 gives a maximum watermark alpha of 255 * 0.2 = 51.
                 row.Filgrane = AppliquerFusionFiligraneNB(el.Photo, 0.2)
             End If
-            Dim url As String = $"{"https://cards.example/scolaris/"}get_eleve_card.php?idadmission={el.idadmission}"
+            Dim url As String = $"{My.Settings.UrlCartes}get_eleve_card.php?idadmission={el.idadmission}"
             ' 5. Génération du QR Code
             row.QrCode = GenererQRCode(url)
             row.Logo = el.Logo
@@ -263,7 +263,7 @@ Partial Public Class Form1
                 row.Photo = AppliquerFusionPasseportNaturelleNB_Rect(ag.Photo)
             End If
 
-            Dim url As String = $"{"https://cards.example/scolaris/"}get_eleve_card.php?idagent={ag.IdAgent}"
+            Dim url As String = $"{My.Settings.UrlCartes}get_eleve_card.php?idagent={ag.IdAgent}"
             ' 5. Génération du QR Code
             row.Qr = GenererQRCode(url)
             ds.Agent.AddAgentRow(row)
@@ -723,9 +723,65 @@ Partial Public Class Form1
     Private Sub dtgv_P_CellMouseLeave(sender As Object, e As DataGridViewCellEventArgs) Handles dtgv_P.CellMouseLeave
 
     End Sub
+    Private fenetrePointage As Form
+
+    ''' <summary>
+    ''' Shows the person at the desk the result of a card scan: the name, the message and the photo,
+    ''' in a window that closes by itself after four seconds. A new scan replaces the window.
+    ''' </summary>
     Public Sub AfficherSucces(nom As String, message As String, photoData As Object)
         Try
+            If InvokeRequired Then
+                Invoke(Sub() AfficherSucces(nom, message, photoData))
+                Exit Sub
+            End If
+            If fenetrePointage IsNot Nothing AndAlso Not fenetrePointage.IsDisposed Then fenetrePointage.Close()
+
+            ' Without a readable photo the default picture is shown.
+            Dim photo As Image = My.Resources.graduating_student
+            Dim octets As Byte() = TryCast(photoData, Byte())
+            If octets IsNot Nothing AndAlso octets.Length > 0 Then
+                Try
+                    Using ms As New MemoryStream(octets)
+                        photo = New Bitmap(Image.FromStream(ms))
+                    End Using
+                Catch
+                End Try
+            End If
+
+            Dim couleur As Color = Color.Firebrick
+            If message.StartsWith("ARRIVÉE") Then
+                couleur = Color.SeaGreen
+            ElseIf message.StartsWith("SORTIE") Then
+                couleur = Color.SteelBlue
+            ElseIf message.StartsWith("DÉJÀ") Then
+                couleur = Color.DarkOrange
+            End If
+
+            fenetrePointage = New Form With {.Name = "FrmPointage", .Text = "Pointage", .Size = New Size(420, 460),
+                .FormBorderStyle = FormBorderStyle.FixedToolWindow, .StartPosition = FormStartPosition.CenterScreen,
+                .TopMost = True, .ShowInTaskbar = False, .BackColor = Color.White}
+            Dim lblMessagePointage As New Label With {.Name = "lblMessagePointage", .Text = message, .Dock = DockStyle.Fill,
+                .TextAlign = ContentAlignment.MiddleCenter, .ForeColor = Color.White, .BackColor = couleur,
+                .Font = New Font("Segoe UI", 14, FontStyle.Bold)}
+            Dim lblNomPointage As New Label With {.Name = "lblNomPointage", .Text = nom, .Dock = DockStyle.Top, .Height = 60,
+                .TextAlign = ContentAlignment.MiddleCenter, .Font = New Font("Segoe UI", 14, FontStyle.Bold)}
+            Dim picPointage As New PictureBox With {.Name = "picPointage", .Image = photo, .Dock = DockStyle.Top, .Height = 260,
+                .SizeMode = PictureBoxSizeMode.Zoom}
+            fenetrePointage.Controls.Add(lblMessagePointage)
+            fenetrePointage.Controls.Add(lblNomPointage)
+            fenetrePointage.Controls.Add(picPointage)
+
+            Dim fenetre As Form = fenetrePointage
+            Dim minuterie As New Timer With {.Interval = 4000}
+            AddHandler minuterie.Tick, Sub()
+                                           minuterie.Dispose()
+                                           If Not fenetre.IsDisposed Then fenetre.Close()
+                                       End Sub
+            fenetrePointage.Show(Me)
+            minuterie.Start()
         Catch e As Exception
+            SynchronisationManager.LogToFile("❌ Erreur affichage pointage : " & e.Message)
         End Try
     End Sub
 

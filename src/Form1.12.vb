@@ -181,7 +181,7 @@ Partial Public Class Form1
         ActualiserListeAlertes()
     End Sub
     ' On recharge quand le type change
-    Private Sub cmbTypeAlerte_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cmbTypeAlerte_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbTypeAlerte.SelectedIndexChanged
         ActualiserListeAlertes()
     End Sub
 #End Region
@@ -201,7 +201,7 @@ Partial Public Class Form1
     Private Sub Guna2CustomGradientPanel5_Paint(sender As Object, e As PaintEventArgs)
 
     End Sub
-    Private Sub Lab_nom_user_Click(sender As Object, e As EventArgs) Handles cmbTypeAlerte.SelectedIndexChanged
+    Private Sub Lab_nom_user_Click(sender As Object, e As EventArgs)
 
     End Sub
 
@@ -473,7 +473,7 @@ Partial Public Class Form1
             agentEnCours.IdAgent = txtIdAgent.Text
             agentEnCours.Nom = txtNomAgent.Text
             agentEnCours.Postnom = txtPostnomAgent.Text
-            agentEnCours.Prenom = txtPrenom.Text
+            agentEnCours.Prenom = txtPrenomAgent.Text
             agentEnCours.Sexe = CoSexeAgent.Text
             agentEnCours.Contact = txtContactAgent.Text
             agentEnCours.Email = txtEmailAgent.Text

@@ -128,6 +128,10 @@ Partial Public Class Form1
         cc.annuler(T_agent)
         cc.Enabled_true(T_agent)
         txtIdAgent.Text = GenererIdAgent14()
+        ' A new agent starts with no fingers: neither those of an agent loaded before nor the
+        ' fingers the reader still shows as enrolled.
+        agentEnCours = New AgentModel()
+        EnrollmentControl2.EnrolledFingerMask = 0
         txtnoms_Agent.Enabled = False
         btnEnregistrerAgent.Enabled = True
     End Sub
@@ -201,6 +205,8 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub btn_Active_Fp_Click(sender As Object, e As EventArgs) Handles btn_Active_Fp.Click
         Panel_fp_agent.Enabled = True
+        ' The panel hides itself after the last finger of the previous agent.
+        Panel_fp_agent.Visible = True
         btn_Active_Fp.Checked = True
         VerificationControl1.Active = False
         VerificationControl2.Active = False
@@ -315,26 +321,26 @@ Partial Public Class Form1
                         doc.Add(New Paragraph(nombreText).SetFont(basicFont).SetFontSize(10))
 
                         ' ===== TABLEAU =====
-                        Dim tableau As Table = New Table(UnitValue.CreatePercentArray(New Single() {15, 15, 45, 25})).SetWidth(UnitValue.CreatePercentValue(100))
+                        Dim tableau As Table = New Table(UnitValue.CreatePercentArray(New Single() {15, 45, 25, 15})).SetWidth(UnitValue.CreatePercentValue(100))
 
                         ' En-têtes
-                        tableau.AddHeaderCell(New Cell().Add(New Paragraph("Arrivée").SetFont(titreFont)))
-                        tableau.AddHeaderCell(New Cell().Add(New Paragraph("Sortie").SetFont(titreFont)))
-
+                        tableau.AddHeaderCell(New Cell().Add(New Paragraph("ID").SetFont(titreFont)))
                         tableau.AddHeaderCell(New Cell().Add(New Paragraph("Noms").SetFont(titreFont)))
-                        tableau.AddHeaderCell(New Cell().Add(New Paragraph("Classe").SetFont(titreFont)))
+
+                        tableau.AddHeaderCell(New Cell().Add(New Paragraph("Classe/Service").SetFont(titreFont)))
+                        tableau.AddHeaderCell(New Cell().Add(New Paragraph("Absences").SetFont(titreFont)))
 
 
                         ' Données depuis DataGridView
                         For Each row As DataGridViewRow In dgvAlertes.Rows
                             If Not row.IsNewRow Then
-                                ' Grid columns 0, 1, 3 and 5 fill Arrivée, Sortie, Noms and
-                                ' Classe; if the grid's columns are reordered, the PDF changes
+                                ' Grid columns 0 to 3 fill ID, Noms, Classe/Service and
+                                ' Absences; if the grid's columns are reordered, the PDF changes
                                 ' too. Empty cells become "".
                                 tableau.AddCell(If(row.Cells(0).Value?.ToString(), ""))
                                 tableau.AddCell(If(row.Cells(1).Value?.ToString(), ""))
+                                tableau.AddCell(If(row.Cells(2).Value?.ToString(), ""))
                                 tableau.AddCell(If(row.Cells(3).Value?.ToString(), ""))
-                                tableau.AddCell(If(row.Cells(5).Value?.ToString(), ""))
 
                             End If
                         Next
