@@ -7,6 +7,8 @@ Imports System.Reflection
 ''' </summary>
 Public Module AidePresence
     Public Const Ecole As String = "ECG001"
+    ''' <summary>Where the tests' photos and PDFs go; the file dialogs then show only these.</summary>
+    Public ReadOnly Dossier As String = Path.Combine(Path.GetTempPath(), "g_fichiers")
 
     ''' <summary>School "Complexe G" and its user "pointeur", logged in through the program's screens.</summary>
     Public Sub OuvrirSessionG()
@@ -38,7 +40,7 @@ Public Module AidePresence
 
     ''' <summary>Runs a step whose file dialog is answered with this file.</summary>
     Public Sub AvecFichier(chemin As String, etape As Action)
-        ' A timer of its own for each dialog: under Mono a timer that closed a modal dialog may tick no more.
+        Directory.CreateDirectory(Dossier)
         Dim minuterie As Timer = Nothing
         Sur(Sub()
                 minuterie = New Timer With {.Interval = 300}
@@ -57,16 +59,27 @@ Public Module AidePresence
         For Each boite In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name = "DialogForm" AndAlso x.Visible).ToList()
             Dim dialogue = TryCast(boite.GetType().GetField("owner", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(boite), FileDialog)
             If dialogue Is Nothing Then Continue For
-            dialogue.FileName = chemin
-            ' As its OK button does: the dialog's own clean-up, or closing it counts as Cancel.
-            GetType(FileDialog).GetMethod("CleanupOnClose", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(dialogue, Nothing)
+            ' The dialog's clean-up stops the thread that draws the file thumbnails, under a lock
+            ' that thread holds while it waits for this one: try again later when it holds it.
+            Dim vue = GetType(FileDialog).GetField("mwfFileView", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(dialogue)
+            Dim vignettes = vue.GetType().GetField("thumbCreator", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(vue)
+            Dim verrou = If(vignettes Is Nothing, New Object, vignettes.GetType().GetField("lockobject", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(vignettes))
+            If Not Threading.Monitor.TryEnter(verrou) Then Continue For
+            Try
+                dialogue.FileName = chemin
+                ' As its OK button does: the dialog's clean-up, or closing it counts as Cancel.
+                GetType(FileDialog).GetMethod("CleanupOnClose", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(dialogue, Nothing)
+            Finally
+                Threading.Monitor.Exit(verrou)
+            End Try
             boite.DialogResult = DialogResult.OK
         Next
     End Sub
 
     ''' <summary>A small photo file of one colour.</summary>
     Public Function Photo(couleur As Color) As String
-        Dim chemin = Path.Combine(Path.GetTempPath(), $"g_photo_{couleur.Name}_{Guid.NewGuid():N}.png")
+        Directory.CreateDirectory(Dossier)
+        Dim chemin = Path.Combine(Dossier, $"photo_{couleur.Name}_{Guid.NewGuid():N}.png")
         Using bmp As New Bitmap(60, 80)
             Using g = Graphics.FromImage(bmp)
                 g.Clear(couleur)
@@ -262,7 +275,7 @@ Public Class PresenceTests
             End Sub)
         Assert.Contains("1ère G", Lignes(Function() F.dgvPresence).Single())
 
-        Dim pdf = Path.Combine(Path.GetTempPath(), $"g_presence_{Guid.NewGuid():N}.pdf")
+        Dim pdf = Path.Combine(Dossier, $"presence_{Guid.NewGuid():N}.pdf")
         ViderMessages()
         AvecFichier(pdf, Sub() F.btnPrint_liste_presence.PerformClick())
         Assert.Contains("PDF généré avec succès", DernierMessage())
@@ -291,7 +304,7 @@ Public Class PresenceTests
         Sur(Sub() F.cmbTypeAlerte.SelectedIndex = 1)
         Assert.Contains($"{agent}|Mugisho Bahati Paul|Enseignant|3", Lignes(Function() F.dgvAlertes))
 
-        Dim pdf = Path.Combine(Path.GetTempPath(), $"g_alertes_{Guid.NewGuid():N}.pdf")
+        Dim pdf = Path.Combine(Dossier, $"alertes_{Guid.NewGuid():N}.pdf")
         ViderMessages()
         AvecFichier(pdf, Sub() F.Guna2GradientButton46.PerformClick())
         Assert.Contains("PDF généré avec succès", DernierMessage())
