@@ -52,31 +52,9 @@ Public Module Programme
         End SyncLock
     End Sub
 
-    ''' <summary>
-    ''' Runs a step on the program's window thread; its exception fails the test. A step waits for
-    ''' a running sync to end first, as the sync marks as sent, then overwrites with the server's
-    ''' copy, the rows that a step changes while it runs.
-    ''' </summary>
+    ''' <summary>Runs a step on the program's window thread; its exception fails the test.</summary>
     Public Sub Sur(etape As Action)
         Demarrer()
-        Dim limite = Date.Now.AddSeconds(180)
-        While CBool(synchroEnCours.GetValue(Nothing)) AndAlso Date.Now < limite
-            Thread.Sleep(100)
-        End While
-        Executer(etape)
-    End Sub
-
-    ''' <summary>Reads the program's state on its window thread, at once.</summary>
-    Public Function Sur(Of T)(etape As Func(Of T)) As T
-        Demarrer()
-        Dim resultat As T
-        Executer(Sub() resultat = etape())
-        Return resultat
-    End Function
-
-    Private ReadOnly synchroEnCours As FieldInfo = GetType(SyncManager).GetField("syncEnCours", BindingFlags.NonPublic Or BindingFlags.Static)
-
-    Private Sub Executer(etape As Action)
         Dim erreur As Exception = Nothing
         fenetre.Invoke(Sub()
                            Try
@@ -87,6 +65,12 @@ Public Module Programme
                        End Sub)
         If erreur IsNot Nothing Then Throw New Exception(erreur.ToString(), erreur)
     End Sub
+
+    Public Function Sur(Of T)(etape As Func(Of T)) As T
+        Dim resultat As T
+        Sur(Sub() resultat = etape())
+        Return resultat
+    End Function
 
     ''' <summary>Lets the window's thread run (timers, awaits) until the condition holds.</summary>
     Public Sub Attendre(condition As Func(Of Boolean), Optional secondes As Integer = 30)
