@@ -15,31 +15,38 @@ out=tests/RENNEREX.Tests/bin/Release/net48
 cp "$nuget"/xunit.runner.console/2.9.3/tools/net48/xunit.{console.exe,runner.reporters.net452.dll,runner.utility.net452.dll} "$out/"
 cp "$out/RENNEREX.exe.config" "$out/xunit.console.exe.config"
 point_settings "$out/xunit.console.exe.config"
-# One run: a fresh database and server data, the server started, the tests run (at most 25
-# minutes), then the summary line. Under Mono the window system now and then hangs or crashes the
-# process (file dialog thumbnails, timers of a message box shown off the window's thread): a
-# failed run is run once more from scratch, and that second run decides.
-run_once() {
+# Each test class runs in a program of its own (fresh database, fresh server data), at most 10
+# minutes: the classes share nothing. Under Mono the window system now and then hangs or crashes
+# the process (GC assertion, file-dialog thumbnail thread): a class whose run fails is run once
+# more from scratch, and that second run decides.
+run_class() {
   work=$(mktemp -d)
   export MONO_IOMAP=all XDG_CONFIG_HOME=$work/config XDG_DATA_HOME=$work/data
   export RENNEREX_SERVER_DATA=$work/server
   mono stubs/SchoolServer/bin/Release/net48/SchoolServer.exe "$HTTP_PORT" "$SMTP_PORT" "$work/server" "$API_KEY" > "$work/server.log" 2>&1 &
   server=$!
   sleep 1
-  timeout -k 10 1500 mono "$out/xunit.console.exe" "$out/RENNEREX.Tests.dll" \
+  timeout -k 10 600 mono "$out/xunit.console.exe" "$out/RENNEREX.Tests.dll" -class "RENNEREX.Tests.$1" \
     -parallel none -noshadow -noappdomain > "$work/xunit.log" 2>&1
   code=$?
   kill $server 2>/dev/null || true
-  grep -a -v '^\s*at \|^GET \|^POST ' "$work/xunit.log" | grep -a -A3 '\[FAIL\]\|Total:' || tail -20 "$work/xunit.log"
+  wait $server 2>/dev/null || true
+  grep -a -v '^\s*at \|^GET \|^POST ' "$work/xunit.log" | grep -a -A3 '\[FAIL\]' || true
   total=$(grep -ao 'Total: [0-9]*' "$work/xunit.log" | tail -1 | grep -o '[0-9]*' || echo 0)
   failed=$(grep -ao 'Failed: [0-9]*' "$work/xunit.log" | tail -1 | grep -o '[0-9]*' || echo 0)
   errors=$(grep -ao 'Errors: [0-9]*' "$work/xunit.log" | tail -1 | grep -o '[0-9]*' || echo 0)
   skipped=$(grep -ao 'Skipped: [0-9]*' "$work/xunit.log" | tail -1 | grep -o '[0-9]*' || echo 0)
   [ "$code" -eq 0 ] && [ "$total" -gt 0 ]
 }
-if ! run_once; then
-  echo "first run: code $code, $((total - failed - skipped)) passed, $((failed + errors)) failed; running again"
-  run_once || true
-fi
-echo "$((total - failed - skipped)) passed, $((failed + errors)) failed"
-[ "$code" -eq 0 ] && [ "$total" -gt 0 ]
+passed=0; failures=0; ok=1
+for class in $(grep -ho '^Public Class [A-Za-z_]*Tests' tests/RENNEREX.Tests/*.vb | awk '{print $3}' | sort); do
+  if ! run_class "$class"; then
+    echo "$class: code $code, $((total - failed - skipped)) passed, $((failed + errors)) failed; running again"
+    run_class "$class" || ok=0
+  fi
+  [ "$total" -gt 0 ] || failed=1
+  echo "$class: $((total - failed - skipped)) passed, $((failed + errors)) failed"
+  passed=$((passed + total - failed - skipped)); failures=$((failures + failed + errors))
+done
+echo "$passed passed, $failures failed"
+[ "$ok" -eq 1 ] && [ "$failures" -eq 0 ] && [ "$passed" -gt 0 ]
