@@ -26,6 +26,8 @@ run_class() {
   mono stubs/SchoolServer/bin/Release/net48/SchoolServer.exe "$HTTP_PORT" "$SMTP_PORT" "$work/server" "$API_KEY" > "$work/server.log" 2>&1 &
   server=$!
   sleep 1
+  # A class never runs against another run's server left on the same ports.
+  kill -0 $server 2>/dev/null || { cat "$work/server.log"; exit 1; }
   timeout -k 10 600 mono "$out/xunit.console.exe" "$out/RENNEREX.Tests.dll" -class "RENNEREX.Tests.$1" \
     -parallel none -noshadow -noappdomain > "$work/xunit.log" 2>&1
   code=$?
@@ -38,13 +40,14 @@ run_class() {
   skipped=$(grep -ao 'Skipped: [0-9]*' "$work/xunit.log" | tail -1 | grep -o '[0-9]*' || echo 0)
   [ "$code" -eq 0 ] && [ "$total" -gt 0 ]
 }
+trap 'kill $server 2>/dev/null || true' EXIT
 passed=0; failures=0; ok=1
 for class in $(grep -ho '^Public Class [A-Za-z_]*Tests' tests/RENNEREX.Tests/*.vb | awk '{print $3}' | sort); do
   if ! run_class "$class"; then
     echo "$class: code $code, $((total - failed - skipped)) passed, $((failed + errors)) failed; running again"
     run_class "$class" || ok=0
   fi
-  [ "$total" -gt 0 ] || failed=1
+  [ "$total" -gt 0 ] || { ok=0; failed=1; total=1; }
   echo "$class: $((total - failed - skipped)) passed, $((failed + errors)) failed"
   passed=$((passed + total - failed - skipped)); failures=$((failures + failed + errors))
 done
