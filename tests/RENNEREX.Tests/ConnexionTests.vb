@@ -30,7 +30,7 @@ Public Class ConnexionTests
         Assert.NotEqual("US0102", Sur(Function() F.Lab_idUtilisateur.Text))
     End Sub
 
-    <Fact(Skip:="Under the runner without an application domain, the settings that Save wrote are not read back here; this test passed under the application-domain runner")>
+    <Fact>
     Public Sub Le_choix_retenu_sert_au_demarrage_suivant()
         CreerEcole("EC0103", "Institut Memoire")
         Try

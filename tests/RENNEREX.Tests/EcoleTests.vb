@@ -6,23 +6,11 @@ Imports System.Windows.Forms.DataVisualization.Charting
 ''' </summary>
 Public Class EcoleTests
 
-    ''' <summary>Clicks the control; a file dialog it opens is answered with this file.</summary>
-    Private Shared Sub ChoisirFichier(cible As Func(Of Control), fichier As String)
-        Sur(Sub() F.BeginInvoke(Sub() GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(cible(), {EventArgs.Empty})))
-        Dim dialogue As Func(Of Form) = Function() Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.GetType().Name = "DialogForm" AndAlso x.Visible)
-        Attendre(Function() dialogue() IsNot Nothing)
-        Sur(Sub()
-                Dim d = dialogue()
-                d.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = fichier
-                d.Controls.OfType(Of Button).First(Function(b) b.Text = "Open").PerformClick()
-            End Sub)
-        Attendre(Function() dialogue() Is Nothing)
-    End Sub
-
-    <Fact(Skip:="Mono's file dialog deadlocks with its thumbnail thread while this test picks the logo (seen twice in a clean-clone CI run); J31 passed here before")>
+    <Fact>
     Public Sub Les_informations_de_l_ecole_sont_enregistrees()
         DonneesH.Session("ECH031", "Complexe H Informations")
-        Dim logo = Path.Combine(Path.GetTempPath(), "logo_h031.png")
+        Directory.CreateDirectory(Dossier)
+        Dim logo = Path.Combine(Dossier, "logo_h031.png")
         Using b As New Bitmap(40, 30)
             Using g = Graphics.FromImage(b)
                 g.Clear(Color.Red)
@@ -35,7 +23,7 @@ Public Class EcoleTests
                 F.editBtn.PerformClick()
                 F.txtContactEcole_info.Text = "0997000031"
             End Sub)
-        ChoisirFichier(Function() F.PLogo, logo)
+        AvecFichier(logo, Sub() GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(F.PLogo, {EventArgs.Empty}))
         Attendre(Function() F.PLogo.Image IsNot Nothing AndAlso F.PLogo.Image.Width = 40) ' the picked logo shows
         ViderMessages()
         Sur(Sub() F.BtnValider_Info_Ecole.PerformClick())

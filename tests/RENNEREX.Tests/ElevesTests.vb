@@ -35,24 +35,6 @@ Public Class ElevesTests
             End Sub)
     End Sub
 
-    ''' <summary>Picks the file in the next file dialog, as a user types its path and clicks Open.</summary>
-    Private Sub ChoisirFichier(chemin As String)
-        Sur(Sub()
-                Dim minuterie As New Timer With {.Interval = 200}
-                AddHandler minuterie.Tick, Sub()
-                                               Dim boite = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.GetType().Name = "DialogForm" AndAlso x.Visible)
-                                               If boite Is Nothing Then Return
-                                               minuterie.Stop()
-                                               minuterie.Dispose()
-                                               Dim dialogue = boite.GetType().GetField("owner", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(boite)
-                                               Dim champ = Function(nom As String) dialogue.GetType().BaseType.GetField(nom, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(dialogue)
-                                               CType(champ("fileNameComboBox"), ComboBox).Text = chemin
-                                               CType(champ("openSaveButton"), Button).PerformClick()
-                                           End Sub
-                minuterie.Start()
-            End Sub)
-    End Sub
-
     ''' <summary>A user's click, double click or other event on a control that has no PerformClick.</summary>
     Private Sub Declencher(c As Control, methode As String, Optional e As EventArgs = Nothing)
         c.GetType().GetMethod(methode, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public, Nothing, {If(e, EventArgs.Empty).GetType()}, Nothing).Invoke(c, {If(e, EventArgs.Empty)})
@@ -123,9 +105,10 @@ Public Class ElevesTests
         Connexion()
         Classe("PRD21", "D21")
         Recharger("D21")
-        Dim image = Path.Combine(Path.GetTempPath(), "d21_photo.png")
+        Dim image = Path.Combine(Dossier, "d21_photo.png")
+        Directory.CreateDirectory(Dossier)
         File.WriteAllBytes(image, Png(120, 160))
-        Dim pdf = Path.Combine(Path.GetTempPath(), "d21_dossier.pdf")
+        Dim pdf = Path.Combine(Dossier, "d21_dossier.pdf")
         File.WriteAllText(pdf, "%PDF-1.4 dossier d21")
         Dim avant = CInt(Sql("SELECT COUNT(*) FROM eleve WHERE IdEcole = 'EC0001'").Rows(0)(0))
         Onglet(Function() F.T_Inscription)
@@ -142,10 +125,8 @@ Public Class ElevesTests
             End Sub)
         Dim id1 = Sur(Function() F.txtid_E_Ins.Text)
         Assert.StartsWith("E" & (avant + 1).ToString("000000") & "CD", id1)
-        ChoisirFichier(image)
-        Sur(Sub() Declencher(F.photo, "OnClick"))
-        ChoisirFichier(pdf)
-        Sur(Sub() F.Guna2ImageButton2.PerformClick())
+        AvecFichier(image, Sub() Declencher(F.photo, "OnClick"))
+        AvecFichier(pdf, Sub() F.Guna2ImageButton2.PerformClick())
         Sur(Sub()
                 F.btnAdd_Finger_E.PerformClick()
                 F.EnrollmentControl1.PlaceFinger("d21-index")
