@@ -171,14 +171,7 @@ Friend Module DonneesH
 
     ''' <summary>A school with its own user (all rights), whose session is opened through the program's screens.</summary>
     Public Sub Session(idEcole As String, nom As String, Optional cycle As String = "Primaire")
-        CreerEcole(idEcole, nom)
-        CreerUtilisateur("U" & idEcole, idEcole, cycle, "dir" & idEcole, "mdp")
-        Dim ouverte = Function() F.lab_IdEcole.Text = idEcole AndAlso F.Lab_idUtilisateur.Text = "U" & idEcole AndAlso F.Lab_Cycle.Text = cycle AndAlso
-                          Not (F.currentForm.Visible AndAlso (TypeOf F.currentForm Is FrmConnexion OrElse TypeOf F.currentForm Is FrmChoix_Ecole))
-        If Sur(ouverte) Then Return
-        ChoisirEcole(nom, cycle)
-        Connecter("dir" & idEcole, "mdp")
-        Attendre(ouverte)
+        OuvrirSession(cycle, idEcole, nom, "U" & idEcole, "dir" & idEcole, "mdp")
     End Sub
 
     ''' <summary>A class of the cycle, with its empty counter row, as Save_promotion leaves them.</summary>

@@ -123,13 +123,17 @@ Friend Module OutilsA
         m.Invoke(c, {e})
     End Sub
 
-    ''' <summary>Brings the control's tab pages to the front, as the user clicks their tabs.</summary>
+    ''' <summary>Brings the control's tab pages (itself if it is one) to the front, outermost first, as the user clicks their tabs.</summary>
     Public Sub Montrer(c As Control)
-        Dim p = c.Parent
+        Dim pages As New List(Of TabPage)
+        Dim p As Control = c
         While p IsNot Nothing
-            If TypeOf p Is TabPage Then CType(p.Parent, TabControl).SelectedTab = CType(p, TabPage)
+            If TypeOf p Is TabPage AndAlso TypeOf p.Parent Is TabControl Then pages.Insert(0, CType(p, TabPage))
             p = p.Parent
         End While
+        For Each page In pages
+            CType(page.Parent, TabControl).SelectedTab = page
+        Next
     End Sub
 
     ''' <summary>Clicks a button on its tab; a button the user cannot reach (closed tab, disabled button) fails.</summary>

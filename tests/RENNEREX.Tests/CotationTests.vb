@@ -6,24 +6,10 @@
 Public Class CotationTests
     ''' <summary>
     ''' Logs in this class's school user for the cycle, through the school choice and the login
-    ''' form. Once logged in, FrmConnexion closes but stays F.currentForm.
+    ''' form.
     ''' </summary>
     Private Shared Sub Connexion(Optional cycle As String = "Sécondaire")
-        CreerEcole("EC0E01", "Lycée E")
-        CreerUtilisateur("US0E01", "EC0E01", cycle, "dir_e", "secret")
-        If Sur(Function() F.Lab_idUtilisateur.Text = "US0E01" AndAlso F.Lab_Cycle.Text = cycle AndAlso F.lab_IdEcole.Text = "EC0E01") Then Return
-        ChoisirEcole("Lycée E", cycle)
-        Connecter("dir_e", "secret")
-        Attendre(Function() F.Lab_idUtilisateur.Text = "US0E01")
-    End Sub
-
-    ''' <summary>Selects the tab page (and the pages holding it) as a user clicks through the tabs.</summary>
-    Private Shared Sub Montrer(page As TabPage)
-        Dim c As Control = page
-        While c IsNot Nothing
-            If TypeOf c Is TabPage AndAlso TypeOf c.Parent Is TabControl Then CType(c.Parent, TabControl).SelectedTab = CType(c, TabPage)
-            c = c.Parent
-        End While
+        OuvrirSession(cycle, "EC0E01", "Lycée E", "US0E01", "dir_e")
     End Sub
 
     ''' <summary>A class of the school, its pupils admitted this year, and the program's lists reloaded.</summary>

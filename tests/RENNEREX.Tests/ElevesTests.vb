@@ -5,20 +5,6 @@ Imports System.Reflection
 ''' </summary>
 Public Class ElevesTests
     ''' <summary>
-    ''' Session.OuvrirSession waits for currentForm to stop being FrmConnexion, but the login form
-    ''' closes itself and stays currentForm: the session is open once the user is set and it is closed.
-    ''' </summary>
-    Private Sub Connexion()
-        CreerEcole("EC0001", "Lycée Test")
-        CreerUtilisateur("US0001", "EC0001", "Sécondaire", "directeur", "secret")
-        Dim ouverte = Function() F.Lab_idUtilisateur.Text = "US0001" AndAlso F.lab_IdEcole.Text = "EC0001" AndAlso F.Lab_Cycle.Text = "Sécondaire" AndAlso Not F.currentForm.Visible
-        If Sur(ouverte) Then Return
-        ChoisirEcole("Lycée Test", "Sécondaire")
-        Connecter("directeur", "secret")
-        Attendre(ouverte)
-    End Sub
-
-    ''' <summary>
     ''' Works the next window of the given kind (a modal one) from a timer on the program's thread:
     ''' the step runs on each tick while the window shows, until it returns True.
     ''' </summary>
@@ -92,17 +78,9 @@ Public Class ElevesTests
         Return $"{r(0)} {r(1)} {r(2)}"
     End Function
 
-    ''' <summary>A tab of the school menu. (F is the window's own only on its thread.)</summary>
-    Private Sub Onglet(onglet As Func(Of TabPage))
-        Sur(Sub()
-                F.Menu_.SelectedTab = F.T_Administration
-                F.Menu_S.SelectedTab = onglet()
-            End Sub)
-    End Sub
-
     <Fact>
     Public Sub J12_deux_eleves_s_inscrivent_photo_du_fichier_ou_de_la_webcam_dossier_empreinte_parent_retrouve()
-        Connexion()
+        OuvrirSession()
         Classe("PRD21", "D21")
         Recharger("D21")
         Dim image = Path.Combine(Dossier, "d21_photo.png")
@@ -111,7 +89,7 @@ Public Class ElevesTests
         Dim pdf = Path.Combine(Dossier, "d21_dossier.pdf")
         File.WriteAllText(pdf, "%PDF-1.4 dossier d21")
         Dim avant = CInt(Sql("SELECT COUNT(*) FROM eleve WHERE IdEcole = 'EC0001'").Rows(0)(0))
-        Onglet(Function() F.T_Inscription)
+        Afficher(Function() F.T_Inscription)
         Sur(Sub()
                 F.btnnew_E.PerformClick()
                 F.txtnom_E_Ins.Text = "TSHIBANDA"
@@ -182,11 +160,11 @@ Public Class ElevesTests
 
     <Fact>
     Public Sub J12_un_eleve_recharge_par_la_recherche_est_modifie()
-        Connexion()
+        OuvrirSession()
         Classe("PRD22", "D22")
         Eleve("ED0022", "MBUYI", "M", "PRD22", Annee)
         Recharger("D22")
-        Onglet(Function() F.T_Inscription)
+        Afficher(Function() F.T_Inscription)
         Sur(Sub() CliquerIcone(F.txtid_E_Ins))
         Attendre(Function() TypeOf F.currentForm Is FrmRechercher_Eleve)
         Sur(Sub()
@@ -210,8 +188,8 @@ Public Class ElevesTests
 
     <Fact>
     Public Sub J12_une_inscription_sans_classe_est_refusee()
-        Connexion()
-        Onglet(Function() F.T_Inscription)
+        OuvrirSession()
+        Afficher(Function() F.T_Inscription)
         ViderMessages()
         Sur(Sub()
                 F.btnnew_E.PerformClick()
@@ -225,12 +203,12 @@ Public Class ElevesTests
 
     <Fact>
     Public Sub J13_un_eleve_trouve_par_son_nom_est_admis_avec_lettre_dossier_et_parcours()
-        Connexion()
+        OuvrirSession()
         Classe("PRD31", "D31A")
         Classe("PRD32", "D31B")
         Eleve("ED0031", "MUHINDO", "F", "PRD31", AnneePassee, decision:="Admis")
         Recharger("D31B")
-        Onglet(Function() F.T_Admission)
+        Afficher(Function() F.T_Admission)
         Sur(Sub() F.txtRechercherEleve_Ad.Text = "MUHINDO ANC")
         Assert.True(Sur(Function() F.frmListe.Visible))
         Sur(Sub()
@@ -274,12 +252,12 @@ Public Class ElevesTests
 
     <Fact>
     Public Sub J13_un_eleve_trouve_par_son_empreinte_est_admis_une_seule_fois()
-        Connexion()
+        OuvrirSession()
         Classe("PRD33", "D33A")
         Classe("PRD34", "D33B")
         Eleve("ED0033", "KAHINDO", "M", "PRD33", AnneePassee, doigt:="d33-pouce")
         Recharger("D33B")
-        Onglet(Function() F.T_Admission)
+        Afficher(Function() F.T_Admission)
         Dim admettre = Sub()
                            Sur(Sub()
                                    F.Check_fp.Checked = False
@@ -304,7 +282,7 @@ Public Class ElevesTests
 
     <Fact>
     Public Sub J14_un_eleve_change_de_classe_et_les_effectifs_suivent()
-        Connexion()
+        OuvrirSession()
         Classe("PRD41", "D41A")
         Classe("PRD42", "D41B")
         Eleve("ED0041", "BAHATI", "M", "PRD41", Annee)
@@ -331,7 +309,7 @@ Public Class ElevesTests
 
     <Fact>
     Public Sub J26_parcours_details_et_eleves_par_ecole_et_par_classe()
-        Connexion()
+        OuvrirSession()
         Classe("PRD61", "D61")
         Eleve("ED0061", "LUBALA", "F", "PRD61", AnneePassee, decision:="Admise")
         Recharger("D61")

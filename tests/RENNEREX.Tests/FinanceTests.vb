@@ -5,30 +5,6 @@ Imports System.Reflection
 ''' dialog, receipt), J19 the receipt journal and reprint.
 ''' </summary>
 Public Class FinanceTests
-    ''' <summary>
-    ''' Session.OuvrirSession, waiting for the login form to be closed: the program leaves
-    ''' currentForm on the closed FrmConnexion, so OuvrirSession's own wait never ends.
-    ''' </summary>
-    Private Shared Sub Ouvrir()
-        Dim ouverte = Function() F.Lab_idUtilisateur.Text = "US0001" AndAlso F.lab_IdEcole.Text = "EC0001" AndAlso
-                          F.Lab_Cycle.Text = "Sécondaire" AndAlso (F.currentForm Is Nothing OrElse Not F.currentForm.Visible)
-        If Sur(ouverte) Then Return
-        CreerEcole("EC0001", "Lycée Test")
-        CreerUtilisateur("US0001", "EC0001", "Sécondaire", "directeur", "secret")
-        ChoisirEcole("Lycée Test", "Sécondaire")
-        Connecter("directeur", "secret")
-        Attendre(ouverte)
-    End Sub
-
-    ''' <summary>Brings the tabs holding the control to the front, as a user clicks them.</summary>
-    Private Shared Sub Montrer(c As Control)
-        Dim p = c.Parent
-        While p IsNot Nothing
-            If TypeOf p Is TabPage AndAlso TypeOf p.Parent Is TabControl Then CType(p.Parent, TabControl).SelectedTab = CType(p, TabPage)
-            p = p.Parent
-        End While
-    End Sub
-
     ''' <summary>A fee type and its instalments (name, amount, ...), entered on the fee set-up tab.</summary>
     Private Shared Sub CreerFrais(nom As String, solde As String, ParamArray tranches() As String)
         Sur(Sub()
@@ -120,7 +96,7 @@ Public Class FinanceTests
 
     <Fact>
     Public Sub Un_type_de_frais_et_ses_tranches_se_creent()
-        Ouvrir()
+        OuvrirSession()
         CreerFrais("Minerval F17", "300", "1ère Tranche", "100", "2è Tranche", "200")
         Dim frais = Sql("SELECT IdFrais, Devise, Solde FROM frais WHERE Denom = 'Minerval F17' AND IdEcole = 'EC0001'")
         Assert.Equal(1, frais.Rows.Count)
@@ -133,7 +109,7 @@ Public Class FinanceTests
 
     <Fact>
     Public Sub Un_paiement_par_empreinte_est_enregistre_avec_son_QR_et_son_recu()
-        Ouvrir()
+        OuvrirSession()
         CreerFrais("Minerval F18", "300", "1ère Tranche", "100", "2è Tranche", "200")
         CreerEleve("F-E18", "Mumbere", "Dieudonne")
         EnregistrerEmpreinte("F-E18", "f-e18-index")
@@ -156,7 +132,7 @@ Public Class FinanceTests
 
     <Fact>
     Public Sub Le_journal_liste_les_recus_et_en_reimprime_un()
-        Ouvrir()
+        OuvrirSession()
         CreerFrais("Minerval F19", "300", "1ère Tranche", "300")
         CreerEleve("F-E19", "Kahindo", "Journal")
         ChercherParNom("Kahindo Finance")
@@ -182,7 +158,7 @@ Public Class FinanceTests
 
     <Fact>
     Public Sub Le_reste_a_payer_suit_les_paiements_et_la_trace_nomme_l_eleve_et_le_frais()
-        Ouvrir()
+        OuvrirSession()
         CreerFrais("Minerval F20", "300", "1ère Tranche", "100", "2è Tranche", "200")
         CreerEleve("F-E20", "Kasereka", "Xavier")
         ChercherParNom("Kasereka Finance")
@@ -204,7 +180,7 @@ Public Class FinanceTests
 
     <Fact>
     Public Sub Le_surplus_va_sur_les_tranches_suivantes()
-        Ouvrir()
+        OuvrirSession()
         CreerFrais("Minerval F21", "300", "1ère Tranche", "100", "2è Tranche", "100", "3è Tranche", "100")
         CreerEleve("F-E21", "Masika", "Surplus")
         ChercherParNom("Masika Finance")
@@ -231,7 +207,7 @@ Public Class FinanceTests
 
     <Fact>
     Public Sub Une_saisie_fautive_est_refusee()
-        Ouvrir()
+        OuvrirSession()
         ' An instalment beyond the fee's amount.
         ViderMessages()
         CreerFrais("Minerval F22", "300", "1ère Tranche", "200", "2è Tranche", "150")

@@ -12,30 +12,12 @@ Public Module AidePresence
 
     ''' <summary>School "Complexe G" and its user "pointeur", logged in through the program's screens.</summary>
     Public Sub OuvrirSessionG()
-        CreerEcole(Ecole, "Complexe G")
-        CreerUtilisateur("USG001", Ecole, "Sécondaire", "pointeur", "mdpg")
-        ' The login form closes itself but stays the window's current child form.
-        Dim ouverte = Function() F.Lab_idUtilisateur.Text = "USG001" AndAlso Not (F.currentForm IsNot Nothing AndAlso F.currentForm.Visible)
-        If Sur(ouverte) Then Return
-        ChoisirEcole("Complexe G", "Sécondaire")
-        Connecter("pointeur", "mdpg")
-        Attendre(ouverte)
+        OuvrirSession("Sécondaire", Ecole, "Complexe G", "USG001", "pointeur", "mdpg")
     End Sub
 
     ''' <summary>Clicks the tabs that lead to the control, from the outermost one.</summary>
     Public Sub Afficher(c As Func(Of Control))
-        Sur(Sub()
-                Dim pages As New List(Of TabPage)
-                Dim p As Control = c()
-                While p IsNot Nothing
-                    If TypeOf p Is TabPage Then pages.Insert(0, CType(p, TabPage))
-                    p = p.Parent
-                End While
-                For Each page In pages
-                    Dim onglets = CType(page.Parent, TabControl)
-                    onglets.SelectedIndex = onglets.TabPages.IndexOf(page)
-                Next
-            End Sub)
+        Sur(Sub() Montrer(c()))
     End Sub
 
     ''' <summary>Runs a step whose file dialog is answered with this file.</summary>

@@ -7,7 +7,7 @@ Public Class RapportsTests
 
     ''' <summary>Two pupils of class 7C-RAP with marks, ranks and payments; class 8C-VIDE has none.</summary>
     Private Shared Sub Donnees(Optional cycle As String = "Sécondaire")
-        Connexion(cycle)
+        OuvrirSession(cycle)
         Dim an = Annee, c = If(cycle = "Primaire", "P", "S")
         Sql("INSERT OR REPLACE INTO promotion (idpromotion, Denommination, Sigle, IdEcole, Cycle, is_deleted) VALUES (@p0, 'Septième', @p1, @p2, @p3, 0)", "PRC1" & c, "7C-RAP" & c, Ecole, cycle)
         Sql("INSERT OR REPLACE INTO promotion (idpromotion, Denommination, Sigle, IdEcole, Cycle, is_deleted) VALUES (@p0, 'Huitième', @p1, @p2, @p3, 0)", "PRC2" & c, "8C-VIDE" & c, Ecole, cycle)
@@ -26,29 +26,6 @@ Public Class RapportsTests
             Sql("INSERT OR REPLACE INTO paiement (idpaiement, IdEleve, IdFrais, Description, Tranche, Montant, Devise, Date_, Annee_scolaire, IdEcole, Cycle, IdPromotion, is_deleted) VALUES (@p0, @p1, @p2, @p3, '1ère tranche', @p4, 'USD', @p5, @p6, @p7, @p8, @p9, 0)", p(0), p(1), "FRC" & c, "Paiement " & p(0), CDbl(p(2)), p(3), an, Ecole, cycle, "PRC1" & c)
         Next
         Sur(Sub() ChargerForm.chargerpromotion(Ecole, F.copromotion_p))
-    End Sub
-
-    ''' <summary>
-    ''' Session.OuvrirSession's steps; the login form closes itself but stays F.currentForm, so the
-    ''' session is open once it is disposed (OuvrirSession waits for another form).
-    ''' </summary>
-    Private Shared Sub Connexion(cycle As String)
-        CreerEcole(Ecole, "Lycée Test")
-        CreerUtilisateur("US0001", Ecole, cycle, "directeur", "secret")
-        Dim ouverte = Function() F.Lab_idUtilisateur.Text = "US0001" AndAlso F.Lab_Cycle.Text = cycle AndAlso
-                          (F.currentForm Is Nothing OrElse F.currentForm.IsDisposed OrElse Not (TypeOf F.currentForm Is FrmConnexion OrElse TypeOf F.currentForm Is FrmChoix_Ecole))
-        If Sur(ouverte) Then Return
-        ChoisirEcole("Lycée Test", cycle)
-        Connecter("directeur", "secret")
-        Attendre(ouverte)
-    End Sub
-
-    ''' <summary>Selects the tab pages that hold the control, as the user clicks them.</summary>
-    Private Shared Sub Montrer(c As Control)
-        While c IsNot Nothing
-            If TypeOf c Is TabPage AndAlso TypeOf c.Parent Is TabControl Then CType(c.Parent, TabControl).SelectedTab = CType(c, TabPage)
-            c = c.Parent
-        End While
     End Sub
 
     ''' <summary>
@@ -225,11 +202,7 @@ Public Class RapportsTests
                                                                                              F.CoClasse_I.SelectedItem = "8C-VIDES"
                                                                                          End Sub))
         ' The proclamation list covers the whole school: a school without marks.
-        CreerEcole("EC0C01", "Institut Vide C")
-        CreerUtilisateur("USC001", "EC0C01", "Sécondaire", "videc", "secret")
-        ChoisirEcole("Institut Vide C", "Sécondaire")
-        Connecter("videc", "secret")
-        Attendre(Function() F.Lab_idUtilisateur.Text = "USC001")
+        OuvrirSession("Sécondaire", "EC0C01", "Institut Vide C", "USC001", "videc")
         Assert.Contains("Aucun rapport ne correspond", Cliquer(Function() F.Guna2GradientButton34, Sub() F.CoPeriode_Liste_P.SelectedItem = "Période 1"))
     End Sub
 End Class

@@ -47,13 +47,21 @@ Public Module Session
             End Sub)
     End Sub
 
-    ''' <summary>The usual start of a school job: school "Lycée Test", user "directeur", logged in.</summary>
-    Public Sub OuvrirSession(Optional cycle As String = "Sécondaire")
-        CreerEcole("EC0001", "Lycée Test")
-        CreerUtilisateur("US0001", "EC0001", cycle, "directeur", "secret")
-        If Sur(Function() F.Lab_idUtilisateur.Text = "US0001" AndAlso F.Lab_Cycle.Text = cycle AndAlso Not F.currentForm.Visible) Then Return
-        ChoisirEcole("Lycée Test", cycle)
-        Connecter("directeur", "secret")
-        Attendre(Function() F.Lab_idUtilisateur.Text = "US0001" AndAlso Not F.currentForm.Visible)
+    ''' <summary>
+    ''' A school user's session opened through the program's screens: the school choice, then the
+    ''' login (by default school "Lycée Test", user "directeur"). The login form closes itself but
+    ''' stays the window's current child form; the session is open once neither it nor the school
+    ''' choice shows.
+    ''' </summary>
+    Public Sub OuvrirSession(Optional cycle As String = "Sécondaire", Optional idEcole As String = "EC0001", Optional nomEcole As String = "Lycée Test",
+                             Optional idUtilisateur As String = "US0001", Optional login As String = "directeur", Optional motDePasse As String = "secret")
+        CreerEcole(idEcole, nomEcole)
+        CreerUtilisateur(idUtilisateur, idEcole, cycle, login, motDePasse)
+        Dim ouverte = Function() F.Lab_idUtilisateur.Text = idUtilisateur AndAlso F.lab_IdEcole.Text = idEcole AndAlso F.Lab_Cycle.Text = cycle AndAlso
+                          Not (F.currentForm IsNot Nothing AndAlso F.currentForm.Visible AndAlso (TypeOf F.currentForm Is FrmConnexion OrElse TypeOf F.currentForm Is FrmChoix_Ecole))
+        If Sur(ouverte) Then Return
+        ChoisirEcole(nomEcole, cycle)
+        Connecter(login, motDePasse)
+        Attendre(ouverte)
     End Sub
 End Module

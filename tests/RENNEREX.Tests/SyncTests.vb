@@ -166,13 +166,7 @@ Public Class SyncTests
         Assert.Equal("Serveur récent", CStr(AuServeur("eleve", "ideleve", "ELB906")("Nom")))
 
         ' The full sync (inscription tab) clears the cursor and brings the older row too.
-        CreerEcole("ECB001", "Lycée Sync")
-        CreerUtilisateur("USB001", "ECB001", "Sécondaire", "synchro", "secret")
-        If Not Sur(Function() F.Lab_idUtilisateur.Text = "USB001") Then
-            ChoisirEcole("Lycée Sync", "Sécondaire")
-            Connecter("synchro", "secret")
-            Attendre(Function() F.Lab_idUtilisateur.Text = "USB001")
-        End If
+        OuvrirSession("Sécondaire", "ECB001", "Lycée Sync", "USB001", "synchro")
         ViderMessages()
         Synchroniser(Sub()
                          F.Menu_.SelectedTab = F.T_Administration
