@@ -74,6 +74,8 @@ Public Class FrmConnexion
             Appliquer_Previlege(id, Form1.lab_IdEcole.Text)
             ' The admin tabs stay open only while an admin session is open (LinkLabel1 shown).
             FrmConnexion_Admin.Appliquer_Previlege_Admin(If(Form1.LinkLabel1.Visible, Form1.Lab_idUtilisateur_beltarix.Text, ""))
+            ' The main window's lists and dashboard are filled for the school and cycle just opened.
+            Form1.chargement()
 
             cc.trace(Form1.Lab_idUtilisateur.Text, Form1.Lab_nom_user.Text, "CONNEXION AU SYSTEME ", Now.ToShortTimeString(), Now.ToString("yyyy-MM-dd"), Form1.lab_IdEcole.Text, Form1.Lab_Cycle.Text)
             Me.Close()

@@ -91,6 +91,24 @@ Public Class EcoleTests
     End Sub
 
     <Fact>
+    Public Sub La_connexion_remplit_le_tableau_de_bord_et_les_classes_sans_actualiser()
+        CreerEcole("ECH036", "Complexe H Connexion")
+        DonneesH.Classe("PH0361", "1AHC", "ECH036")
+        DonneesH.Classe("PH0362", "2AHC", "ECH036")
+        DonneesH.Inscrire("EH0361", "Kahambu", "Sifa", "F", "", "PH0361", "ECH036")
+        DonneesH.Inscrire("EH0362", "Paluku", "Moise", "M", "", "PH0362", "ECH036")
+        DonneesH.Inscrire("EH0363", "Kavira", "Ruth", "F", "", "PH0362", "ECH036")
+        ' The counters as their admissions left them.
+        Sql("UPDATE effectif SET F = 1, Frequence = 1 WHERE idpromotion = 'PH0361'")
+        Sql("UPDATE effectif SET M = 1, F = 1, Frequence = 2 WHERE idpromotion = 'PH0362'")
+        DonneesH.Session("ECH036", "Complexe H Connexion")
+        Attendre(Function() F.lab_effectif.Text = "3")
+        Assert.Equal({"1", "2"}, Sur(Function() {F.Lab_garcon.Text, F.lab_fille.Text}))
+        Assert.Equal("Garçons=1 Filles=2", Points(Function() F.Chart4, "Répartition"))
+        Assert.Equal({"1AHC", "2AHC"}, Sur(Function() F.coPromotionCotation.Items.Cast(Of Object).Select(Function(c) CStr(c)).OrderBy(Function(c) c).ToArray()))
+    End Sub
+
+    <Fact>
     Public Sub Actualiser_retire_les_doublons_et_compte_par_classe_et_sexe()
         DonneesH.Session("ECH035", "Complexe H Doublons")
         DonneesH.Classe("PH0351", "1AHD", "ECH035")
