@@ -520,7 +520,7 @@ Partial Public Class Form1
 
     Private Sub Guna2GradientButton48_Click(sender As Object, e As EventArgs) Handles Guna2GradientButton48.Click
         cc.annuler(Me)
-        picPhoto.Image = My.Resources._6
+        pbPhoto.Image = My.Resources._6
         ' Cancelling discards any fingerprints captured but not yet saved.
         agentEnCours = New AgentModel()
     End Sub

@@ -596,10 +596,11 @@ Partial Public Class Form1
 
             ' This must run before Save_Ecole, because it fills the imgs_user passed there.
             serializeByte_Ecole(logo)
+            Dim nomEcole As String = txtnomEcole.Text
             ' The creation date is stored as yyyy-MM-dd, and every new school is saved with status
             ' "Actif".
             cc.Save_Ecole(txtid_Ecole.Text, txtnomEcole.Text, txtnomGeran_Ecole.Text, txtcontact_Ecole.Text, txtemail_Ecole.Text, txtRCCM.Text, txtIDNAT.Text, txtVille_Ecole.Text, txtProvince_Ecole.Text, txtCommune_Ecole.Text, txtcode_P_Ecole.Text, txtNum_Perm_Ecole.Text, TxtAgrement_Ecole.Text, txtadresse_shop.Text, Now.ToString("yyyy-MM-dd"), imgs_user, Lab_idUtilisateur.Text, "Actif")
-            cc.trace_Users(Lab_idUtilisateur_beltarix.Text, Lab_nom_user_beltarix.Text, "Création d'une nouvelle école " & txtnomEcole.Text, Now.ToShortTimeString, Now.ToString("yyyy-MM-dd"))
+            cc.trace_Users(Lab_idUtilisateur_beltarix.Text, Lab_nom_user_beltarix.Text, "Création d'une nouvelle école " & nomEcole, Now.ToShortTimeString, Now.ToString("yyyy-MM-dd"))
             ChargerForm.Afficher_les_Ecoles(txtRechercehe_ecole_User_conf)
             ChargerForm.afficher_Ecole_configure(dtgv_Ecole_)
             ' The lists are refreshed from the database first, then the form fields are cleared.
@@ -617,6 +618,7 @@ Partial Public Class Form1
         cc.annuler(Me)
         cc.Annuler_checked(Me)
         logo.Image = My.Resources.sign__1_
+        check_photo_user.Checked = False
         ' Each new entry gets a fresh GUID as the school id, and the save button is enabled only
         ' from here.
         txtid_Ecole.Text = Guid.NewGuid().ToString()

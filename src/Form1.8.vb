@@ -18,6 +18,7 @@ Partial Public Class Form1
                     cc.Definir_parametre(txtIdUser_conf.Text, txtIdEcole_User_conf.Text)
                     cc.trace_Users(Lab_idUtilisateur_beltarix.Text, Lab_nom_user_beltarix.Text, "Création d'un First User " & txtNom_User_conf.Text & " " & txtPrenom_user_conf.Text & " Pour l'école " & txtRechercehe_ecole_User_conf.Text, Now.ToShortTimeString(), Now.ToString("yyyy-MM-dd"))
                     photo_user_conf.Image = My.Resources.image__2_
+                    check_photo_user.Checked = False
                     ChargerForm.afficher_Userconfig(dtgv_User_conf)
                     cc.annuler(Me)
                     ChargerForm.Afficher_les_Ecoles(txtnomEcole)
@@ -328,6 +329,7 @@ Partial Public Class Form1
 
 
         logo.Image = My.Resources.sign__1_
+        check_photo_user.Checked = False
     End Sub
 
     Private Sub Guna2GradientButton42_Click(sender As Object, e As EventArgs) Handles Guna2GradientButton42.Click
@@ -337,6 +339,7 @@ Partial Public Class Form1
 
 
         photo_user_conf.Image = My.Resources.image__2_
+        check_photo_user.Checked = False
     End Sub
 
     Private Sub btnModifier_user_Click(sender As Object, e As EventArgs)
@@ -349,6 +352,7 @@ Partial Public Class Form1
 
 
         Photo_user.Image = My.Resources.image__2_
+        check_photo_user.Checked = False
     End Sub
 
     Private Sub Guna2ImageButton26_Click(sender As Object, e As EventArgs) Handles Guna2ImageButton26.Click
@@ -406,6 +410,7 @@ Partial Public Class Form1
                     ChargerForm.afficher_User_beltarix_listview(ListView2)
                     cc.annuler(Me)
                     photo_user_beltarix.Image = My.Resources.image__2_
+                    check_photo_user.Checked = False
 
                     Dim sm As New SyncManager
                     SyncManager.SyncManuelle_instantane()
@@ -498,6 +503,7 @@ Partial Public Class Form1
     Private Sub Guna2GradientButton35_Click_1(sender As Object, e As EventArgs) Handles Guna2GradientButton35.Click
         cc.annuler(Me)
         photo_user_beltarix.Image = My.Resources.image__2_
+        check_photo_user.Checked = False
 
         btnValider_user_beltarix.Enabled = False
         btnAjouter_fp_user_beltarix.Enabled = False

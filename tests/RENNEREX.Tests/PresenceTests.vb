@@ -189,6 +189,15 @@ Public Class AgentTests
         Assert.Equal(2L, Sql("SELECT COUNT(*) FROM fp_agent WHERE IdAgent = @p0", a2).Rows(0)(0))
         Assert.NotEqual(avant, Sql("SELECT FTemp FROM fp_agent WHERE idfp = @p0", a2 & "_1").Rows(0)(0))
     End Sub
+
+    <Fact>
+    Public Sub Annuler_remet_la_photo_par_defaut_de_l_agent()
+        OuvrirSessionG()
+        EnregistrerAgent("Masika", "Dorcas", Nothing)
+        Assert.Equal(60, Sur(Function() F.pbPhoto.Image.Width))
+        Appuyer(Function() F.Guna2GradientButton48)
+        Assert.Equal(Global.RENNEREX.My.Resources._6.Size, Sur(Function() F.pbPhoto.Image.Size))
+    End Sub
 End Class
 
 ''' <summary>J30: recording arrivals and departures by card, the day list and the absence alerts.</summary>
