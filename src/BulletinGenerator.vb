@@ -106,9 +106,9 @@ Public Class BulletinGenerator
                         table.AddCell(New Cell().Add(New Paragraph(If(t3 > 0, t3.ToString(), "-"))).SetFont(fontBold))
 
                         ' --- BILAN ANNUEL ---
-                        Dim maxAn = ponderation * 8
-                        ' The yearly maximum is eight times the weighting; for example, a
-                        ' weighting of 10 gives 80.
+                        Dim maxAn = ponderation * 12
+                        ' The yearly maximum is twelve times the weighting (three terms of two
+                        ' periods and an exam at twice the weighting); a weighting of 10 gives 120.
                         table.AddCell(New Cell().Add(New Paragraph(maxAn.ToString())).SetFont(fontItalic))
 
                         Dim totCum = t1 + t2 + t3
@@ -296,7 +296,7 @@ Public Class BulletinGenerator
         table.AddCell(CreateTotalCell(sumP5 + sumP6 + sumEx3)) ' Total T3
 
         ' Bilan Annuel
-        table.AddCell(CreateTotalCell(sumCoef * 8)) ' MAX
+        table.AddCell(CreateTotalCell(sumCoef * 12)) ' MAX
         ' This equals the sum of the three term subtotals shown just before it, e.g. 40 + 35 + 50
         ' = 125.
         Dim grandTotAnnuel = (sumP1 + sumP2 + sumEx1) + (sumP3 + sumP4 + sumEx2) + (sumP5 + sumP6 + sumEx3)

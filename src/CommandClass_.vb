@@ -1659,7 +1659,7 @@ Public Class CommandClass_
 
             If Sexe = "M" Then
                 Call Connect()
-                Dim Insertion As String = "INSERT INTO Effectif (
+                Dim Insertion As String = "INSERT OR REPLACE INTO Effectif (
                                                                Idpromotion,Frequence, Garcon, M, Fille, F,
                                                                 Annee_scolaire, IdEcole, Cycle, updated_at, is_deleted)
                                        VALUES (@Idpromotion, @Frequence, @Garcon, @M, @Fille, @F,
@@ -1684,7 +1684,7 @@ Public Class CommandClass_
 
             ElseIf Sexe = "F" Then
                 Call Connect()
-                Dim Insertion As String = "INSERT INTO Effectif (Idpromotion,Frequence, Garcon, M, Fille, F,
+                Dim Insertion As String = "INSERT OR REPLACE INTO Effectif (Idpromotion,Frequence, Garcon, M, Fille, F,
                                                                 Annee_scolaire, IdEcole, Cycle, updated_at, is_deleted)
                                        VALUES (@Idpromotion, @Frequence, @Garcon, @M, @Fille, @F,
                                                                 @An_sc, @IdEcole, @Cycle, CURRENT_TIMESTAMP, 0)
@@ -1716,7 +1716,7 @@ Public Class CommandClass_
         ElseIf trouver = False Then
             Call Connect()
             Call Connect()
-            Dim Insertion As String = "INSERT INTO Effectif (Idpromotion,Frequence, Garcon, M, Fille, F,
+            Dim Insertion As String = "INSERT OR REPLACE INTO Effectif (Idpromotion,Frequence, Garcon, M, Fille, F,
                                                                 Annee_scolaire, IdEcole, Cycle, updated_at, is_deleted)
                                        VALUES (@Idpromotion, @Frequence, @Garcon, @M, @Fille, @F,
                                                                 @An_sc, @IdEcole, @Cycle, CURRENT_TIMESTAMP, 0)

@@ -349,6 +349,12 @@ Partial Public Class Form1
     End Sub
     Private Sub ListBox_Option_prog_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListBox_Option_prog.SelectedIndexChanged
         ChargerForm.Select_in_listbox("Option_", "IdOption", "Option_", "Option_", ListBox_Option_prog.SelectedItem, txtidoption_, txtDenom_Option_Program)
+        ' The option's section shows too, so that a rename keeps it.
+        cc.Connect()
+        Using cmd As New SQLiteCommand("SELECT Section FROM Option_ WHERE IdOption=@IdOption", CommandClass_.con)
+            cmd.Parameters.AddWithValue("@IdOption", txtidoption_.Text)
+            CoSection_progr.Text = Convert.ToString(cmd.ExecuteScalar())
+        End Using
         txtDenom_Option_Program.Enabled = True
         BtnValider_option_prog.Enabled = True
     End Sub

@@ -58,9 +58,10 @@ Public Class BulletinTests
         Assert.Equal({595.0F, 842.0F}, {lecteur.GetPageSize(1).Width, lecteur.GetPageSize(1).Height})
         lecteur.Close()
         ' Each course once (a course of the same name in another class is not taken), with its
-        ' marks and term totals, the yearly maximum and total, then its category's subtotal.
+        ' marks and term totals, the yearly maximum (twelve times the weighting) and total, then its
+        ' category's subtotal.
         Dim texte = String.Join(" ", TextePdf(fichier).Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries))
-        Assert.Contains("LANGUES Français 8 9 17 34 7 8 15 30 9 10 18 37 80 101 SOUS-TOTAL LANGUES 8 9 17 34 7 8 15 30 9 10 18 37 80 101 " &
-                        "MATHÉMATIQUES Calcul 15 16 30 61 14 12 28 54 18 17 35 70 160 185 SOUS-TOTAL MATHÉMATIQUES", texte)
+        Assert.Contains("LANGUES Français 8 9 17 34 7 8 15 30 9 10 18 37 120 101 SOUS-TOTAL LANGUES 8 9 17 34 7 8 15 30 9 10 18 37 120 101 " &
+                        "MATHÉMATIQUES Calcul 15 16 30 61 14 12 28 54 18 17 35 70 240 185 SOUS-TOTAL MATHÉMATIQUES", texte)
     End Sub
 End Class

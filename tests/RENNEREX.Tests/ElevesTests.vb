@@ -78,6 +78,17 @@ Public Class ElevesTests
         Return $"{r(0)} {r(1)} {r(2)}"
     End Function
 
+    ''' <summary>Finds the pupil by name in the class transfer tab.</summary>
+    Private Sub Reorienter(nom As String)
+        Sur(Sub()
+                F.Menu_.SelectedTab = F.T_Parametres
+                F.tabcontole_.SelectedTab = F.TabPage17
+                F.Guna2TabControl4.SelectedTab = F.TabPage21
+                F.txtRchercher_E_Ad_Reor.Text = nom
+                Declencher(F.txtRchercher_E_Ad_Reor, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+            End Sub)
+    End Sub
+
     <Fact>
     Public Sub J12_deux_eleves_s_inscrivent_photo_du_fichier_ou_de_la_webcam_dossier_empreinte_parent_retrouve()
         OuvrirSession()
@@ -288,13 +299,7 @@ Public Class ElevesTests
         Eleve("ED0041", "BAHATI", "M", "PRD41", Annee)
         Sql("UPDATE effectif SET Frequence = 1, M = 1 WHERE idpromotion = 'PRD41'")
         Recharger("D41B")
-        Sur(Sub()
-                F.Menu_.SelectedTab = F.T_Parametres
-                F.tabcontole_.SelectedTab = F.TabPage17
-                F.Guna2TabControl4.SelectedTab = F.TabPage21
-                F.txtRchercher_E_Ad_Reor.Text = "BAHATI"
-                Declencher(F.txtRchercher_E_Ad_Reor, "OnKeyDown", New KeyEventArgs(Keys.Enter))
-            End Sub)
+        Reorienter("BAHATI")
         Assert.Equal("D41A", Sur(Function() F.txtPromotion_Ad_Reor.Text))
         ViderMessages()
         Sur(Sub()
@@ -305,6 +310,37 @@ Public Class ElevesTests
         Assert.Equal("PRD42", Sql("SELECT IdPromotion FROM admission WHERE idadmission = 'AED0041'").Rows(0)(0))
         Assert.Equal("0 0 0", Effectif("PRD41"))
         Assert.Equal("1 1 0", Effectif("PRD42"))
+    End Sub
+
+    <Fact>
+    Public Sub J13_J14_une_classe_comptee_l_an_passe_compte_ses_eleves_de_cette_annee()
+        OuvrirSession()
+        Classe("PRD51", "D51A")
+        Classe("PRD52", "D51B")
+        Sql("UPDATE effectif SET Frequence = 30, M = 14, F = 16, Annee_scolaire = @p0 WHERE idpromotion = 'PRD52'", AnneePassee)
+        Eleve("ED0051", "KAVIRA", "F", "PRD51", AnneePassee, doigt:="d51-pouce")
+        Eleve("ED0052", "PALUKU", "M", "PRD51", Annee)
+        Recharger("D51B")
+        Afficher(Function() F.T_Admission)
+        ViderMessages()
+        Sur(Sub()
+                F.Check_fp.Checked = False
+                F.Check_fp.Checked = True
+                F.VerificationControl1.PlaceFinger("d51-pouce")
+                F.btnNew_admission.PerformClick()
+                F.coPromotionE_Ad.SelectedItem = "D51B"
+                F.BtnEnregistrerE_Ad.PerformClick()
+            End Sub)
+        Assert.DoesNotContain(Messages, Function(m) m.Contains("Erreur"))
+        Assert.Equal("1 0 1", Effectif("PRD52"))
+        Reorienter("PALUKU")
+        Sur(Sub()
+                F.CoPromotion_Ad_Reor.SelectedItem = "D51B"
+                F.Guna2GradientButton57.PerformClick()
+            End Sub)
+        Assert.DoesNotContain(Messages, Function(m) m.Contains("Erreur"))
+        Assert.Equal("2 1 1", Effectif("PRD52"))
+        Assert.Equal(Annee, Sql("SELECT Annee_scolaire FROM effectif WHERE idpromotion = 'PRD52'").Rows(0)(0))
     End Sub
 
     <Fact>
