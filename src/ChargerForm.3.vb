@@ -225,7 +225,7 @@ Partial Module ChargerForm
                         VALUES (@IdProclamation, @IdEleve, @Idpromotion, @Valeur, @IdEcole, @IdUtilisateur, @An_sc, datetime('now'), 0)"
                         Else
                             ' 🔹 Mise à jour
-                            query = $"UPDATE Proclamation SET {colonnePeriode}=@Valeur, IdUtilisateur=@IdUtilisateur, updated_at=datetime('now') WHERE IdEleve=@IdEleve AND Idpromotion=@Idpromotion AND IdEcole=@IdEcole AND Annee_scolaire=@An_sc"
+                            query = $"UPDATE Proclamation SET {colonnePeriode}=@Valeur, IdUtilisateur=@IdUtilisateur, updated_at=datetime('now'), synced=0 WHERE IdEleve=@IdEleve AND Idpromotion=@Idpromotion AND IdEcole=@IdEcole AND Annee_scolaire=@An_sc"
                         End If
 
                         ' The INSERT fills only this period's column, and later periods reach the
@@ -500,7 +500,7 @@ Partial Module ChargerForm
                         VALUES (@IdProclamation, @IdEleve, @Idpromotion, @Valeur, @IdEcole, @IdUtilisateur, @An_sc, datetime('now'), 0)"
                         Else
                             ' 🔹 Mise à jour
-                            query = $"UPDATE Proclamation SET {colonnePeriode}=@Valeur, IdUtilisateur=@IdUtilisateur, updated_at=datetime('now') WHERE IdEleve=@IdEleve AND Idpromotion=@Idpromotion AND IdEcole=@IdEcole AND Annee_scolaire=@An_sc"
+                            query = $"UPDATE Proclamation SET {colonnePeriode}=@Valeur, IdUtilisateur=@IdUtilisateur, updated_at=datetime('now'), synced=0 WHERE IdEleve=@IdEleve AND Idpromotion=@Idpromotion AND IdEcole=@IdEcole AND Annee_scolaire=@An_sc"
                         End If
 
                         Using cmd As New SQLiteCommand(query, CommandClass_.con)

@@ -291,7 +291,7 @@ VerificationControl4.Height + 5, 3000)
                         query = "UPDATE previlege_user SET Recensement=@Recensement, F_User=@F_User,
                                     Reabonnement=@Reabonnement, Reglage=@Reglage, Utilisateur=@Utilisateur,
                                  Acces=@Acces, Historique=@Historique, Programme=@Programme,
-                               updated_at=CURRENT_TIMESTAMP WHERE IdUser=@IdUser AND is_deleted=0"
+                               updated_at=CURRENT_TIMESTAMP, synced=0 WHERE IdUser=@IdUser AND is_deleted=0"
                     End If
                     ' Both the INSERT and the UPDATE use the same parameter set, @IdUser included.
                     Using cmd As New SQLite.SQLiteCommand(query, CommandClass_.con)

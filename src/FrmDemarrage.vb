@@ -50,8 +50,8 @@ Public Class FrmDemarrage
     Public Shared Sub IncrementerProgression(ByVal progressBar As Guna.UI2.WinForms.Guna2ProgressBar)
     lignesTraitees += 1
     ' totalLignes starts at 1 so the division never hits zero. It must be set to the row count
-    ' before a run. For example, 37 of 150 gives 24.67, which CInt rounds to 25. The counter can
-    ' pass the total, hence the cap at 100.
+    ' before a run. For example, 37 of 150 gives 24.67, which CInt rounds to 25. A total set too
+    ' low lets the counter pass it, hence the cap at 100.
     Dim pourcent = CInt((lignesTraitees / totalLignes) * 100)
     If pourcent > 100 Then pourcent = 100
     progressBar.Value = pourcent
@@ -112,8 +112,8 @@ Public Class FrmDemarrage
 
                 ' Last write wins, and on equal timestamps nothing is copied. A row with a null
                 ' updated_at counts as MinValue, so it is never pushed, even when MySQL lacks it.
+                ' A skipped row is counted once, by the Finally below.
                 If sqliteUpdated <= mysqlUpdated Then
-                    progressBar.Invoke(Sub() IncrementerProgression(progressBar))
                     Continue For
                 End If
 
@@ -195,7 +195,6 @@ Public Class FrmDemarrage
                     Dim sqliteUpdated = If(sqliteDict.ContainsKey(id), sqliteDict(id), DateTime.MinValue)
 
                     If mysqlUpdated <= sqliteUpdated Then
-                        progressBar.Invoke(Sub() IncrementerProgression(progressBar))
                         Continue For
                     End If
 

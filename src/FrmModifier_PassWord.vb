@@ -65,7 +65,7 @@ Public Class FrmModifier_PassWord
             Else
                 Dim confirmer As String = MsgBox(" Cette operation va fermer votre session pour la réconnexion " & vbCrLf & "Etês-vous sûr de vouloir continuer ", vbYesNo + vbQuestion, "Closing")
                 If confirmer = vbYes Then
-                    Dim cmd As New SQLiteCommand("UPDATE utilisateur SET  updated_at = CURRENT_TIMESTAMP, password_=@password_ , photo=@photo WHERE idutilisateur =@idutilisateur AND IdEcole=@IdEcole AND Cycle=@Cycle AND is_deleted = 0", CommandClass_.con)
+                    Dim cmd As New SQLiteCommand("UPDATE utilisateur SET  updated_at = CURRENT_TIMESTAMP, synced = 0, password_=@password_ , photo=@photo WHERE idutilisateur =@idutilisateur AND IdEcole=@IdEcole AND Cycle=@Cycle AND is_deleted = 0", CommandClass_.con)
                     cmd.Parameters.AddWithValue("@idutilisateur", Form1.Lab_idUtilisateur.Text)
                     cmd.Parameters.AddWithValue("@password_", txtconfirm_Nouveau_PW_user.Text)
                     cmd.Parameters.AddWithValue("@photo", imgs_user)

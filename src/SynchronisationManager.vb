@@ -217,7 +217,7 @@ Public Class SynchronisationManager
                             Using transaction As SQLiteTransaction = sqliteConn.BeginTransaction()
                                 Try
                                     For Each row As Dictionary(Of String, Object) In remoteRows
-                                        UpsertLocalRow(tableName, row, blobCols, sqliteConn)
+                                        UpsertLocalRow(tableName, row, blobCols, sqliteConn, pk)
                                     Next
                                     transaction.Commit()
                                 Catch transEx As Exception
@@ -254,9 +254,11 @@ Public Class SynchronisationManager
         If api.SendBatchToAPI(table, rows, 0) Then
             Using transaction As SQLiteTransaction = conn.BeginTransaction()
                 Try
-                    For Each idValue In ids
-                        Using cmdUpdate As New SQLiteCommand($"UPDATE `{table}` SET synced=1 WHERE `{pk}`=@id", conn)
-                            cmdUpdate.Parameters.AddWithValue("@id", idValue)
+                    For i As Integer = 0 To ids.Count - 1
+                        ' A row saved again since it was read for this push stays unsent.
+                        Using cmdUpdate As New SQLiteCommand($"UPDATE `{table}` SET synced=1 WHERE `{pk}`=@id AND julianday(updated_at) IS julianday(@maj)", conn)
+                            cmdUpdate.Parameters.AddWithValue("@id", ids(i))
+                            cmdUpdate.Parameters.AddWithValue("@maj", rows(i)("updated_at"))
                             cmdUpdate.ExecuteNonQuery()
                         End Using
                         ' Feeds the progress percentage, at one step per marked row.
@@ -279,7 +281,7 @@ Public Class SynchronisationManager
         ids.Clear()
     End Sub
 
-    Private Shared Sub UpsertLocalRow(table As String, row As Dictionary(Of String, Object), blobCols As HashSet(Of String), conn As SQLiteConnection)
+    Private Shared Sub UpsertLocalRow(table As String, row As Dictionary(Of String, Object), blobCols As HashSet(Of String), conn As SQLiteConnection, pk As String)
         Dim cols As New List(Of String)
         Dim params As New List(Of String)
 
@@ -299,10 +301,11 @@ Public Class SynchronisationManager
 
         ' INSERT OR REPLACE deletes any row clashing on a key or unique constraint before
         ' inserting. Columns absent from the payload take their defaults rather than keeping their
-        ' old values.
-        Dim sql As String = $"INSERT OR REPLACE INTO `{table}` ({String.Join(",", cols)}) VALUES ({String.Join(",", params)})"
+        ' old values. A local row that is still unsent is left as it is.
+        Dim sql As String = $"INSERT OR REPLACE INTO `{table}` ({String.Join(",", cols)}) SELECT {String.Join(",", params)} WHERE NOT EXISTS (SELECT 1 FROM `{table}` WHERE `{pk}`=@pk AND synced=0)"
 
         Using cmd As New SQLiteCommand(sql, conn)
+            cmd.Parameters.AddWithValue("@pk", row.FirstOrDefault(Function(c) c.Key.Equals(pk, StringComparison.OrdinalIgnoreCase)).Value)
             Dim paramIndex As Integer = 0
             For Each kvp In row
                 If kvp.Key.ToLower() <> "synced" Then

@@ -160,6 +160,57 @@ Public Class AdminTests
     End Sub
 
     <Fact>
+    Public Sub Une_seconde_ecole_sans_logo_ne_prend_pas_celui_de_la_premiere_et_chacune_a_sa_trace()
+        OuvrirSessionAdmin()
+        Dim fichier = ImageA("logo_a_603", Color.Red)
+        For Each nom In {"Complexe A603", "Complexe A604"}
+            Appuyer(Function() F.Guna2GradientButton32)
+            Sur(Sub()
+                    F.txtnomEcole.Text = nom
+                    If nom = "Complexe A603" Then
+                        F.OpenFileDialog2.FileName = fichier ' the logo picked by clicking the logo
+                        F.check_photo_user.Checked = True
+                    End If
+                End Sub)
+            Appuyer(Function() F.btnValide_shop)
+        Next
+        Assert.Equal(File.ReadAllBytes(fichier), CType(Sql("SELECT Logo FROM ecole WHERE Nom_Ecole = 'Complexe A603'").Rows(0)(0), Byte()))
+        Assert.NotEqual(File.ReadAllBytes(fichier), CType(Sql("SELECT Logo FROM ecole WHERE Nom_Ecole = 'Complexe A604'").Rows(0)(0), Byte()))
+        Assert.Equal(2, Sql("SELECT COUNT(*) FROM trace_users WHERE action IN ('Création d''une nouvelle école Complexe A603', 'Création d''une nouvelle école Complexe A604')").Rows(0)(0))
+    End Sub
+
+    <Fact>
+    Public Sub Un_second_admin_sans_photo_ne_prend_pas_celle_du_premier()
+        OuvrirSessionAdmin()
+        Dim fichier = ImageA("photo_a_803", Color.Blue)
+        Dim ids As New List(Of String)
+        For Each nom In {"Admin803", "Admin804"}
+            Appuyer(Function() F.Guna2GradientButton43)
+            Sur(Sub()
+                    F.txtprenon_user_beltarix.Text = "Marc"
+                    F.txtNom_user_beltarix.Text = nom
+                    F.coSexe_user_beltarix.SelectedItem = "M"
+                    F.txtlogin_user_beltarix.Text = nom.ToLower()
+                    F.txtpw_user_beltarix.Text = "pw"
+                    F.txtconfirPw_user_beltarix.Text = "pw"
+                    F.coprofil_user_beltarix.SelectedItem = "Admin"
+                    If nom = "Admin803" Then
+                        F.OpenFileDialog2.FileName = fichier
+                        F.check_photo_user.Checked = True
+                    End If
+                End Sub)
+            ids.Add(Sur(Function() F.txtId_user_beltarix.Text))
+            Appuyer(Function() F.btnAjouter_fp_user_beltarix)
+            Attendre(Function() TypeOf F.currentForm Is FrmFp_User AndAlso F.currentForm.Visible)
+            Sur(Sub() CType(F.currentForm, FrmFp_User).EnrollmentControl1.PlaceFinger(nom & "-index"))
+            Attendre(Function() Not F.currentForm.Visible)
+            Appuyer(Function() F.btnValider_user_beltarix)
+        Next
+        Dim photos = ids.Select(Function(id) CType(Sql("SELECT Photo FROM users WHERE iduser = @p0", id).Rows(0)(0), Byte())).ToList()
+        Assert.NotEqual(photos(0), photos(1))
+    End Sub
+
+    <Fact>
     Public Sub Un_admin_est_cree_avec_photo_et_empreinte_puis_se_connecte()
         OuvrirSessionAdmin()
         Dim fichier = ImageA("photo_a_801", Color.Blue)
@@ -226,7 +277,7 @@ Public Class AdminTests
     End Sub
 
     ''' <summary>Finds the admin by name in the access tab and clicks it in the list.</summary>
-    Private Shared Sub ChoisirAdminAcces(id As String, nom As String)
+    Friend Shared Sub ChoisirAdminAcces(id As String, nom As String)
         Sur(Sub()
                 Montrer(F.Guna2TextBox28)
                 F.Guna2TextBox28.Text = nom
@@ -314,6 +365,13 @@ Public Class AdminTests
         Appuyer(Function() F.BtnValider_option_prog)
         Assert.Contains("Option A11", Sur(Function() F.ListBox_Option_prog.Items.Cast(Of String).ToList()))
         Assert.Equal("Section A11", Sql("SELECT Section FROM option_ WHERE Option_ = 'Option A11'").Rows(0)(0))
+        ' Renamed after being picked in the list, the option keeps its section.
+        Sur(Sub()
+                F.ListBox_Option_prog.SelectedItem = "Option A11"
+                F.txtDenom_Option_Program.Text = "Option A11 renommée"
+            End Sub)
+        Appuyer(Function() F.BtnValider_option_prog)
+        Assert.Equal("Section A11", Sql("SELECT Section FROM option_ WHERE Option_ = 'Option A11 renommée'").Rows(0)(0))
         Appuyer(Function() F.Guna2ImageButton24)
         Sur(Sub() F.txtCours_prog.Text = "Cours A11")
         Appuyer(Function() F.btnAjouter_cours_prog)

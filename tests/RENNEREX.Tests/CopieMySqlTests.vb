@@ -31,6 +31,9 @@ Public Class CopieMySqlTests
                 End Using
             Next
 
+            ' Four SQLite rows, then five MySQL rows: one progress step each.
+            FrmDemarrage.lignesTraitees = 0
+            FrmDemarrage.totalLignes = 9
             Using t = maria.BeginTransaction()
                 FrmDemarrage.SynchronizeTable(lite, maria, "b_copie", "id", demarrage.LabelStatus, t, demarrage.Progress_B)
                 t.Commit()
@@ -39,6 +42,7 @@ Public Class CopieMySqlTests
                 FrmDemarrage.SynchronizeTableReverse(maria, lite, "b_copie", "id", demarrage.LabelStatus, t, demarrage.Progress_B)
                 t.Commit()
             End Using
+            Assert.Equal(9, FrmDemarrage.lignesTraitees)
 
             Dim dansMaria As New DataTable, dansLite As New DataTable
             Using a As New MySqlDataAdapter("SELECT id, nom FROM b_copie ORDER BY id", maria)

@@ -177,6 +177,110 @@ Public Class SyncTests
         Attendre(Function() DernierMessage().Contains("Synchronisation terminée avec succès"))
     End Sub
 
+    ''' <summary>An admin with no right, as another machine left it on the server, pulled here.</summary>
+    Private Shared Sub AdminDuServeur(id As String, login As String)
+        Envoyer("users", New Dictionary(Of String, Object) From {{"iduser", id}, {"Prenom", "Paul"}, {"Nom", login}, {"Login_", login}, {"Password_", "pw"}, {"Etat", "actif"}, {"updated_at", Heure(Date.UtcNow)}, {"is_deleted", 0}})
+        Envoyer("previlege_user", New Dictionary(Of String, Object) From {{"iduser", id}, {"Recensement", 0}, {"Reglage", 0}, {"updated_at", Heure(Date.UtcNow)}, {"is_deleted", 0}})
+        AdminTests.OuvrirSessionAdmin()
+        Synchroniser(Sub() SyncManager.SyncManuelle_instantane())
+    End Sub
+
+    ''' <summary>Gives the admin these two rights in the access tab and saves (a sync starts).</summary>
+    Private Shared Sub Donner(id As String, login As String, recensement As Boolean, reglage As Boolean)
+        AdminTests.ChoisirAdminAcces(id, login)
+        Sur(Sub()
+                F.check_Recensement.Checked = recensement
+                F.check_Reglage.Checked = reglage
+            End Sub)
+        Appuyer(Function() F.btnValider_Acces_beltarix)
+    End Sub
+
+    Private Shared Function Droits(id As String) As String
+        Dim r = Sql("SELECT Recensement, Reglage FROM previlege_user WHERE iduser = @p0", id).Rows(0)
+        Dim s = AuServeur("previlege_user", "iduser", id)
+        Return $"{CBool(r(0))} {CBool(r(1))} / {s("Recensement").Value(Of Boolean)()} {s("Reglage").Value(Of Boolean)()}"
+    End Function
+
+    <Fact>
+    Public Sub Les_droits_donnes_a_un_admin_venu_du_serveur_y_arrivent_et_restent()
+        AdminDuServeur("ADB910", "admin910")
+        Donner("ADB910", "admin910", True, False)
+        ' The access tab's refresh: a full sync, which pulls every row again.
+        Synchroniser(Sub()
+                         Montrer(F.Guna2ImageButton12)
+                         F.Guna2ImageButton12.PerformClick()
+                     End Sub)
+        Assert.Equal("True False / True False", Droits("ADB910"))
+    End Sub
+
+    ''' <summary>
+    ''' Stands between the program and the school server while BaseURL points at it: passes every
+    ''' request on, but holds the pushes of the table named until Relacher is set.
+    ''' </summary>
+    Private NotInheritable Class Relais
+        Implements IDisposable
+        Public ReadOnly Retenue As New Threading.ManualResetEventSlim(False)
+        Public ReadOnly Relacher As New Threading.ManualResetEventSlim(False)
+        Private ReadOnly ecoute As New Net.HttpListener()
+        Private ReadOnly base As String = Global.RENNEREX.My.Settings.BaseURL
+        Private ReadOnly serveur As String = Global.RENNEREX.My.Settings.UrlInternet.TrimEnd("/"c)
+
+        Public Sub New(table As String)
+            Dim port As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+            port.Start()
+            Dim adresse = $"http://127.0.0.1:{CType(port.LocalEndpoint, Net.IPEndPoint).Port}/"
+            port.Stop()
+            ecoute.Prefixes.Add(adresse)
+            ecoute.Start()
+            Global.RENNEREX.My.Settings("BaseURL") = adresse & "barreau/"
+            Task.Run(Sub()
+                         While ecoute.IsListening
+                             Dim ctx = ecoute.GetContext()
+                             Task.Run(Sub() Passer(ctx, table))
+                         End While
+                     End Sub)
+        End Sub
+
+        Private Sub Passer(ctx As Net.HttpListenerContext, table As String)
+            If ctx.Request.HttpMethod = "POST" AndAlso ctx.Request.RawUrl.EndsWith("table=" & table) Then
+                Retenue.Set()
+                Relacher.Wait()
+            End If
+            Using client As New Net.Http.HttpClient(), demande As New Net.Http.HttpRequestMessage(New Net.Http.HttpMethod(ctx.Request.HttpMethod), serveur & ctx.Request.RawUrl)
+                demande.Headers.Add("X-API-KEY", ctx.Request.Headers("X-API-KEY"))
+                If ctx.Request.HasEntityBody Then demande.Content = New Net.Http.StreamContent(ctx.Request.InputStream)
+                Dim reponse = client.SendAsync(demande).Result
+                Dim corps = reponse.Content.ReadAsByteArrayAsync().Result
+                ctx.Response.StatusCode = CInt(reponse.StatusCode)
+                ctx.Response.OutputStream.Write(corps, 0, corps.Length)
+                ctx.Response.Close()
+            End Using
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Relacher.Set()
+            Global.RENNEREX.My.Settings("BaseURL") = base
+            ecoute.Close()
+        End Sub
+    End Class
+
+    <Fact>
+    Public Sub Un_enregistrement_fait_pendant_la_synchronisation_du_precedent_reste_et_part_ensuite()
+        AdminDuServeur("ADB911", "admin911")
+        Using relais As New Relais("previlege_user")
+            Donner("ADB911", "admin911", True, False)
+            ' The first save's sync has read the row and is sending it: the second save comes now.
+            Assert.True(relais.Retenue.Wait(TimeSpan.FromSeconds(90)))
+            Threading.Thread.Sleep(1100)
+            Donner("ADB911", "admin911", False, True)
+            relais.Relacher.Set()
+            Attendre(Function() Not EnCours(), 180)
+        End Using
+        Assert.Equal("False True / True False", Droits("ADB911"))
+        Synchroniser(Sub() SyncManager.SyncManuelle_instantane())
+        Assert.Equal("False True / False True", Droits("ADB911"))
+    End Sub
+
     <Fact>
     Public Sub La_notification_arrive_au_serveur()
         Programme.Demarrer()
