@@ -179,60 +179,48 @@ Public Class AdminTests
         Assert.Equal(2, Sql("SELECT COUNT(*) FROM trace_users WHERE action IN ('Création d''une nouvelle école Complexe A603', 'Création d''une nouvelle école Complexe A604')").Rows(0)(0))
     End Sub
 
+    ''' <summary>
+    ''' An admin created in the admin users tab ("+ Nouveau", the fields, the photo file picked if
+    ''' any, a finger "login-index", save); returns its id.
+    ''' </summary>
+    Private Shared Function CreerAdminParOnglet(nom As String, login As String, motDePasse As String, photo As String) As String
+        Appuyer(Function() F.Guna2GradientButton43)
+        Sur(Sub()
+                F.txtprenon_user_beltarix.Text = "Marc"
+                F.txtNom_user_beltarix.Text = nom
+                F.coSexe_user_beltarix.SelectedItem = "M"
+                F.txtcontact_user_beltarix.Text = "0992222801"
+                F.txtlogin_user_beltarix.Text = login
+                F.txtpw_user_beltarix.Text = motDePasse
+                F.txtconfirPw_user_beltarix.Text = motDePasse
+                F.coprofil_user_beltarix.SelectedItem = "Admin"
+                If photo IsNot Nothing Then
+                    F.OpenFileDialog2.FileName = photo ' the photo picked by clicking the photo
+                    F.check_photo_user.Checked = True
+                End If
+            End Sub)
+        Dim id = Sur(Function() F.txtId_user_beltarix.Text)
+        Appuyer(Function() F.btnAjouter_fp_user_beltarix)
+        Attendre(Function() TypeOf F.currentForm Is FrmFp_User AndAlso F.currentForm.Visible)
+        Sur(Sub() CType(F.currentForm, FrmFp_User).EnrollmentControl1.PlaceFinger(login & "-index"))
+        Attendre(Function() Not F.currentForm.Visible)
+        Appuyer(Function() F.btnValider_user_beltarix)
+        Return id
+    End Function
+
     <Fact>
     Public Sub Un_second_admin_sans_photo_ne_prend_pas_celle_du_premier()
         OuvrirSessionAdmin()
-        Dim fichier = ImageA("photo_a_803", Color.Blue)
-        Dim ids As New List(Of String)
-        For Each nom In {"Admin803", "Admin804"}
-            Appuyer(Function() F.Guna2GradientButton43)
-            Sur(Sub()
-                    F.txtprenon_user_beltarix.Text = "Marc"
-                    F.txtNom_user_beltarix.Text = nom
-                    F.coSexe_user_beltarix.SelectedItem = "M"
-                    F.txtlogin_user_beltarix.Text = nom.ToLower()
-                    F.txtpw_user_beltarix.Text = "pw"
-                    F.txtconfirPw_user_beltarix.Text = "pw"
-                    F.coprofil_user_beltarix.SelectedItem = "Admin"
-                    If nom = "Admin803" Then
-                        F.OpenFileDialog2.FileName = fichier
-                        F.check_photo_user.Checked = True
-                    End If
-                End Sub)
-            ids.Add(Sur(Function() F.txtId_user_beltarix.Text))
-            Appuyer(Function() F.btnAjouter_fp_user_beltarix)
-            Attendre(Function() TypeOf F.currentForm Is FrmFp_User AndAlso F.currentForm.Visible)
-            Sur(Sub() CType(F.currentForm, FrmFp_User).EnrollmentControl1.PlaceFinger(nom & "-index"))
-            Attendre(Function() Not F.currentForm.Visible)
-            Appuyer(Function() F.btnValider_user_beltarix)
-        Next
-        Dim photos = ids.Select(Function(id) CType(Sql("SELECT Photo FROM users WHERE iduser = @p0", id).Rows(0)(0), Byte())).ToList()
-        Assert.NotEqual(photos(0), photos(1))
+        Dim avecPhoto = CreerAdminParOnglet("Admin803", "admin803", "pw803", ImageA("photo_a_803", Color.Blue))
+        Dim sansPhoto = CreerAdminParOnglet("Admin804", "admin804", "pw804", Nothing)
+        Dim photo = Function(id As String) CType(Sql("SELECT Photo FROM users WHERE iduser = @p0", id).Rows(0)(0), Byte())
+        Assert.NotEqual(photo(avecPhoto), photo(sansPhoto))
     End Sub
 
     <Fact>
     Public Sub Un_admin_est_cree_avec_photo_et_empreinte_puis_se_connecte()
         OuvrirSessionAdmin()
-        Dim fichier = ImageA("photo_a_801", Color.Blue)
-        Appuyer(Function() F.Guna2GradientButton43)
-        Sur(Sub()
-                F.txtprenon_user_beltarix.Text = "Marc"
-                F.txtNom_user_beltarix.Text = "Admin801"
-                F.coSexe_user_beltarix.SelectedItem = "M"
-                F.txtcontact_user_beltarix.Text = "0992222801"
-                F.txtlogin_user_beltarix.Text = "admin801"
-                F.txtpw_user_beltarix.Text = "pw801"
-                F.txtconfirPw_user_beltarix.Text = "pw801"
-                F.coprofil_user_beltarix.SelectedItem = "Admin"
-                F.OpenFileDialog2.FileName = fichier ' the photo picked by clicking the photo
-                F.check_photo_user.Checked = True
-            End Sub)
-        Dim id = Sur(Function() F.txtId_user_beltarix.Text)
-        Appuyer(Function() F.btnAjouter_fp_user_beltarix)
-        Attendre(Function() TypeOf F.currentForm Is FrmFp_User AndAlso F.currentForm.Visible)
-        Sur(Sub() CType(F.currentForm, FrmFp_User).EnrollmentControl1.PlaceFinger("admin801-index"))
-        Attendre(Function() Not F.currentForm.Visible)
-        Appuyer(Function() F.btnValider_user_beltarix)
+        Dim id = CreerAdminParOnglet("Admin801", "admin801", "pw801", ImageA("photo_a_801", Color.Blue))
         Assert.Equal("admin801", Sql("SELECT Login_ FROM users WHERE iduser = @p0 AND fp_User IS NOT NULL", id).Rows(0)(0))
         Sur(Sub() F.Guna2TextBox26.Text = "Admin801")
         Assert.Equal(id, Sur(Function() CStr(F.dtgv_user_beltarix.Rows(0).Cells(0).Value)))

@@ -50,6 +50,15 @@ Public Class SyncTests
         Return If(t.Rows.Count = 0, Nothing, CStr(t.Rows(0)(0)))
     End Function
 
+    ''' <summary>The address of a port of this machine that nothing listens on.</summary>
+    Private Shared Function AdresseLibre() As String
+        Dim port As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        port.Start()
+        Dim adresse = $"http://127.0.0.1:{CType(port.LocalEndpoint, Net.IPEndPoint).Port}/"
+        port.Stop()
+        Return adresse
+    End Function
+
     Private Shared Function Attente() As Form
         Return Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) TypeOf x Is FrmSyncWait AndAlso x.Visible)
     End Function
@@ -87,10 +96,7 @@ Public Class SyncTests
     Public Sub Serveur_arrete_le_programme_le_dit_continue_et_envoie_l_eleve_ensuite()
         Programme.Demarrer()
         Dim url = Global.RENNEREX.My.Settings.UrlInternet, base = Global.RENNEREX.My.Settings.BaseURL
-        Dim port As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
-        port.Start()
-        Dim arrete = $"http://127.0.0.1:{CType(port.LocalEndpoint, Net.IPEndPoint).Port}/"
-        port.Stop()
+        Dim arrete = AdresseLibre()
         Attendre(Function() Not EnCours(), 180)
         Try
             Global.RENNEREX.My.Settings("UrlInternet") = arrete
@@ -226,10 +232,7 @@ Public Class SyncTests
         Private ReadOnly serveur As String = Global.RENNEREX.My.Settings.UrlInternet.TrimEnd("/"c)
 
         Public Sub New(table As String)
-            Dim port As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
-            port.Start()
-            Dim adresse = $"http://127.0.0.1:{CType(port.LocalEndpoint, Net.IPEndPoint).Port}/"
-            port.Stop()
+            Dim adresse = AdresseLibre()
             ecoute.Prefixes.Add(adresse)
             ecoute.Start()
             Global.RENNEREX.My.Settings("BaseURL") = adresse & "barreau/"
