@@ -14,6 +14,9 @@ Public Class BulletinGenerator
     Private Shared fontItalic As PdfFont = PdfFontFactory.CreateFont("Helvetica-Oblique")
 
     Public Sub GenererBulletinPrimaire(idEleve As String, idPromotion As String, annee As String, cheminSauvegarde As String)
+        fontBold = PdfFontFactory.CreateFont("Helvetica-Bold")
+        fontNormal = PdfFontFactory.CreateFont("Helvetica")
+        fontItalic = PdfFontFactory.CreateFont("Helvetica-Oblique")
         Using writer As New PdfWriter(cheminSauvegarde)
             Using pdf As New PdfDocument(writer)
                 Dim doc As New Document(pdf, PageSize.A4)
@@ -138,7 +141,7 @@ Public Class BulletinGenerator
     ''' </summary>
     Private Function SafeVal(value As Object) As Double
         If value Is Nothing OrElse IsDBNull(value) Then Return 0
-        Return Val(value.ToString())
+        Return Val(Convert.ToString(value, Globalization.CultureInfo.InvariantCulture))
     End Function
 
     ' ==========================================================
