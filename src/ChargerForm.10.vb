@@ -84,6 +84,7 @@ Partial Module ChargerForm
             ' Setting SelectedIndex to -1 leaves the combo with no sex selected until a pupil is
             ' found.
             coSexe.SelectedIndex = -1 ' Désélectionner la ComboBox
+            Form1.Photo_E_Reor.Image = Nothing
 
 
             If String.IsNullOrWhiteSpace(NomComplet) Then
@@ -117,8 +118,8 @@ Partial Module ChargerForm
                 End With
 
                 Using reader As SQLiteDataReader = cmd.ExecuteReader()
-                    ' Only the first matching pupil is loaded. The photo box is set only when a
-                    ' photo exists and is not cleared beforehand.
+                    ' Only the first matching pupil is loaded. The photo box is cleared beforehand
+                    ' and set only when a photo exists.
                     If reader.Read() Then
                         txtID.Text = reader("IdEleve").ToString()
                         txtnom.Text = reader("Nom").ToString()
@@ -131,7 +132,9 @@ Partial Module ChargerForm
                         If Not IsDBNull(reader("Photo")) Then
                             Dim imgBytes As Byte() = DirectCast(reader("Photo"), Byte())
                             Using ms As New System.IO.MemoryStream(imgBytes)
-                                Form1.Photo_E_Reor.Image = System.Drawing.Image.FromStream(ms)
+                                Using img As System.Drawing.Image = System.Drawing.Image.FromStream(ms)
+                                    Form1.Photo_E_Reor.Image = New System.Drawing.Bitmap(img)
+                                End Using
                             End Using
                         End If
                     Else
@@ -277,12 +280,14 @@ Partial Module ChargerForm
                     ' also requires the typed text to begin with the stored name. Together they
                     ' accept only a name equal to the stored one, ignoring case and surrounding
                     ' spaces. For example, typing "alpha" when the stored name is "Lycée Alpha"
-                    ' passes the LIKE but fails here. Only the first row returned is compared, and
-                    ' the query does not fix the row order.
-                    If Not NomEcole.Trim().ToLower().StartsWith(reader("Nom_Ecole").ToString().Trim().ToLower()) Then
-                        MsgBox("École non reconnue", vbCritical, "Avertissement")
-                        Return
-                    End If
+                    ' passes the LIKE but fails here. Each row returned is compared until one
+                    ' matches.
+                    Do While Not NomEcole.Trim().ToLower().StartsWith(reader("Nom_Ecole").ToString().Trim().ToLower())
+                        If Not reader.Read() Then
+                            MsgBox("École non reconnue", vbCritical, "Avertissement")
+                            Return
+                        End If
+                    Loop
                     Dim IdEcoleLu As String = reader("IdEcole").ToString()
 
                     ' Stocker dans les Labels
@@ -318,13 +323,14 @@ Partial Module ChargerForm
             Using reader As SQLiteDataReader = cmd.ExecuteReader()
                 If reader.Read() Then
                     ' Same rule as in Valider_Ecole: the typed name must match the stored name
-                    ' apart from case and surrounding spaces, and only the first row read is
-                    ' compared.
-                    If Not NomEcole.Trim().ToLower().StartsWith(reader("Nom_Ecole").ToString().Trim().ToLower()) Then
-
-                        MsgBox("École non reconnue", vbCritical, "Avertissement")
-                        Return
-                    End If
+                    ' apart from case and surrounding spaces, and each row read is compared until
+                    ' one matches.
+                    Do While Not NomEcole.Trim().ToLower().StartsWith(reader("Nom_Ecole").ToString().Trim().ToLower())
+                        If Not reader.Read() Then
+                            MsgBox("École non reconnue", vbCritical, "Avertissement")
+                            Return
+                        End If
+                    Loop
                     Dim IdEcoleLu As String = reader("IdEcole").ToString()
 
                     ' Stocker dans les Labels
@@ -359,10 +365,12 @@ Partial Module ChargerForm
             Using reader As SQLiteDataReader = cmd.ExecuteReader()
                 If reader.Read() Then
                     'verifier si le nom saisi est exactement pareil avec celui recupéré dans la BDD
-                    If Not NomEcole.Trim().ToLower().StartsWith(reader("Nom_Ecole").ToString().Trim().ToLower()) Then
-                        MsgBox("École non reconnue", vbCritical, "Avertissement")
-                        Return
-                    End If
+                    Do While Not NomEcole.Trim().ToLower().StartsWith(reader("Nom_Ecole").ToString().Trim().ToLower())
+                        If Not reader.Read() Then
+                            MsgBox("École non reconnue", vbCritical, "Avertissement")
+                            Return
+                        End If
+                    Loop
                     Dim IdEcole As String = reader("IdEcole").ToString()
                     tb.Text = IdEcole
 

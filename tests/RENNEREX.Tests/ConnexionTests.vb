@@ -5,6 +5,8 @@
 Public Class ConnexionTests
     <Fact>
     Public Sub Un_utilisateur_se_connecte_et_recoit_ses_droits()
+        ' A school whose name holds the chosen one, and that the name search reads first.
+        CreerEcole("EC0100", "Grand Institut Connexion")
         CreerEcole("EC0101", "Institut Connexion")
         CreerUtilisateur("US0101", "EC0101", "Primaire", "caissier", "mdp1", droits:=False)
         Sql("UPDATE previlege SET Finance = 1 WHERE iduser = 'US0101'")
