@@ -87,10 +87,11 @@ Partial Module ChargerForm
                 parprs.AddWithValue("@IdFrais", IdFrais)
                 parprs.AddWithValue("@Tranche", Tranche)
 
+                txtTotal_A_Paye.Text = "0"
                 Using read = cmd.ExecuteReader
                     Do While read.Read
                         ' Only the last matching tranche row counts. With no row, txtTotal_A_Paye
-                        ' keeps its previous text.
+                        ' is left at 0.
                         txtTotal_A_Paye.Text = SafeToDouble(read("Montant"))
                     Loop
                 End Using
@@ -98,8 +99,7 @@ Partial Module ChargerForm
             End Using
             ' Reste is the tranche amount read back from the text box minus what was paid. For
             ' example, 150 due and 100 paid gives 50. An overpayment gives a negative value. If
-            ' the tranche query found no row, the box still holds its earlier text, and that
-            ' earlier value is used here.
+            ' the tranche query found no row, the box holds 0, and that value is used here.
             txtReste.Text = SafeToDouble(txtTotal_A_Paye.Text) - SafeToDouble(Totalpayer)
         Catch ex As Exception
             ' Any text box already filled before the error keeps its new value, and the rest keep
@@ -155,13 +155,18 @@ Partial Module ChargerForm
 
         Try
             ' On "rend" le rapport pour en extraire les streams (ce qui donne le nombre de pages)
-            Dim bytes As Byte() = localReport.Render("IMAGE", Nothing, mimeType, encoding, extension, streamids, warnings)
+            Dim pageCount As Integer = 0
+            localReport.Render("IMAGE", "<DeviceInfo><OutputFormat>EMF</OutputFormat></DeviceInfo>",
+                               Function(name As String, ext As String, enc As System.Text.Encoding, mime As String, willSeek As Boolean) As System.IO.Stream
+                                   pageCount += 1
+                                   Return New System.IO.MemoryStream()
+                               End Function, warnings)
 
             ' Le nombre de pages est le nombre de streams rendus
-            If Not streamids Is Nothing AndAlso streamids.Length > 0 Then
+            If pageCount > 0 Then
                 ' IMAGE rendering produces one stream per page. The whole report is rendered just
                 ' to count them, so the cost grows with report size.
-                Return streamids.Length
+                Return pageCount
             End If
         Catch ex As Exception
             MessageBox.Show("Erreur lors du rendu du rapport : " & ex.Message)
@@ -230,7 +235,7 @@ Partial Module ChargerForm
                 End Using
             End Using
         Catch ex As Exception
-            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.Information Or MsgBoxStyle.YesNo Or MsgBoxStyle.AbortRetryIgnore, "Erreur")
+            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.Information, "Erreur")
 
         End Try
     End Sub
@@ -247,7 +252,7 @@ Partial Module ChargerForm
                 End Using
             End Using
         Catch ex As Exception
-            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.Information Or MsgBoxStyle.YesNo Or MsgBoxStyle.AbortRetryIgnore, "Erreur")
+            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.Information, "Erreur")
 
         End Try
     End Sub
@@ -270,7 +275,7 @@ Partial Module ChargerForm
                 End Using
             End Using
         Catch ex As Exception
-            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.Information Or MsgBoxStyle.YesNo Or MsgBoxStyle.AbortRetryIgnore, "Erreur")
+            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.Information, "Erreur")
 
         End Try
     End Sub
@@ -299,7 +304,7 @@ Partial Module ChargerForm
                 End Using
             End Using
         Catch ex As Exception
-            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.Information Or MsgBoxStyle.YesNo Or MsgBoxStyle.AbortRetryIgnore, "Erreur")
+            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.Information, "Erreur")
 
         End Try
     End Sub
@@ -320,7 +325,7 @@ Partial Module ChargerForm
                 End Using
             End Using
         Catch ex As Exception
-            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.Information Or MsgBoxStyle.YesNo Or MsgBoxStyle.AbortRetryIgnore, "Erreur")
+            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.Information, "Erreur")
 
         End Try
     End Sub
@@ -340,7 +345,7 @@ Partial Module ChargerForm
                 End Using
             End Using
         Catch ex As Exception
-            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.Information Or MsgBoxStyle.YesNo Or MsgBoxStyle.AbortRetryIgnore, "Erreur")
+            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.Information, "Erreur")
 
         End Try
     End Sub
@@ -360,7 +365,7 @@ Partial Module ChargerForm
                 End Using
             End Using
         Catch ex As Exception
-            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.Information Or MsgBoxStyle.YesNo Or MsgBoxStyle.AbortRetryIgnore, "Erreur")
+            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.Information, "Erreur")
 
         End Try
     End Sub
@@ -387,7 +392,7 @@ Partial Module ChargerForm
                 End Using
             End Using
         Catch ex As Exception
-            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.Information Or MsgBoxStyle.YesNo Or MsgBoxStyle.AbortRetryIgnore, "Erreur")
+            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.Information, "Erreur")
 
         End Try
     End Sub

@@ -2,7 +2,7 @@
 ' package is not served here): a local report is an .rdlc file plus named data sources. Processing reads
 ' the report's title (its first text box) and the fields each declared data set lists, and takes their
 ' values from the DataTable supplied under that data set's name. Render("PDF") writes that content as a
-' real PDF through iTextSharp.LGPLv2.Core; Render("IMAGE", ...) draws it as page images.
+' real PDF through iTextSharp.LGPLv2.Core; Render("IMAGE", ...) draws it as page images, one stream a page.
 
 Imports System.Globalization
 
@@ -18,6 +18,10 @@ Public Class ReportDataSource
         Me.Value = dataSourceValue
     End Sub
 End Class
+
+''' <summary>Gives the stream that one rendered page is written to.</summary>
+Public Delegate Function CreateStreamCallback(name As String, extension As String, encoding As System.Text.Encoding,
+                                              mimeType As String, willSeek As Boolean) As System.IO.Stream
 
 ''' <summary>A message the renderer may return; this stand-in returns none.</summary>
 Public NotInheritable Class Warning
@@ -57,38 +61,25 @@ Public Class LocalReport
     Public Sub Refresh()
     End Sub
 
+    ''' <summary>"PDF": the whole report as one PDF.</summary>
     Public Function Render(format As String) As Byte()
-        Dim mimeType As String = Nothing, encoding As String = Nothing, extension As String = Nothing
-        Dim streams As String() = Nothing
-        Dim warnings As Warning() = Nothing
-        Return Render(format, Nothing, mimeType, encoding, extension, streams, warnings)
+        If Not String.Equals(format, "PDF", StringComparison.OrdinalIgnoreCase) Then
+            Throw New NotSupportedException("Format de rendu non pris en charge : " & format)
+        End If
+        Return ReportRendering.RenderPdf(Process())
     End Function
 
-    ''' <summary>
-    ''' "PDF": the whole report as one PDF. "IMAGE": one PNG per page; the first page is returned and
-    ''' streams names every page.
-    ''' </summary>
-    Public Function Render(format As String, deviceInfo As String, ByRef mimeType As String, ByRef encoding As String,
-                           ByRef fileNameExtension As String, ByRef streams As String(), ByRef warnings As Warning()) As Byte()
-        Dim content As ReportContent = Process()
+    ''' <summary>"IMAGE": one PNG per page, each written to the stream that createStream returns for it.</summary>
+    Public Sub Render(format As String, deviceInfo As String, createStream As CreateStreamCallback, ByRef warnings As Warning())
+        If Not String.Equals(format, "IMAGE", StringComparison.OrdinalIgnoreCase) Then
+            Throw New NotSupportedException("Format de rendu non pris en charge : " & format)
+        End If
         warnings = New Warning() {}
-        encoding = Nothing
-        Select Case If(format, "").ToUpperInvariant()
-            Case "PDF"
-                mimeType = "application/pdf"
-                fileNameExtension = "pdf"
-                streams = New String() {}
-                Return ReportRendering.RenderPdf(content)
-            Case "IMAGE"
-                Dim pages As List(Of Byte()) = ReportRendering.RenderImages(content)
-                mimeType = "image/png"
-                fileNameExtension = "png"
-                streams = Enumerable.Range(1, pages.Count).Select(Function(i) "page" & i).ToArray()
-                Return pages(0)
-            Case Else
-                Throw New NotSupportedException("Format de rendu non pris en charge : " & format)
-        End Select
-    End Function
+        Dim pages As List(Of Byte()) = ReportRendering.RenderImages(Process())
+        For i As Integer = 0 To pages.Count - 1
+            createStream("page" & (i + 1), "png", Nothing, "image/png", False).Write(pages(i), 0, pages(i).Length)
+        Next
+    End Sub
 
     ''' <summary>
     ''' Reads the report definition and binds its data sets. Fails, as report processing does, when
