@@ -301,7 +301,7 @@ Partial Module ChargerForm
        AND IFNULL(ec.is_deleted,0) = 0
     WHERE (e.Nom || ' ' || e.Postnom || ' ' || e.Prenom) LIKE @Recherche
        OR e.ideleve LIKE @Recherche
-    ORDER BY co_ref.Categorie, c.Cours;"
+    ORDER BY e.Nom, e.Postnom, e.Prenom, e.ideleve, co_ref.Categorie, c.Cours;"
 
             Dim ds_final As New DataSet1
             ds_final.EnforceConstraints = False
@@ -330,8 +330,13 @@ Partial Module ChargerForm
             End If
 
             ' The ranks query is narrowed to this single ID, taken from the first row in
-            ' category-and-course order.
+            ' name order; rows of any other matching pupil are dropped from the report.
             Dim IdEleve_Recup As String = ds_final.Tables("Cotation_primaire").Rows(0)("IdEleve").ToString()
+            For i As Integer = ds_final.Tables("Cotation_primaire").Rows.Count - 1 To 1 Step -1
+                If ds_final.Tables("Cotation_primaire").Rows(i)("IdEleve").ToString() <> IdEleve_Recup Then
+                    ds_final.Tables("Cotation_primaire").Rows.RemoveAt(i)
+                End If
+            Next
 
             ' ══════════════════════════════════════════════════════════════════
             ' 2. REQUÊTE PROCLAMATION (FILTRÉE PAR L'ID DE L'ÉLÈVE TROUVÉ, SANS IDCOURS)

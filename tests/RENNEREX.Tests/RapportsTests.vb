@@ -100,6 +100,8 @@ Public Class RapportsTests
         Assert.Equal({"ELC1P", "ELC2P"}, Colonne("ReportViewer1", "DataSet1", "IdEleve"))
         Assert.Equal("", Cliquer(Function() F.Guna2GradientButton10, Sub() F.txtrechercher_p.Text = "KabilaP"))
         Assert.Equal({"ELC1P"}, Colonne("ReportViewer1", "DataSet1", "IdEleve"))
+        Assert.Equal("", Cliquer(Function() F.Guna2GradientButton10, Sub() F.txtrechercher_p.Text = "Post Pre"))
+        Assert.Equal({"ELC1P"}, Colonne("ReportViewer1", "DataSet1", "IdEleve"))
         Assert.Contains("Aucun Bulletin Primaire n'est disponible pour cette sélection", Cliquer(Function() F.Guna2GradientButton11, Sub() F.copromotion_p.SelectedItem = "8C-VIDEP"))
     End Sub
 
