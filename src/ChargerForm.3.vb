@@ -451,7 +451,7 @@ Partial Module ChargerForm
                         While reader.Read()
                             elevesPourcent.Add((
                             reader("IdEleve").ToString(),
-                            Convert.ToDouble(reader("Pourcentage"))
+                            If(IsDBNull(reader("Pourcentage")), 0.0, Convert.ToDouble(reader("Pourcentage")))
                         ))
                         End While
                     End Using
