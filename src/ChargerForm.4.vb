@@ -85,7 +85,7 @@ Partial Module ChargerForm
                         (totalP4 * 100 / ponderation),
                         (totalEx2 * 100 / (ponderation * 2)),
                         ((totalP3 + totalP4 + totalEx2) * 100 / (ponderation * 4)),
-                        (totalEx1 * 100 / (ponderation * 2)),
+                        ((totalEx1 + totalEx2) * 100 / (ponderation * 4)),
                         ((totalP1 + totalP2 + totalP3 + totalP4 + totalEx1 + totalEx2) * 100 / (ponderation * 8))
                         )
                     End If
@@ -249,7 +249,7 @@ GROUP BY
     ec.Nom_Ecole, ec.Province, ec.Ville, ec.Commune, ec.Adresse, ec.Logo, 
     a.Annee_scolaire, ec.RCCM, ec.IDNAT, ec.Email, ec.Contact,
     p.Sigle
-ORDER BY p.Sigle, Place;
+ORDER BY p.Sigle, {pctExpr} DESC;
 
 "
             cc.Connect()
