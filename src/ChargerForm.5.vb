@@ -154,10 +154,13 @@ Partial Module ChargerForm
             Exit Sub
         End If
         ' Only the first row's IdEleve is used. If the search text matches more than one student
-        ' in the class, the marks table holds rows for all of them, but the ranking rows below
-        ' come from this one student only. The rows are ordered by Cours, so this is not a stable
-        ' choice.
+        ' in the class, only this student's rows are kept in the marks table, and the ranking rows
+        ' below come from this one student as well. The rows are ordered by Cours, so this is not
+        ' a stable choice.
         Dim idEleveTrouve As String = ds.Tables("Cotation_").Rows(0)("IdEleve").ToString()
+        For i As Integer = ds.Tables("Cotation_").Rows.Count - 1 To 0 Step -1
+            If ds.Tables("Cotation_").Rows(i)("IdEleve").ToString() <> idEleveTrouve Then ds.Tables("Cotation_").Rows.RemoveAt(i)
+        Next
 
         Dim strProc As String = "
     SELECT 
@@ -237,7 +240,7 @@ Partial Module ChargerForm
     ec.Email,
     ec.Contact,
     p.Sigle AS Promotion,
-    SUM(pt.Montant) AS TotalPaye,
+    IFNULL(SUM(pt.Montant), 0) AS TotalPaye,
     f.Solde AS Montant
 FROM Eleve e
 JOIN Admission a 
@@ -249,7 +252,7 @@ JOIN Admission a
 JOIN Ecole ec 
     ON ec.IdEcole = a.IdEcole
    AND IFNULL(ec.is_deleted,0) = 0
-INNER JOIN Paiement pt   -- 👈 changé en INNER JOIN
+LEFT JOIN Paiement pt   -- 👈 LEFT JOIN
     ON pt.IdEleve = a.IdEleve
    AND pt.IdEcole = a.IdEcole
    AND pt.IdPromotion = a.IdPromotion
@@ -258,9 +261,9 @@ INNER JOIN Paiement pt   -- 👈 changé en INNER JOIN
    AND pt.Cycle = @Cycle
    AND IFNULL(pt.is_deleted,0) = 0
 INNER JOIN Frais f       -- 👈 changé en INNER JOIN
-    ON f.IdFrais = pt.IdFrais
+    ON f.IdFrais = @IdFrais
    AND f.IdFrais = @IdFrais
-   AND f.IdEcole = pt.IdEcole
+   AND f.IdEcole = a.IdEcole
    AND f.Cycle = a.Cycle
    AND f.Cycle = @Cycle
    AND f.Denom = @Denom
@@ -336,7 +339,7 @@ ORDER BY p.Sigle, e.IdEleve;
     ec.Email,
     ec.Contact,
     p.Sigle AS Promotion,
-    SUM(pt.Montant) AS TotalPaye,
+    IFNULL(SUM(pt.Montant), 0) AS TotalPaye,
     f.Solde AS Montant
 FROM Eleve e
 JOIN Admission a 
@@ -349,7 +352,7 @@ JOIN Admission a
 JOIN Ecole ec 
     ON ec.IdEcole = a.IdEcole
    AND IFNULL(ec.is_deleted,0) = 0
-INNER JOIN Paiement pt   -- 👈 changé en INNER JOIN
+LEFT JOIN Paiement pt   -- 👈 LEFT JOIN
     ON pt.IdEleve = a.IdEleve
    AND pt.IdEcole = a.IdEcole
    AND pt.IdPromotion = a.IdPromotion
@@ -359,9 +362,9 @@ INNER JOIN Paiement pt   -- 👈 changé en INNER JOIN
    AND pt.IdPromotion = @IdPromotion
    AND IFNULL(pt.is_deleted,0) = 0
 INNER JOIN Frais f       -- 👈 changé en INNER JOIN
-    ON f.IdFrais = pt.IdFrais
+    ON f.IdFrais = @IdFrais
    AND f.IdFrais = @IdFrais
-   AND f.IdEcole = pt.IdEcole
+   AND f.IdEcole = a.IdEcole
    AND f.Cycle = a.Cycle
    AND f.Cycle = @Cycle
    AND f.Denom = @Denom
@@ -420,13 +423,13 @@ ORDER BY p.Sigle, e.IdEleve;
         End With
 
         ' Montant here is the instalment amount t.Montant, not the fee total. TotalPaye sums only
-        ' payments tagged with @Tranche. pt.Tranche is selected but not grouped, which SQLite
+        ' payments tagged with @Tranche. t.Tranche is selected but not grouped, which SQLite
         ' allows; every row in a group shares @Tranche, so the value is the same throughout.
         Dim str As String = "SELECT 
     e.IdEleve,
     e.nom || ' ' || e.postnom || ' ' || e.prenom AS NomEleve,
     f.Denom AS Typefrais,
-    pt.Tranche,
+    t.Tranche,
     f.Devise,
     ec.Nom_Ecole,
     ec.Province,
@@ -440,7 +443,7 @@ ORDER BY p.Sigle, e.IdEleve;
     ec.Email,
     ec.Contact,
     p.Sigle AS Promotion,
-    SUM(pt.Montant) AS TotalPaye,   -- somme uniquement de la tranche filtrée
+    IFNULL(SUM(pt.Montant), 0) AS TotalPaye,   -- somme uniquement de la tranche filtrée
     t.Montant AS Montant
 FROM Eleve e
 JOIN Admission a 
@@ -452,7 +455,7 @@ JOIN Admission a
 JOIN Ecole ec 
     ON ec.IdEcole = a.IdEcole
    AND IFNULL(ec.is_deleted,0) = 0
-INNER JOIN Paiement pt
+LEFT JOIN Paiement pt
     ON pt.IdEleve = a.IdEleve
    AND pt.IdEcole = a.IdEcole
    AND pt.IdPromotion = a.IdPromotion
@@ -462,9 +465,9 @@ INNER JOIN Paiement pt
    AND pt.Cycle = @Cycle
    AND IFNULL(pt.is_deleted,0) = 0
 INNER JOIN Frais f
-    ON f.IdFrais = pt.IdFrais
+    ON f.IdFrais = @IdFrais
    AND f.IdFrais = @IdFrais
-   AND f.IdEcole = pt.IdEcole
+   AND f.IdEcole = a.IdEcole
    AND f.Cycle = a.Cycle
    AND f.Cycle = @Cycle
    AND f.Denom = @Denom
@@ -533,7 +536,7 @@ ORDER BY p.Sigle, e.IdEleve;
     e.IdEleve,
     e.nom || ' ' || e.postnom || ' ' || e.prenom AS NomEleve,
     f.Denom AS Typefrais,
-    pt.Tranche,
+    t.Tranche,
     f.Devise,
     ec.Nom_Ecole,
     ec.Province,
@@ -547,7 +550,7 @@ ORDER BY p.Sigle, e.IdEleve;
     ec.Email,
     ec.Contact,
     p.Sigle AS Promotion,
-    SUM(pt.Montant) AS TotalPaye,   -- somme uniquement de la tranche filtrée
+    IFNULL(SUM(pt.Montant), 0) AS TotalPaye,   -- somme uniquement de la tranche filtrée
     t.Montant AS Montant
 FROM Eleve e
 JOIN Admission a 
@@ -560,7 +563,7 @@ JOIN Admission a
 JOIN Ecole ec 
     ON ec.IdEcole = a.IdEcole
    AND IFNULL(ec.is_deleted,0) = 0
-INNER JOIN Paiement pt
+LEFT JOIN Paiement pt
     ON pt.IdEleve = a.IdEleve
    AND pt.IdEcole = a.IdEcole
    AND pt.IdPromotion = a.IdPromotion
@@ -571,9 +574,9 @@ INNER JOIN Paiement pt
    AND pt.IdPromotion = @IdPromotion
    AND IFNULL(pt.is_deleted,0) = 0
 INNER JOIN Frais f
-    ON f.IdFrais = pt.IdFrais
+    ON f.IdFrais = @IdFrais
    AND f.IdFrais = @IdFrais
-   AND f.IdEcole = pt.IdEcole
+   AND f.IdEcole = a.IdEcole
    AND f.Cycle = a.Cycle
    AND f.Cycle = @Cycle
    AND f.Denom = @Denom

@@ -89,6 +89,9 @@ Public Class RapportsTests
                                                                          F.txtrechercher_p.Text = "MwambaS"
                                                                      End Sub))
         Assert.Equal({"ELC2S"}, Colonne("ReportViewer1", "DataSet1", "IdEleve"))
+        ' A text that both pupils' names hold gives one pupil's bulletin.
+        Assert.Equal("", Cliquer(Function() F.Guna2GradientButton10, Sub() F.txtrechercher_p.Text = "Post Pre"))
+        Assert.Single(Colonne("ReportViewer1", "DataSet1", "IdEleve").Distinct())
         Assert.Contains("Aucun Bulletin n'est disponible pour cet élève", Cliquer(Function() F.Guna2GradientButton10, Sub() F.txtrechercher_p.Text = "Personne"))
     End Sub
 
@@ -171,14 +174,22 @@ Public Class RapportsTests
     <Fact>
     Public Sub J25_la_liste_d_insolvabilite_d_une_classe_pour_un_frais()
         Donnees()
-        Assert.Equal("", Cliquer(Function() F.BtnRechercher_I, Sub()
-                                                                  F.RB_ParClasse_I.Checked = True
-                                                                  F.CoType_Frais_I.SelectedItem = "Minerval CS"
-                                                                  F.RB_Totalite_I.Checked = True
-                                                                  F.CoClasse_I.SelectedItem = "7C-RAPS"
-                                                              End Sub))
-        Assert.Null(Erreur("Report_Insolv"))
-        Assert.Equal({"50", "70"}, Colonne("Report_Insolv", "DataSet1", "TotalPaye"))
+        ' A third pupil of the class who has paid nothing, for this test only.
+        Sql("INSERT OR REPLACE INTO eleve (ideleve, Nom, Postnom, Prenom, Sexe, IdPromotion, IdEcole, Annee_scolaire, is_deleted) VALUES ('ELC3S', 'Zawadi', 'Post', 'Pre', 'F', 'PRC1S', @p0, @p1, 0)", Ecole, Annee)
+        Sql("INSERT OR REPLACE INTO admission (idadmission, IdEleve, IdPromotion, IdEcole, Date_, Annee_scolaire, Cycle, is_deleted) VALUES ('ADELC3S', 'ELC3S', 'PRC1S', @p0, '2024-09-01', @p1, 'Sécondaire', 0)", Ecole, Annee)
+        Try
+            Assert.Equal("", Cliquer(Function() F.BtnRechercher_I, Sub()
+                                                                      F.RB_ParClasse_I.Checked = True
+                                                                      F.CoType_Frais_I.SelectedItem = "Minerval CS"
+                                                                      F.RB_Totalite_I.Checked = True
+                                                                      F.CoClasse_I.SelectedItem = "7C-RAPS"
+                                                                  End Sub))
+            Assert.Null(Erreur("Report_Insolv"))
+            Assert.Equal({"50", "70", "0"}, Colonne("Report_Insolv", "DataSet1", "TotalPaye"))
+        Finally
+            Sql("UPDATE admission SET is_deleted = 1, synced = 0 WHERE idadmission = 'ADELC3S'")
+            Sql("UPDATE eleve SET is_deleted = 1, synced = 0 WHERE ideleve = 'ELC3S'")
+        End Try
     End Sub
 
     <Fact>
