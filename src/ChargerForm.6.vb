@@ -17,9 +17,8 @@ Partial Module ChargerForm
             .DataSources.Clear()
         End With
 
-        ' Paiement is a LEFT JOIN, so an unknown payment id still yields a row for the admission
-        ' with empty payment columns. The empty-result check below only fires when no admission
-        ' matches the pupil, school and year.
+        ' Paiement is an inner join, so an unknown payment id yields no row and the empty-result
+        ' check below fires.
         Dim sql As String =
        "SELECT 
     pt.Idpaiement       AS IdPaiement,
@@ -55,7 +54,7 @@ JOIN Admission a
 JOIN Ecole ec
     ON ec.IdEcole = a.IdEcole
    AND IFNULL(ec.is_deleted,0) = 0
-LEFT JOIN Paiement pt
+JOIN Paiement pt
     ON pt.IdEleve = a.IdEleve
    AND pt.IdEcole = a.IdEcole
    AND pt.IdPromotion = a.IdPromotion
@@ -154,7 +153,7 @@ JOIN Admission a
 JOIN Ecole ec
     ON ec.IdEcole = a.IdEcole
    AND IFNULL(ec.is_deleted,0) = 0
-LEFT JOIN Paiement pt
+JOIN Paiement pt
     ON pt.IdEleve = a.IdEleve
    AND pt.IdEcole = a.IdEcole
    AND pt.IdPromotion = a.IdPromotion
@@ -239,6 +238,7 @@ ORDER BY pt.Date_, pt.IdEleve, pt.Idpaiement;
             Using adapter As New SQLiteDataAdapter(cmd)
                 adapter.Fill(dt)
             End Using
+            CommandClass_.con.Close()
         End Using
 
         Return dt
