@@ -495,6 +495,12 @@ ORDER BY a.IdEleve, NomEleve;
        AND e.Annee_scolaire = @An_sc
        AND e.IdEcole = @IdEcole
        AND IFNULL(p.is_deleted,0) = 0
+    JOIN Admission a
+        ON a.IdEleve = e.IdEleve
+       AND a.Cycle = @Cycle
+       AND a.Annee_scolaire = e.Annee_scolaire
+       AND a.IdPromotion = e.IdPromotion
+       AND IFNULL(a.is_deleted,0) = 0
     WHERE IFNULL(e.is_deleted,0) = 0
 )
 SELECT 
@@ -530,6 +536,7 @@ JOIN Admission a
         AND a.Cycle=@Cycle
         AND a.Annee_scolaire=e.Annee_scolaire
         AND a.IdPromotion = e.IdPromotion
+        AND IFNULL(a.is_deleted,0) = 0
     
    
 JOIN Ecole ec
@@ -588,9 +595,8 @@ ORDER BY e.IdEleve, NomEleve;
         End With
 
         Dim query As String
-        ' Admission is an inner join, but Paiement is a LEFT JOIN limited to the given day. A
-        ' pupil admitted in that class with no payment that day still gives one row, with empty
-        ' payment columns.
+        ' Admission and Paiement are inner joins, Paiement limited to the given day. A pupil
+        ' admitted in that class with no payment that day gives no row.
         query =
         "SELECT 
     pt.Idpaiement       AS IdPaiement,
@@ -627,7 +633,7 @@ JOIN Admission a
 JOIN Ecole ec
     ON ec.IdEcole = a.IdEcole
    AND IFNULL(ec.is_deleted,0) = 0
-LEFT JOIN Paiement pt
+JOIN Paiement pt
     ON pt.IdEleve = a.IdEleve
    AND pt.IdEcole = a.IdEcole
    AND pt.IdPromotion = a.IdPromotion
