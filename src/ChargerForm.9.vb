@@ -23,7 +23,7 @@ Partial Module ChargerForm
                 End Using
             End Using
         Catch ex As Exception
-            MsgBox("Erreur : " & ex.Message, vbAbortRetryIgnore Or vbYesNo Or vbInformation, "Erreur")
+            MsgBox("Erreur : " & ex.Message, vbInformation, "Erreur")
         Finally
         End Try
 
@@ -48,7 +48,7 @@ Partial Module ChargerForm
                 End Using
             End Using
         Catch ex As Exception
-            MsgBox("Erreur : " & ex.Message, vbAbortRetryIgnore Or vbYesNo Or vbInformation, "Erreur")
+            MsgBox("Erreur : " & ex.Message, vbInformation, "Erreur")
         Finally
         End Try
     End Sub
@@ -67,7 +67,7 @@ Partial Module ChargerForm
                 End Using
             End Using
         Catch ex As Exception
-            MsgBox("Erreur : " & ex.Message, vbAbortRetryIgnore Or vbYesNo Or vbInformation, "Erreur")
+            MsgBox("Erreur : " & ex.Message, vbInformation, "Erreur")
         Finally
         End Try
     End Sub
@@ -89,7 +89,7 @@ Partial Module ChargerForm
                 End Using
             End Using
         Catch ex As Exception
-            MsgBox("Erreur : " & ex.Message, vbAbortRetryIgnore Or vbYesNo Or vbInformation, "Erreur")
+            MsgBox("Erreur : " & ex.Message, vbInformation, "Erreur")
         Finally
         End Try
     End Sub
@@ -113,7 +113,7 @@ Partial Module ChargerForm
                 End Using
             End Using
         Catch ex As Exception
-            MsgBox("Erreur : " & ex.Message, vbAbortRetryIgnore Or vbYesNo Or vbInformation, "Erreur")
+            MsgBox("Erreur : " & ex.Message, vbInformation, "Erreur")
         Finally
         End Try
     End Sub
@@ -135,7 +135,7 @@ Partial Module ChargerForm
                 End Using
             End Using
         Catch ex As Exception
-            MsgBox("Erreur : " & ex.Message, vbAbortRetryIgnore Or vbYesNo Or vbInformation, "Erreur")
+            MsgBox("Erreur : " & ex.Message, vbInformation, "Erreur")
         Finally
         End Try
     End Sub
@@ -243,7 +243,7 @@ Partial Module ChargerForm
                     ms.Write(image_dim, 0, image_dim.Length)
                     img1 = Image.FromStream(ms, True)
                     ' Add the image to the ImageList.
-                    image_list.Images.Add(Image.FromStream(ms, True))
+                    image_list.Images.Add(img1)
                 Catch ex As Exception
                     ' The fallback keeps the image count equal to the row count, so later items
                     ' still point at their own picture.
@@ -289,7 +289,7 @@ Partial Module ChargerForm
                 End Using
             End Using
         Catch ex As Exception
-            MsgBox("Erreur : " & ex.Message, vbAbortRetryIgnore Or vbYesNo Or vbInformation, "Erreur")
+            MsgBox("Erreur : " & ex.Message, vbInformation, "Erreur")
         Finally
         End Try
     End Sub
@@ -321,7 +321,7 @@ Partial Module ChargerForm
                 End Using
             End Using
         Catch ex As Exception
-            MsgBox("Erreur : " & ex.Message, vbAbortRetryIgnore Or vbYesNo Or vbInformation, "Erreur")
+            MsgBox("Erreur : " & ex.Message, vbInformation, "Erreur")
         Finally
         End Try
     End Sub
@@ -355,7 +355,7 @@ Partial Module ChargerForm
             End If
 
         Catch ex As Exception
-            MsgBox("Erreur : " & ex.Message, vbAbortRetryIgnore Or vbYesNo Or vbInformation, "Erreur")
+            MsgBox("Erreur : " & ex.Message, vbInformation, "Erreur")
         Finally
         End Try
     End Sub
@@ -478,7 +478,7 @@ Partial Module ChargerForm
         cc.Connect()
         ' SQLite lets the WHERE clause use the NomComplet alias. The match is exact, so the
         ' spacing must equal the autocomplete text.
-        Dim sqlQuery As String = "SELECT idEleve, Nom, Postnom, Prenom,nom || ' ' || postnom || ' ' || prenom AS NomComplet FROM eleve 
+        Dim sqlQuery As String = "SELECT idEleve, Nom, Postnom, Prenom,nom || ' ' || IFNULL(postnom, '') || ' ' || prenom AS NomComplet FROM eleve 
                                         WHERE NomComplet=@NomComplet
                                                    "
 
