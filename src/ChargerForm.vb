@@ -80,7 +80,9 @@ Partial Module ChargerForm
             sqlCmd.Parameters.AddWithValue("@IdEcole", ecole)
             sqlCmd.Parameters.AddWithValue("@Idpromotion", promotion)
             sqlCmd.Connection = con
+            Using sqlCmd
             sdr = sqlCmd.ExecuteReader
+            Using sdr
             While sdr.Read()
 
                 ' The name parts are joined with four and then three spaces. This differs from the
@@ -90,6 +92,8 @@ Partial Module ChargerForm
 
             End While
             sdr.Close()
+            End Using
+            End Using
         Catch ex As Exception
             MsgBox("Erreur : " & ex.Message, vbCritical, "Erreur")
         End Try
@@ -119,7 +123,9 @@ Partial Module ChargerForm
             ' this runs.
             sqlCmd.Parameters.AddWithValue("@cycle", Form1.Lab_Cycle.Text)
             sqlCmd.Connection = con
+            Using sqlCmd
             sdr = sqlCmd.ExecuteReader
+            Using sdr
             While sdr.Read()
 
                 ' Ajoutez une ligne avec les données requises
@@ -134,6 +140,8 @@ Partial Module ChargerForm
 
             End While
             sdr.Close()
+            End Using
+            End Using
         Catch ex As Exception
             MsgBox("Erreur : " & ex.Message, vbCritical, "Erreur")
         End Try
@@ -161,7 +169,9 @@ Partial Module ChargerForm
             sqlCmd.Parameters.AddWithValue("@NomComplet", NomComplet)
             sqlCmd.Parameters.AddWithValue("@cycle", Form1.Lab_Cycle.Text)
             sqlCmd.Connection = con
+            Using sqlCmd
             sdr = sqlCmd.ExecuteReader
+            Using sdr
             While sdr.Read()
 
                 ' Ajoutez une ligne avec les données requises
@@ -176,6 +186,8 @@ Partial Module ChargerForm
 
             End While
             sdr.Close()
+            End Using
+            End Using
         Catch ex As Exception
             MsgBox("Erreur : " & ex.Message, vbCritical, "Erreur")
         End Try
@@ -202,7 +214,9 @@ Partial Module ChargerForm
             sqlCmd.Parameters.AddWithValue("@IdEcole", ecole)
             sqlCmd.Parameters.AddWithValue("@cycle", Form1.Lab_Cycle.Text)
             sqlCmd.Connection = con
+            Using sqlCmd
             sdr = sqlCmd.ExecuteReader
+            Using sdr
             While sdr.Read()
 
                 ' Ajoutez une ligne avec les données requises
@@ -217,6 +231,8 @@ Partial Module ChargerForm
 
             End While
             sdr.Close()
+            End Using
+            End Using
         Catch ex As Exception
             MsgBox("Erreur : " & ex.Message, vbCritical, "Erreur")
         End Try
@@ -251,7 +267,9 @@ Partial Module ChargerForm
             ' case only for ASCII letters.
             sqlCmd.Parameters.AddWithValue("@NomComplet", "%" & NomComplet & "%")
             sqlCmd.Connection = con
+            Using sqlCmd
             sdr = sqlCmd.ExecuteReader
+            Using sdr
             While sdr.Read()
 
                 ' Column order is payment id first, then pupil id, name, description, amount and
@@ -260,6 +278,8 @@ Partial Module ChargerForm
 
             End While
             sdr.Close()
+            End Using
+            End Using
         Catch ex As Exception
             MsgBox("Erreur : " & ex.Message, vbCritical, "Erreur")
         End Try
@@ -402,7 +422,7 @@ Partial Module ChargerForm
     "
         c.Items.Clear()
 
-        ' Errors inside this block are swallowed. The combo then keeps whatever rows were read
+        ' Errors inside this block are shown to the user. The combo then keeps whatever rows were read
         ' before the failure, and the returned list matches it. A failure in cc.Connect above is
         ' outside the Try and reaches the caller.
         Try
@@ -419,6 +439,7 @@ Partial Module ChargerForm
                 End Using
             End Using
         Catch ex As Exception
+            MsgBox("Erreur : " & ex.Message, vbCritical, "Erreur")
         End Try
 
         Return elevesList
