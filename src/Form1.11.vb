@@ -322,7 +322,7 @@ Partial Public Class Form1
 
                     ' A 32bpp ARGB bitmap is needed to hold per-pixel alpha, and PNG keeps that
                     ' alpha when saved.
-                    Dim bmpFinal As New Bitmap(bmp.Width, bmp.Height, PixelFormat.Format32bppArgb)
+                    Using bmpFinal As New Bitmap(bmp.Width, bmp.Height, PixelFormat.Format32bppArgb)
 
                     ' Paramètres géométriques
                     Dim centerX As Single = bmp.Width / 2.0F
@@ -381,6 +381,7 @@ Partial Public Class Form1
                     Using msOut As New MemoryStream()
                         bmpFinal.Save(msOut, ImageFormat.Png)
                         Return msOut.ToArray()
+                    End Using
                     End Using
                 End Using
             End Using
@@ -447,7 +448,9 @@ Partial Public Class Form1
                             Dim photoBytes As Byte() = CType(EleveEncours.Photo, Byte())
                             If photoBytes.Length > 0 Then
                                 Using ms As New MemoryStream(photoBytes)
-                                    picPhoto.Image = Image.FromStream(ms)
+                                    Using img As Image = Image.FromStream(ms)
+                                        picPhoto.Image = New Bitmap(img)
+                                    End Using
                                 End Using
                             Else
                                 picPhoto.Image = My.Resources.graduating_student
@@ -506,6 +509,7 @@ Partial Public Class Form1
 
                 resetTimer.Stop()
                 resetTimer1.Interval = 2000
+                RemoveHandler resetTimer1.Tick, AddressOf ResetControlBackColor1
                 AddHandler resetTimer1.Tick, AddressOf ResetControlBackColor1
                 VerificationControl1.Active = False
                 VerificationControl2.Active = False
@@ -616,7 +620,9 @@ Partial Public Class Form1
                     Dim photoBytes As Byte() = CType(EleveEncours.Photo, Byte())
                     If photoBytes.Length > 0 Then
                         Using ms As New MemoryStream(photoBytes)
-                            picPhoto.Image = Image.FromStream(ms)
+                            Using img As Image = Image.FromStream(ms)
+                                picPhoto.Image = New Bitmap(img)
+                            End Using
                         End Using
                     Else
                         picPhoto.Image = My.Resources.graduating_student
@@ -656,7 +662,7 @@ Partial Public Class Form1
             Using bmp As New Bitmap(ms)
 
                 ' Création du support en format 32bpp pour gérer la transparence (ARGB)
-                Dim filigrane As New Bitmap(bmp.Width, bmp.Height, PixelFormat.Format32bppArgb)
+                Using filigrane As New Bitmap(bmp.Width, bmp.Height, PixelFormat.Format32bppArgb)
 
                 ' Calcul du centre et des rayons pour le dégradé
                 Dim centerX As Single = bmp.Width / 2.0F
@@ -710,6 +716,7 @@ Partial Public Class Form1
                 Using msOut As New MemoryStream()
                     filigrane.Save(msOut, ImageFormat.Png)
                     Return msOut.ToArray()
+                End Using
                 End Using
             End Using
         End Using
