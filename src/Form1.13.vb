@@ -89,7 +89,9 @@ Partial Public Class Form1
                             Dim bytes = agentEnCours.Photo
                             If bytes.Length > 0 Then
                                 Using ms As New MemoryStream(bytes)
-                                    Photo_agent_C.Image = System.Drawing.Image.FromStream(ms)
+                                    Using img As System.Drawing.Image = System.Drawing.Image.FromStream(ms)
+                                        Photo_agent_C.Image = New Bitmap(img)
+                                    End Using
                                 End Using
                             Else
                                 Photo_agent_C.Image = My.Resources._6 ' Image par défaut
@@ -186,6 +188,7 @@ Partial Public Class Form1
                 ' This interval is what sets the 2-second colour reset used by
                 ' VerificationControl6_OnComplete.
                 resetTimer1.Interval = 2000
+                RemoveHandler resetTimer1.Tick, AddressOf ResetControlBackColor1
                 AddHandler resetTimer1.Tick, AddressOf ResetControlBackColor1
                 VerificationControl1.Active = False
                 VerificationControl2.Active = False
@@ -287,7 +290,7 @@ Partial Public Class Form1
         Try
             ' Vérifier que les données sont présentes
             If cmbTypeAlerte.Text = "" Then
-                MsgBox("Veuillez selectionner une categorie dans la zone precise ", vbAbortRetryIgnore Or vbYesNo, "Avertissement")
+                MsgBox("Veuillez selectionner une categorie dans la zone precise ", vbExclamation, "Avertissement")
                 Exit Sub
             End If
 
@@ -559,6 +562,10 @@ Partial Public Class Form1
     ''' previewed, then synced.
     ''' </summary>
     Private Sub BtnGenererCarte_agent_Click(sender As Object, e As EventArgs) Handles BtnGenererCarte_agent.Click
+        If agentEnCours Is Nothing Then
+            MsgBox("Veuillez d'abord identifier ou charger un agent.", vbExclamation, "Avertissement")
+            Exit Sub
+        End If
         EnregistrerNouvelleCarteRFID_agent(agentEnCours.IdAgent, txtRfid_Agent.Text)
         ChargerApercuCarteAgent(agentEnCours)
         Dim srv As New SyncManager()
