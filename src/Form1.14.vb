@@ -105,12 +105,15 @@ Partial Public Class Form1
                     End If
                 End Using
             End Using
-            ' Any exception above skips these lines, so the pictures stay clickable and the fields
-            ' keep whatever was already loaded.
+            ' Any exception above skips these lines; the Catch below locks the pictures and
+            ' reports the error, and the fields keep whatever was already loaded.
             PLogo.Enabled = False
             PCouverture.Enabled = False
 
         Catch ex As Exception
+            PLogo.Enabled = False
+            PCouverture.Enabled = False
+            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.Information, "Erreur")
         End Try
     End Sub
     Private Function ChargerImageDepuisBLOB(dbValue As Object, imageParDefaut As Image) As Image
