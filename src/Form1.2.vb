@@ -112,8 +112,8 @@ Partial Public Class Form1
 
 
     ''' <summary>
-    ''' The designer label lblMessage is shown 5 px under the box for 2.5 s and then removed from
-    ''' the form and disposed.
+    ''' The designer label lblMessage is shown 5 px under the box for 2.5 s and then hidden, so it
+    ''' can be shown again on a later call.
     ''' </summary>
     Public Sub AfficherMessageAucunResultat(textbox As Guna2TextBox, message As String)
         Try
@@ -143,8 +143,7 @@ Partial Public Class Form1
 
                                           ' Nettoyage du contrôle
                                           If Me.Controls.Contains(lblMessage) Then
-                                              Me.Controls.Remove(lblMessage)
-                                              lblMessage.Dispose()
+                                              lblMessage.Visible = False
                                           End If
 
                                           ' Nettoyage du timer
@@ -186,7 +185,9 @@ Partial Public Class Form1
             ' Affichage de la photo
             If eleve.photo IsNot Nothing AndAlso eleve.photo.Length > 0 Then
                 Using ms As New MemoryStream(eleve.photo)
-                    PhotoE_Ad.Image = Image.FromStream(ms)
+                    Using img As Image = Image.FromStream(ms)
+                        PhotoE_Ad.Image = New Bitmap(img)
+                    End Using
                 End Using
             Else
                 PhotoE_Ad.Image = My.Resources.image__2_
@@ -396,6 +397,12 @@ Partial Public Class Form1
         Dim IdPromo = chercherIdpromotion(coPromotionCotation.Text, lab_IdEcole.Text)
         Dim compteur As Integer = 0
 
+        Dim ponCours As Double
+        If Not Double.TryParse(txtponderation_cours.Text.Replace(",", "."), Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture, ponCours) Then
+            MsgBox("Veuillez definir une pondération valide dans le champs correspondant", vbExclamation, "Information")
+            Exit Sub
+        End If
+
         For Each row As DataGridViewRow In dtgv_cotation.Rows
 
 
@@ -404,8 +411,8 @@ Partial Public Class Form1
             ' Rows where either mark is not numeric are skipped and not counted, so a partly
             ' filled grid saves only its complete rows.
             If IsNumeric(row.Cells(2).Value) AndAlso IsNumeric(row.Cells(3).Value) Then
-                ' CDbl on an empty or non-numeric weight throws here, and this handler has no Try.
-                cc.Cotation(row.Cells(0).Value.ToString(), coCours_cot.Text, IdPromo, lab_IdEcole.Text, Lab_annee.Text, Lab_idUtilisateur.Text, SafeToDouble(row.Cells(2).Value), SafeToDouble(row.Cells(3).Value), CDbl(txtponderation_cours.Text), coperiode_cotation.Text)
+                ' The weight parsed before the loop is used for every row.
+                cc.Cotation(row.Cells(0).Value.ToString(), coCours_cot.Text, IdPromo, lab_IdEcole.Text, Lab_annee.Text, Lab_idUtilisateur.Text, SafeToDouble(row.Cells(2).Value), SafeToDouble(row.Cells(3).Value), ponCours, coperiode_cotation.Text)
                 compteur += 1
             End If
         Next
@@ -555,9 +562,9 @@ Partial Public Class Form1
             Lab_Pon_Ex.Text = ""
 
             Dim pon As Double = 0 ' on teste si la pondération est bien saisie avec la virgule ou avec le point
-            ' Turning "." into "," lets "2.5" parse when the current culture uses a decimal comma.
+            ' Turning "," into "." and parsing with the invariant culture lets "2,5" and "2.5" both parse.
             ' If parsing fails, the maximum label stays blank and the save button is unchanged.
-            If Double.TryParse(txtponderation_cours.Text.Replace(".", ","), pon) Then
+            If Double.TryParse(txtponderation_cours.Text.Replace(",", "."), Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture, pon) Then
                 CalculerMaxPeriode(coperiode_cotation.Text, pon, Lab_Pon_Ex)
                 Guna2GradientButton3.Enabled = True
             End If
