@@ -230,7 +230,7 @@ Partial Public Class Form1
                 cc.trace(Lab_idUtilisateur.Text, Lab_nom_user.Text, "DECONNEXION AU SYSTEME ", Now.ToShortTimeString(), Now.ToString("yyyy-MM-dd"), lab_IdEcole.Text, Lab_Cycle.Text)
                 Lab_nom_user.Text = ""
                 Lab_profile.Text = ""
-                Lab_nom_user.Text = ""
+                Lab_idUtilisateur.Text = ""
                 lab_IdEcole.Text = ""
             End If
 
@@ -442,7 +442,9 @@ Partial Public Class Form1
                                 ' A NULL or empty photo blob shows the default picture.
                                 If imgBytes IsNot Nothing AndAlso imgBytes.Length > 0 Then
                                     Using ms As New MemoryStream(imgBytes)
-                                        PhotoE_Ad.Image = System.Drawing.Image.FromStream(ms)
+                                        Using img As System.Drawing.Image = System.Drawing.Image.FromStream(ms)
+                                            PhotoE_Ad.Image = New System.Drawing.Bitmap(img)
+                                        End Using
                                     End Using
                                 Else
                                     PhotoE_Ad.Image = My.Resources.image__2_
