@@ -38,6 +38,7 @@ Partial Public Class Form1
                 AddHandler VerificationControl3.OnComplete, AddressOf VerificationControl3_OnComplete
                 resetTimer.Stop() 'desactivons l'autre timer
                 resetTimer1.Interval = 2000
+                RemoveHandler resetTimer1.Tick, AddressOf ResetControlBackColor1
                 AddHandler resetTimer1.Tick, AddressOf ResetControlBackColor1
                 VerificationControl1.Active = False
                 VerificationControl2.Active = False
@@ -180,7 +181,7 @@ Partial Public Class Form1
                  .Alignment = StringAlignment.Near,
               .LineAlignment = StringAlignment.Center
                   }
-            Dim fBrush As Brush = New SolidBrush(e.CellStyle.ForeColor)
+            Using fBrush As Brush = New SolidBrush(e.CellStyle.ForeColor)
 
             Dim x As Single = e.CellBounds.X + 12
             Dim y As Single = e.CellBounds.Y + (e.CellBounds.Height - font.Height) / 2
@@ -236,6 +237,7 @@ Partial Public Class Form1
 
                 remaining = remaining.Substring(minIndex + matchedKey.Length)
             End While
+            End Using
 
             e.Paint(e.CellBounds, DataGridViewPaintParts.Border)
 
@@ -668,6 +670,7 @@ Partial Public Class Form1
 
         Try
             Dim defaultFont As New Font(rtb.Font, FontStyle.Regular)
+            Dim underlineFont As New Font(rtb.Font, FontStyle.Underline)
 
             ' Each pass first resets all text to black regular, so a word corrected since the last
             ' pass loses its red underline.
@@ -682,7 +685,7 @@ Partial Public Class Form1
                 If Not IsWordCorrect(word) Then
                     rtb.Select(m.Index, m.Length)
                     rtb.SelectionColor = Color.Red
-                    rtb.SelectionFont = New Font(rtb.Font, FontStyle.Underline)
+                    rtb.SelectionFont = underlineFont
                 End If
             Next
 
