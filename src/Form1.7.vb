@@ -110,9 +110,9 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Replaces length characters at index, then puts back the user's earlier selection. The
-    ''' restored selection uses the offsets from before the replacement and is not shifted.
-    ''' Replacing a 5-letter word at 10 with 7 letters leaves a caret at 20 where it was, now two
-    ''' characters before the text it used to follow.
+    ''' restored selection is shifted by the change in length when it lies after the replaced word.
+    ''' Replacing a 5-letter word at 10 with 7 letters moves a caret at 20 to 22, so it still
+    ''' follows the same text.
     ''' </summary>
     Private Sub ReplaceWordAt(index As Integer, length As Integer, replacement As String)
         Dim rtb As RichTextBox = txtMessage
@@ -132,6 +132,11 @@ Partial Public Class Form1
 
             ' Remplacer le texte sélectionné
             rtb.SelectedText = replacement
+
+            ' Décaler la sélection si elle se trouve après le mot remplacé
+            If currentSelectionStart >= index + length Then
+                currentSelectionStart += replacement.Length - length
+            End If
         Finally
             ' Restaurer la position du curseur et la longueur de la sélection
             rtb.Select(currentSelectionStart, currentSelectionLength)
@@ -385,7 +390,9 @@ Partial Public Class Form1
 
                                         ' Charger l'image depuis un flux mémoire
                                         Using ms As New MemoryStream(imageData)
-                                            FrmDetails_Eleves.PhotoE_.Image = Image.FromStream(ms)
+                                            Using img As Image = Image.FromStream(ms)
+                                                FrmDetails_Eleves.PhotoE_.Image = New Bitmap(img)
+                                            End Using
                                         End Using
                                     Else
                                         FrmDetails_Eleves.PhotoE_.Image = My.Resources.graduating_student
@@ -574,10 +581,12 @@ Partial Public Class Form1
         Try
             If check_photo_user.Checked = True Then
                 stream = New FileStream(OpenFileDialog2.FileName, FileMode.Open, FileAccess.Read)
-                binaryReader = New BinaryReader(stream)
-                ' ReadBytes takes an Integer, so a file longer than Integer.MaxValue bytes fails
-                ' the conversion.
-                imgs_user = binaryReader.ReadBytes(Int(stream.Length))
+                Using stream
+                    binaryReader = New BinaryReader(stream)
+                    ' ReadBytes takes an Integer, so a file longer than Integer.MaxValue bytes fails
+                    ' the conversion.
+                    imgs_user = binaryReader.ReadBytes(Int(stream.Length))
+                End Using
 
             Else
                 Dim ms As New IO.MemoryStream
@@ -588,7 +597,7 @@ Partial Public Class Form1
         Catch ex As Exception
             ' On failure imgs_user keeps whatever value it already had, and the caller goes on to
             ' save anyway.
-            MsgBox("Erreur : " & ex.Message, vbInformation Or vbYesNo Or vbAbortRetryIgnore, "Erreur")
+            MsgBox("Erreur : " & ex.Message, vbInformation, "Erreur")
         End Try
     End Sub
     Private Sub btnValide_shop_Click(sender As Object, e As EventArgs) Handles btnValide_shop.Click
