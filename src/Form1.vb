@@ -195,13 +195,13 @@ Partial Public Class Form1
             Me.Location = newpoint
         ElseIf e.Button = MouseButtons.Right Then
             newpoint = Control.MousePosition
-            newpoint.Y += y
-            newpoint.X += x
+            newpoint.Y -= y
+            newpoint.X -= x
             Me.Location = newpoint
         ElseIf e.Button = MouseButtons.Middle Then
             newpoint = Control.MousePosition
-            newpoint.Y = y
-            newpoint.X = x
+            newpoint.Y -= y
+            newpoint.X -= x
             Me.Location = newpoint
         End If
     End Sub
@@ -489,7 +489,9 @@ Partial Public Class Form1
                             Dim photoBytes = TryCast(dr("Photo"), Byte())
                             If photoBytes IsNot Nothing AndAlso photoBytes.Length > 0 Then
                                 Using ms As New MemoryStream(photoBytes)
-                                    photo.Image = Image.FromStream(ms)
+                                    Using img As Image = Image.FromStream(ms)
+                                        photo.Image = New Bitmap(img)
+                                    End Using
                                 End Using
                             Else
                                 photo.Image = My.Resources.image__2_
@@ -503,7 +505,9 @@ Partial Public Class Form1
                             Dim qrbyte = TryCast(dr("Qrcode"), Byte())
                             If qrbyte IsNot Nothing AndAlso qrbyte.Length > 0 Then
                                 Using ms As New MemoryStream(qrbyte)
-                                    Pic_QR_E.Image = Image.FromStream(ms)
+                                    Using img As Image = Image.FromStream(ms)
+                                        Pic_QR_E.Image = New Bitmap(img)
+                                    End Using
                                 End Using
                             Else
                                 Pic_QR_E.Image = Nothing
@@ -678,7 +682,12 @@ Partial Public Class Form1
         If etatCamera = "EnCours" Then
             ' The frame is cloned because the video source owns the bitmap passed in the event.
             ' Frames are shown only while etatCamera is "EnCours".
-            photo.Image = CType(eventArgs.Frame.Clone(), Bitmap)
+            Dim frame As Bitmap = CType(eventArgs.Frame.Clone(), Bitmap)
+            photo.BeginInvoke(New MethodInvoker(Sub()
+                                                    Dim oldImage As Image = photo.Image
+                                                    photo.Image = frame
+                                                    If oldImage IsNot Nothing Then oldImage.Dispose()
+                                                End Sub))
         End If
 
     End Sub
