@@ -49,7 +49,7 @@ Public Class FrmChoix_Ecole
                 Verifier_les_Identifiants(Form1.lab_IdEcole, Form1.lab_nom_Ecole, Form1.Lab_Cycle, Cycle, Nom_Ecole)
             End If
         Catch ex As Exception
-            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.Information Or MsgBoxStyle.YesNo Or MsgBoxStyle.AbortRetryIgnore, "Erreur")
+            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.Information, "Erreur")
         End Try
     End Sub
 
