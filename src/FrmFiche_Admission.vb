@@ -1,6 +1,7 @@
 Imports Guna.UI2.WinForms
 Public Class FrmFiche_Admission
     Private Sub FrmFiche_Admission_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.KeyPreview = True
         Autocomplete_Eleve_Finance(txtRechercher)
 
         ' An empty label or its designer default text means no admission is selected, so no letter
@@ -73,6 +74,7 @@ Public Class FrmFiche_Admission
     ''' </summary>
     Private Async Sub FrmFiche_Admission_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         If e.Control AndAlso e.KeyCode = Keys.X Then
+            e.SuppressKeyPress = True
             Dim panelChargementFrm As New Guna2Panel
             Dim progress As New Guna2ProgressIndicator
             Try
@@ -102,7 +104,6 @@ Public Class FrmFiche_Admission
                 End If
                 Me.Close()
             End Try
-            e.Handled = True
         End If
 
     End Sub
