@@ -40,6 +40,7 @@ Public Class FrmFp_User
     End Sub
 
     Private Sub FrmFp_User_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.KeyPreview = True
         ' Stops the other verification controls so they do not compete for the reader; this form
         ' never reactivates them.
         Form1.VerificationControl1.Active = False
@@ -52,6 +53,7 @@ Public Class FrmFp_User
 
     Private Async Sub FrmFp_User_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         If e.Control AndAlso e.KeyCode = Keys.X Then
+            e.Handled = True   ' empêche tout bip ou traitement interne
             Dim Panelchildreen As New Guna.UI2.WinForms.Guna2Panel
             Dim Carrechagement As New Guna.UI2.WinForms.Guna2ProgressIndicator
             Try
@@ -94,8 +96,6 @@ Public Class FrmFp_User
                 Form1.btnAjouter_fp_user_beltarix.Checked = False
                 Me.Close()
             End Try
-
-            e.Handled = True   ' empêche tout bip ou traitement interne
         End If
     End Sub
 
