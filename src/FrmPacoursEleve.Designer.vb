@@ -181,6 +181,7 @@ Partial Class FrmPacoursEleve
         Me.Controls.Add(Me.dtgv_eleve)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.KeyPreview = True
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.Name = "FrmPacoursEleve"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen

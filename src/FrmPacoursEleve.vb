@@ -49,6 +49,7 @@ Public Class FrmPacoursEleve
 
     Private Async Sub FrmPacoursEleve_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
         If e.Control AndAlso e.KeyCode = Keys.X Then
+            e.Handled = True ' Empêcher le son du clavier
             Dim panel As New Guna.UI2.WinForms.Guna2Panel
             Dim indicator As New Guna.UI2.WinForms.Guna2ProgressIndicator
             Try
@@ -84,7 +85,6 @@ Public Class FrmPacoursEleve
                 End If
                 Me.Close()
             End Try
-            e.Handled = True ' Empêcher le son du clavier
 
         End If
     End Sub
