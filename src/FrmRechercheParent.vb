@@ -30,8 +30,8 @@ Public Class FrmRechercheParent
             End If
 
             Using cmd As New SQLiteCommand(query, CommandClass_.con)
-                cmd.Parameters.AddWithValue("@nom", "%" & nom.Trim() & "%")
-                cmd.Parameters.AddWithValue("@pnom", "%" & postnom.Trim() & "%")
+                cmd.Parameters.AddWithValue("@nom", If(String.IsNullOrEmpty(nom), CObj(DBNull.Value), CObj("%" & nom.Trim() & "%")))
+                cmd.Parameters.AddWithValue("@pnom", If(String.IsNullOrEmpty(postnom), CObj(DBNull.Value), CObj("%" & postnom.Trim() & "%")))
 
                 Dim dt As New DataTable()
                 Dim adapter As New SQLiteDataAdapter(cmd)
@@ -140,8 +140,8 @@ Public Class FrmRechercheParent
         ' RowIndex is -1 for a header click, which carries no parent.
         If e.RowIndex >= 0 Then
             ' SelectedParentID is set before DialogResult, so it is already filled when a modal
-            ' ShowDialog returns OK.
-            SelectedParentID = dgvParents.Rows(e.RowIndex).Cells("idparent").Value.ToString()
+            ' ShowDialog returns OK. A child's row stands for the parent whose children are shown.
+            SelectedParentID = If(sender Is dgvParents, dgvParents.Rows(e.RowIndex), dgvParents.CurrentRow).Cells("idparent").Value.ToString()
             Me.DialogResult = DialogResult.OK
             Me.Close()
         End If
