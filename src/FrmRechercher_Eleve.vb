@@ -10,6 +10,7 @@ Public Class FrmRechercher_Eleve
     Private parentForm_ As Form1
 
     Private Sub FrmRechercher_Eleve_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.KeyPreview = True
         ' Columns must stay in the order the query fills them; the double-click reads the ID from
         ' the first cell.
         ListView1.View = View.Details
@@ -68,6 +69,7 @@ Public Class FrmRechercher_Eleve
                 End Using
             End Using
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Erreur", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -151,6 +153,7 @@ Public Class FrmRechercher_Eleve
             If Form1.PanelchildreenForm.Controls.Contains(mypanelIndicator) Then
                 Form1.PanelchildreenForm.Controls.Remove(mypanelIndicator)
             End If
+            MessageBox.Show(ex.Message, "Erreur", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Me.Close()
         End Try
         Return
@@ -195,6 +198,7 @@ Public Class FrmRechercher_Eleve
     ''' </summary>
     Private Async Sub FrmRechercher_Eleve_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
         If e.Control AndAlso e.KeyCode = Keys.X Then
+            e.Handled = True
             Dim mypanelIndicator As New Guna.UI2.WinForms.Guna2Panel
             Dim myIndicator As New Guna.UI2.WinForms.Guna2ProgressIndicator
             Try
@@ -224,7 +228,6 @@ Public Class FrmRechercher_Eleve
                 End If
                 Me.Close()
             End Try
-            e.Handled = True
         End If
     End Sub
 End Class
