@@ -72,9 +72,11 @@ Public Class FrmWebcam
             If videoDevices.Count = 0 Then Exit Sub
 
             ' The last enumerated device is the one used.
-            videoSource = New VideoCaptureDevice(videoDevices(videoDevices.Count - 1).MonikerString)
-            AddHandler videoSource.NewFrame, AddressOf Video_NewFrame
-            videoSource.Start()
+            If videoSource Is Nothing OrElse Not videoSource.IsRunning Then
+                videoSource = New VideoCaptureDevice(videoDevices(videoDevices.Count - 1).MonikerString)
+                AddHandler videoSource.NewFrame, AddressOf Video_NewFrame
+                videoSource.Start()
+            End If
             etatCamera = "EnCours"
             btnWebcam.Image = My.Resources.capture
 
@@ -236,16 +238,17 @@ Public Class FrmWebcam
             ' NewFrame runs on the capture thread, and the PictureBox may only be changed on the
             ' UI thread.
             If photo.InvokeRequired Then
-                photo.Invoke(Sub()
+                photo.BeginInvoke(Sub()
                                  photo.Image?.Dispose()
                                  photo.Image = ResizeAndCrop(bmp, photo.Width, photo.Height)
+                                 bmp.Dispose()
                              End Sub)
             Else
                 photo.Image?.Dispose()
                 photo.Image = ResizeAndCrop(bmp, photo.Width, photo.Height)
+                bmp.Dispose() ' Ne PAS disposer photo.Image ici, seulement le bitmap temporaire
             End If
 
-            bmp.Dispose() ' Ne PAS disposer photo.Image ici, seulement le bitmap temporaire
             frame.Dispose()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "erreur")
