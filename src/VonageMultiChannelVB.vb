@@ -30,14 +30,14 @@ Module VonageMultiChannelVB
             Dim smtpPass As String = My.Settings.SmtpPass ' ← mot de passe de la boîte
             ' ===================================
 
-            Dim smtp As New SmtpClient(smtpHost)
+            Using smtp As New SmtpClient(smtpHost)
             smtp.Port = smtpPort
             ' With port 587, EnableSsl upgrades the connection through STARTTLS.
             smtp.EnableSsl = My.Settings.SmtpSsl
 
             smtp.Credentials = New NetworkCredential(smtpUser, smtpPass)
 
-            Dim message As New MailMessage()
+            Using message As New MailMessage()
             message.From = New MailAddress(emailFrom, "Scolaris")
             ' An empty or malformed address throws here, so nothing is sent and the error goes to
             ' the message box.
@@ -47,6 +47,8 @@ Module VonageMultiChannelVB
             message.IsBodyHtml = False
 
             smtp.Send(message)
+            End Using
+            End Using
 
         Catch ex As Exception
             MessageBox.Show("Erreur Email à " & toEmail & " : " & ex.Message, "Erreur SMTP", MessageBoxButtons.OK, MessageBoxIcon.Error)
