@@ -351,6 +351,7 @@ Partial Public Class Form1
 
                 resetTimer.Interval = 2000 ' 2 secondes
 
+                RemoveHandler resetTimer.Tick, AddressOf ResetControlBackColor
                 AddHandler resetTimer.Tick, AddressOf ResetControlBackColor
 
                 VerificationControl2.Active = False
@@ -396,6 +397,7 @@ Partial Public Class Form1
 
                 resetTimer1.Interval = 2000 ' 2 secondes
 
+                RemoveHandler resetTimer1.Tick, AddressOf ResetControlBackColor1
                 AddHandler resetTimer1.Tick, AddressOf ResetControlBackColor1
 
                 VerificationControl1.Active = False

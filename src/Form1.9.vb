@@ -379,6 +379,7 @@ Partial Public Class Form1
                 AddHandler VerificationControl4.OnComplete, AddressOf VerificationControl4_OnComplete
                 resetTimer1.Stop()
                 resetTimer.Interval = 2000
+                RemoveHandler resetTimer.Tick, AddressOf ResetControlBackColor
                 AddHandler resetTimer.Tick, AddressOf ResetControlBackColor
 
                 VerificationControl2.Active = False
