@@ -241,11 +241,11 @@ Partial Public Class Form1
                 Exit Sub
 
             ElseIf txtLogin_user.Text = "" Or txtpasswod_user.Text = "" Or txtNom_user.Text = "" Or txtPrenom_user.Text = "" Or coProfil_User.Text = "" Then
-                MsgBox("Veuillez remplir le champ vide", vbAbortRetryIgnore + vbCritical + vbYesNo, "Warning")
+                MsgBox("Veuillez remplir le champ vide", vbCritical, "Warning")
                 Exit Sub
 
             ElseIf txtpasswod_user.Text <> txtconfirmPW_user.Text Then
-                MsgBox("Mot de passe non conforme", vbAbortRetryIgnore + vbCritical + vbYesNo, "Warning")
+                MsgBox("Mot de passe non conforme", vbCritical, "Warning")
                 Exit Sub
 
 
@@ -362,7 +362,7 @@ Partial Public Class Form1
                 End Using
             End Using
         Catch ex As Exception
-            MsgBox("Erreur : " & ex.Message, vbAbortRetryIgnore + vbYesNo + vbInformation, "Erreur")
+            MsgBox("Erreur : " & ex.Message, vbInformation, "Erreur")
         End Try
 
     End Sub

@@ -8,10 +8,10 @@ Partial Public Class Form1
     Private Sub Guna2GradientButton39_Click(sender As Object, e As EventArgs) Handles btnValider_User_conf.Click
         Try
             If txtLogin_Config.Text = "" Or txtPw_user_conf.Text = "" Or txtNom_User_conf.Text = "" Or txtPrenom_user_conf.Text = "" Or coProfil_User_config.Text = "" Or txtRechercehe_ecole_User_conf.Text = "" Then
-                MsgBox("Veuillez remplir le champ vide", MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.YesNo Or MsgBoxStyle.Critical, "Warning")
+                MsgBox("Veuillez remplir le champ vide", MsgBoxStyle.Critical, "Warning")
             Else
                 If txtPw_user_conf.Text <> txtconfirmPW_user_conf.Text Then
-                    MsgBox("Mot de passe non conforme", MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.YesNo Or MsgBoxStyle.Critical, "Warning")
+                    MsgBox("Mot de passe non conforme", MsgBoxStyle.Critical, "Warning")
                 Else
                     serializeByte_User(photo_user_conf)
                     cc.Save_User(txtIdUser_conf.Text, txtPrenom_user_conf.Text, txtNom_User_conf.Text, coSexe_user_config.Text, txtContact_user_conf.Text, txtLogin_Config.Text, txtPw_user_conf.Text, coProfil_User_config.Text, imgs_user, txtIdEcole_User_conf.Text, Now.ToString("yyyy-MM-dd"), "actif", CoCycle.Text)
@@ -306,7 +306,7 @@ Partial Public Class Form1
                 End Using
             End If
         Catch ex As Exception
-            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Erreur")
+            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.Information, "Erreur")
 
 
         End Try
@@ -397,10 +397,10 @@ Partial Public Class Form1
                 Exit Sub
             End If
             If txtlogin_user_beltarix.Text = "" Or txtpw_user_beltarix.Text = "" Or txtNom_user_beltarix.Text = "" Or txtprenon_user_beltarix.Text = "" Or coprofil_user_beltarix.Text = "" Then
-                MsgBox("Veuillez remplir le champ vide", MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.YesNo Or MsgBoxStyle.Critical, "Warning")
+                MsgBox("Veuillez remplir le champ vide", MsgBoxStyle.Critical, "Warning")
             Else
                 If txtpw_user_beltarix.Text <> txtconfirPw_user_beltarix.Text Then
-                    MsgBox("Mot de passe non conforme", MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.YesNo Or MsgBoxStyle.Critical, "Warning")
+                    MsgBox("Mot de passe non conforme", MsgBoxStyle.Critical, "Warning")
                 Else
                     serializeByte_User(photo_user_beltarix)
                     cc.Save_User_galrotia(txtId_user_beltarix.Text, txtprenon_user_beltarix.Text, txtNom_user_beltarix.Text, coSexe_user_beltarix.Text, txtcontact_user_beltarix.Text, txtlogin_user_beltarix.Text, txtpw_user_beltarix.Text, coprofil_user_beltarix.Text, imgs_user, Now.ToString("yyyy-MM-dd"), "actif")

@@ -229,7 +229,7 @@ Partial Public Class Form1
                 End Using
             End Using
         Catch ex As Exception
-            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.AbortRetryIgnore + MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Erreur")
+            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.Information, "Erreur")
         End Try
     End Sub
     Private Sub Guna2ImageButton23_Click(sender As Object, e As EventArgs) Handles Guna2ImageButton23.Click

@@ -35,9 +35,9 @@ Public Class FrmModifier_PassWord
 
     Public Sub Valider()
         If txtNauveau_passwod_user.Text = "" Or txtconfirm_Nouveau_PW_user.Text = "" Then
-            MsgBox("Veuillez remplir le champ vide", vbInformation + vbAbortRetryIgnore + vbYesNo, "Warning")
+            MsgBox("Veuillez remplir le champ vide", vbInformation, "Warning")
         ElseIf txtNauveau_passwod_user.Text <> txtconfirm_Nouveau_PW_user.Text Then
-            MsgBox("Mot de passe non conforme", vbInformation + vbAbortRetryIgnore + vbYesNo, "Warning")
+            MsgBox("Mot de passe non conforme", vbInformation, "Warning")
 
         Else
             If check_photo_user.Checked = True Then
@@ -134,7 +134,7 @@ Public Class FrmModifier_PassWord
 
         Catch ex As Exception
             MsgBox("Erreur : " & ex.Message,
-                   MsgBoxStyle.Information + MsgBoxStyle.AbortRetryIgnore + MsgBoxStyle.YesNo,
+                   MsgBoxStyle.Information,
                    "Erreur")
         End Try
     End Sub
