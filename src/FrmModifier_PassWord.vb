@@ -41,9 +41,10 @@ Public Class FrmModifier_PassWord
 
         Else
             If check_photo_user.Checked = True Then
-                Dim FS As New FileStream(OpenFileDialog1.FileName, FileMode.Open, FileAccess.Read)
-                Dim BinR As New BinaryReader(FS)
-                imgs_user = BinR.ReadBytes(Int(FS.Length))
+                Using FS As New FileStream(OpenFileDialog1.FileName, FileMode.Open, FileAccess.Read)
+                    Dim BinR As New BinaryReader(FS)
+                    imgs_user = BinR.ReadBytes(Int(FS.Length))
+                End Using
             Else
                 Dim ms As New IO.MemoryStream()
                 Me.Photo_user.Image.Save(ms, System.Drawing.Imaging.ImageFormat.Png)
