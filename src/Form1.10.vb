@@ -86,7 +86,9 @@ Partial Public Class Form1
                                 ' another type throws and ends in the catch below.
                                 Dim imgData As Byte() = DirectCast(reader("Photo"), Byte())
                                 Using ms As New System.IO.MemoryStream(imgData)
-                                    Photo_E_Reor.Image = Image.FromStream(ms)
+                                    Using img As Image = Image.FromStream(ms)
+                                        Photo_E_Reor.Image = New Bitmap(img)
+                                    End Using
                                 End Using
                             End If
                             ' ✅ Affichage du ToolTip lié à VerificationControl4
