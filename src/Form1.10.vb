@@ -174,7 +174,6 @@ VerificationControl4.Height + 5, 3000)
             cc.annuler(Me)
             cc.Annuler_checked(Me)
             Photo_E_Reor.Image = My.Resources.graduating_student
-            Dim syncsilence As New SyncManager
             ' The change is synced at once and the lists are reloaded afterwards.
             SyncManager.SyncManuelle_instantane()
             chargement()
@@ -370,7 +369,6 @@ VerificationControl4.Height + 5, 3000)
         Try
             If CheckInternet_() = True Then
 
-                Dim sync As New SyncManager
 
                 SyncManager.SyncManuelle()
             Else

@@ -92,7 +92,6 @@ Partial Public Class Form1
             End Using
 
             ' 4. DÉCLENCHEMENT DU MOTEUR DE SYNCHRONISATION
-            Dim synchro As New SyncManager()
             ' Reached only after a successful commit. A failure here goes to the same message box
             ' even though the card is already saved.
             SyncManager.SyncManuelle_instantane()

@@ -505,7 +505,6 @@ Partial Public Class Form1
                 btn_Active_Fp.Checked = False
                 cc.annuler(T_agent)
                 cc.Enabled_false(T_agent)
-                Dim s As New SyncManager()
                 ' Sync starts only after the local transaction has committed.
                 SyncManager.SyncManuelle_instantane()
                 ' The save button stays disabled after a successful save, so the same agent is not

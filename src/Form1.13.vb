@@ -487,7 +487,6 @@ Partial Public Class Form1
                         End If
                     End If
                 Next
-                Dim srv As New SyncManager()
                 SyncManager.SyncManuelle_instantane()
                 ' Stays disabled until the promotion or period selection changes, since those
                 ' handlers turn it back on.
@@ -568,7 +567,6 @@ Partial Public Class Form1
         End If
         EnregistrerNouvelleCarteRFID_agent(agentEnCours.IdAgent, txtRfid_Agent.Text)
         ChargerApercuCarteAgent(agentEnCours)
-        Dim srv As New SyncManager()
         SyncManager.SyncManuelle_instantane()
 
 

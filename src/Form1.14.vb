@@ -78,7 +78,6 @@ Partial Public Class Form1
             afficher_Ecole_Info(lab_IdEcole.Text)
             cc.Enabled_false(InfoEcole_panel)
 
-            Dim SyncManag As New SyncManager
             ' Synchronisation runs only after the local save, so it sees the new row.
             SyncManager.SyncManuelle_instantane()
 

@@ -216,7 +216,6 @@ Partial Public Class Form1
             '-----------------------------------------------------
 
 
-            Dim sm As New SyncManager()
             ' This sync runs on the UI thread and blocks it until it returns.
             SyncManager.SyncManuelle_instantane()
             Try
@@ -287,7 +286,6 @@ Partial Public Class Form1
             If val_msg = MsgBoxResult.Yes Then
                 Me.Openchildreform(New FrmFiche_Admission())
             End If
-            Dim sm As New SyncManager()
             SyncManager.SyncManuelle_instantane()
             Try
                 ' Désactivation du curseur pour signaler que le traitement est en cours

@@ -371,7 +371,6 @@ Partial Public Class Form1
 
             cc.annuler(Me)
 
-            Dim syncMan = New SyncManager
             SyncManager.SyncManuelle_instantane()
             chargement()
 
@@ -427,7 +426,6 @@ Partial Public Class Form1
             coCours_cot.Text = Nothing
             txtponderation_cours.Text = ""
             coperiode_cotation.Text = Nothing
-            Dim SMan = New SyncManager
             SyncManager.SyncManuelle_instantane()
             ' Saving stays off until a period is chosen again, which re-enables it once the weight
             ' parses.
@@ -482,7 +480,6 @@ Partial Public Class Form1
             chargement()
             txtponderationCours_param.Clear()
 
-            Dim syncMan = New SyncManager
             SyncManager.SyncManuelle_instantane()
             btnAjoutercours.Enabled = False
 
@@ -538,7 +535,6 @@ Partial Public Class Form1
             cc.Supprimer_cours(ListBox2.SelectedItem, Idpromo, lab_IdEcole.Text)
             ' ce cours
             chargerCours_param(lab_IdEcole.Text, Idpromo, ListBox2)
-            Dim SMan = New SyncManager
             SyncManager.SyncManuelle_instantane()
             Guna2GradientButton8.Enabled = False
 

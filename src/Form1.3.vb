@@ -119,7 +119,6 @@ Partial Public Class Form1
                 End If
             Next
 
-            Dim sync As New SyncManager
             SyncManager.SyncManuelle_instantane()
 
             btnDeliberer_Secondaire.Enabled = False
@@ -183,7 +182,6 @@ Partial Public Class Form1
 
 
             Next
-            Dim sync As New SyncManager
             SyncManager.SyncManuelle_instantane()
 
             Guna2GradientButton12.Enabled = False
@@ -269,7 +267,6 @@ Partial Public Class Form1
 
             cc.annuler(Me)
 
-            Dim sync As New SyncManager
             SyncManager.SyncManuelle_instantane()
 
             ChargerForm.afficher_User(lab_IdEcole.Text, Lab_Cycle.Text, dtgv_User)

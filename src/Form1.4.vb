@@ -193,7 +193,6 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub btnValider_Acces_Click(sender As Object, e As EventArgs) Handles btnValider_Acces.Click
         valider_Acces_user()
-        Dim sync As New SyncManager
         SyncManager.SyncManuelle_instantane()
     End Sub
 
@@ -557,7 +556,6 @@ Partial Public Class Form1
             ' Refreshes the fee-type lists so the new type can be chosen at once.
             ChargerForm.Lister_Type_Frais(ListBox3, CoType_frais, CoTypefrais_F, Lab_annee.Text, lab_IdEcole.Text, Lab_Cycle.Text)
             chargement()
-            Dim sync As New SyncManager
             SyncManager.SyncManuelle_instantane()
             ' Disabled only after a successful save, so each reference is used for one fee type.
             ' After a failure the button stays enabled and the same reference can be retried.
@@ -578,7 +576,6 @@ Partial Public Class Form1
             cc.trace(Lab_idUtilisateur.Text, Lab_nom_user.Text, "création de " & cotranche_frais.Text, Now.ToShortTimeString(), Now.ToString("yyyy-MM-dd"), lab_IdEcole.Text, Lab_Cycle.Text)
             ' Same order as for fee types: trace first, then the amount conversion and the save.
             cc.Save_Param_Tranche8frais(txtRef_paiement_frais.Text, cotranche_frais.Text, id_frais, CDbl(txtMontant_Frais_.Text), Lab_annee.Text, lab_IdEcole.Text, Lab_Cycle.Text)
-            Dim sync As New SyncManager
             SyncManager.SyncManuelle_instantane()
             chargement()
             ' A new reference must be generated before another instalment can be saved.

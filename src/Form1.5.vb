@@ -129,7 +129,6 @@ Partial Public Class Form1
                     cotranche_F.Enabled = False
                     txtMontantPaye_F.Enabled = False
 
-                    Dim subject As New SyncManager()
                     Call SyncManager.SyncManuelle_instantane()
 
                     BtnValider_Paiement.Enabled = False

@@ -477,7 +477,6 @@ Partial Public Class Form1
                 dtgv__disc.Rows.Clear()
                 cc.annuler(Me)
 
-                Dim sync As New SyncManager
                 SyncManager.SyncManuelle_instantane()
                 chargement()
             End If

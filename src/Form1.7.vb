@@ -614,7 +614,6 @@ Partial Public Class Form1
             ChargerForm.afficher_Ecole_configure(dtgv_Ecole_)
             ' The lists are refreshed from the database first, then the form fields are cleared.
             cc.annuler(Me)
-            Dim sync As SyncManager = New SyncManager()
             SyncManager.SyncManuelle_instantane()
 
 

@@ -24,7 +24,6 @@ Partial Public Class Form1
                     ChargerForm.Afficher_les_Ecoles(txtnomEcole)
 
 
-                    Dim sm As New SyncManager
                     SyncManager.SyncManuelle_instantane()
 
                     btnValider_User_conf.Enabled = False
@@ -234,7 +233,6 @@ Partial Public Class Form1
                 cc.Change_statut_user("Etat", "actif", "idutilisateur", Lab_id_user_acces.Text, lab_IdEcole.Text, Lab_Cycle.Text)
 
             End If
-            Dim sm As New SyncManager
             SyncManager.SyncManuelle_instantane()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Erreur")
@@ -412,7 +410,6 @@ Partial Public Class Form1
                     photo_user_beltarix.Image = My.Resources.image__2_
                     check_photo_user.Checked = False
 
-                    Dim sm As New SyncManager
                     SyncManager.SyncManuelle_instantane()
 
                     btnValider_user_beltarix.Enabled = False
@@ -513,7 +510,6 @@ Partial Public Class Form1
 
         ChargerForm.afficher_User_beltarix_listview(ListView2)
 
-        Dim sm As New SyncManager
         SyncManager.SyncManuelle()
 
 

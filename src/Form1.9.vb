@@ -95,7 +95,7 @@ Partial Public Class Form1
     Private Sub btnValider_Acces_beltarix_Click(sender As Object, e As EventArgs) Handles btnValider_Acces_beltarix.Click
         valider_Acces_user_beltarix()
         cc.trace_Users(Lab_idUtilisateur_beltarix.Text, Lab_nom_user_beltarix.Text, "Attribution des roles à l'utilisateur " & txtNom_user_beltarix.Text & " " & txtprenon_user_beltarix.Text, Now.ToShortTimeString, Now.ToString("yyyy-MM-dd"))
-        Dim sc As New SyncManager : sc.SyncManuelle_instantane()
+        SyncManager.SyncManuelle_instantane()
     End Sub
     Public Sub seache_Acces_user_beltarix()
         ' 1. Réinitialisation des cases à cocher
@@ -169,7 +169,7 @@ Partial Public Class Form1
                 ElseIf BtnBloquer_user_beltarix.Text = "Débloquer" Then
                     cc.Change_statut_user_ino(Lab_id_user_acces_beltarix.Text, "actif")
                 End If
-                Dim sc As New SyncManager : sc.SyncManuelle_instantane()
+                SyncManager.SyncManuelle_instantane()
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Erreur")
@@ -245,7 +245,7 @@ Partial Public Class Form1
             ChargerForm.charger_Option_Section("Section", "Section", ListBox_Section_prog)
             ChargerForm.charger_Option_Section_param("Section", "Section", CoSection_progr)
             cc.annuler(Me)
-            Dim sc As New SyncManager : sc.SyncManuelle_instantane()
+            SyncManager.SyncManuelle_instantane()
             btnValider_Section.Enabled = False
         Catch ex As Exception
             MsgBox("Erreur : " & ex.Message, MsgBoxStyle.Information, "Erreur")
@@ -289,7 +289,7 @@ Partial Public Class Form1
             cc.trace_Users(Lab_idUtilisateur_beltarix.Text, Lab_nom_user_beltarix.Text, "Création de l'option " & txtDenom_Option_Program.Text, Now.ToShortTimeString(), Now.ToString("yyyy-MM-dd"))
             cc.annuler(Me)
             CoSection_progr.Enabled = False
-            Dim sc As New SyncManager : sc.SyncManuelle_instantane()
+            SyncManager.SyncManuelle_instantane()
             BtnValider_option_prog.Enabled = False
         Catch ex As Exception
             MsgBox("Erreur : " & ex.Message, MsgBoxStyle.Information, "Erreur")
@@ -311,7 +311,7 @@ Partial Public Class Form1
                 cc.trace_Users(Lab_idUtilisateur_beltarix.Text, Lab_nom_user_beltarix.Text, "Création du cours de  " & txtCours_prog.Text, Now.ToShortTimeString(), Now.ToString("yyyy-MM-dd"))
                 ChargerForm.charger_Option_Section("Cours_Global", "Cours", ListBox_cours_prog)
                 cc.annuler(Me)
-                Dim sc As New SyncManager : sc.SyncManuelle_instantane()
+                SyncManager.SyncManuelle_instantane()
                 txtCours_prog.Enabled = False
             End If
         Catch ex As Exception

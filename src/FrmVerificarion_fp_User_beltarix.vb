@@ -223,7 +223,6 @@ Public Class FrmVerificarion_fp_User_beltarix
                                        Catch
                                        End Try
 
-                                       Dim sync = New SyncManager()
                                        SyncManager.Initialize(Form1.Guna2ProgressBar1, 3)
 
                                        ' The form closes before the 500 ms delay, so the overlay
