@@ -97,8 +97,8 @@ ORDER BY pt.Date_, pt.IdEleve, pt.Idpaiement;
                 ' name inside Recu.rdlc.
                 Dim dst_source As New ReportDataSource("DataSet1", dst.Tables("Recu_"))
                 Rep.LocalReport.DataSources.Add(dst_source)
-                Rep.SetDisplayMode(1)
-                Rep.ZoomMode = 2
+                Rep.SetDisplayMode(DisplayMode.PrintLayout)
+                Rep.ZoomMode = ZoomMode.Percent
                 Rep.ZoomPercent = 100
                 Rep.RefreshReport()
             End If
@@ -195,8 +195,8 @@ ORDER BY pt.Date_, pt.IdEleve, pt.Idpaiement;
             Else
                 Dim dst_source As New ReportDataSource("DataSet1", dst.Tables("Recu_"))
                 Rep.LocalReport.DataSources.Add(dst_source)
-                Rep.SetDisplayMode(1)
-                Rep.ZoomMode = 2
+                Rep.SetDisplayMode(DisplayMode.PrintLayout)
+                Rep.ZoomMode = ZoomMode.Percent
                 Rep.ZoomPercent = 100
                 Rep.RefreshReport()
             End If
@@ -317,8 +317,8 @@ ORDER BY  pt.Idpaiement;
                 ' "DataSet1" must match the dataset name inside Rapport_caisse.rdlc.
                 Dim dst_source As New ReportDataSource("DataSet1", dst.Tables("Recu_"))
                 Rep.LocalReport.DataSources.Add(dst_source)
-                Rep.SetDisplayMode(1)
-                Rep.ZoomMode = 2
+                Rep.SetDisplayMode(DisplayMode.PrintLayout)
+                Rep.ZoomMode = ZoomMode.Percent
                 Rep.ZoomPercent = 100
                 Rep.RefreshReport()
             End If
@@ -403,8 +403,8 @@ ORDER BY  pt.Idpaiement;
             Else
                 Dim dst_source As New ReportDataSource("DataSet1", dst.Tables("Recu_"))
                 Rep.LocalReport.DataSources.Add(dst_source)
-                Rep.SetDisplayMode(1)
-                Rep.ZoomMode = 2
+                Rep.SetDisplayMode(DisplayMode.PrintLayout)
+                Rep.ZoomMode = ZoomMode.Percent
                 Rep.ZoomPercent = 100
                 Rep.RefreshReport()
             End If
@@ -483,8 +483,8 @@ ORDER BY pt.Date_, pt.Idpaiement;
             Else
                 Dim dst_source As New ReportDataSource("DataSet1", dst.Tables("Recu_"))
                 Rep.LocalReport.DataSources.Add(dst_source)
-                Rep.SetDisplayMode(1)
-                Rep.ZoomMode = 2
+                Rep.SetDisplayMode(DisplayMode.PrintLayout)
+                Rep.ZoomMode = ZoomMode.Percent
                 Rep.ZoomPercent = 100
                 Rep.RefreshReport()
             End If
@@ -564,8 +564,8 @@ ORDER BY pt.Date_, pt.Idpaiement;
             Else
                 Dim dst_source As New ReportDataSource("DataSet1", dst.Tables("Recu_"))
                 Rep.LocalReport.DataSources.Add(dst_source)
-                Rep.SetDisplayMode(1)
-                Rep.ZoomMode = 2
+                Rep.SetDisplayMode(DisplayMode.PrintLayout)
+                Rep.ZoomMode = ZoomMode.Percent
                 Rep.ZoomPercent = 100
                 Rep.RefreshReport()
             End If
@@ -647,8 +647,8 @@ ORDER BY a.IdEleve, NomEleve, a.IdAdmission;
             ' with no rows.
             Dim dst_source As New ReportDataSource("DataSet1", dst.Tables("Lettre_"))
             Rep.LocalReport.DataSources.Add(dst_source)
-            Rep.SetDisplayMode(1)
-            Rep.ZoomMode = 2
+            Rep.SetDisplayMode(DisplayMode.PrintLayout)
+            Rep.ZoomMode = ZoomMode.Percent
             Rep.ZoomPercent = 100
             Rep.RefreshReport()
         End Using
