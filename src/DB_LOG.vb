@@ -18,7 +18,7 @@ Module DB_LOG
     ''' twice. The row kept is the one with the smallest idadmission, so every machine keeps the same
     ''' one. The class counters those statistics sum are then recounted.
     ''' </summary>
-    Public Sub ProcessQuery305()
+    Public Sub SupprimerAdmissionsEnDouble()
         ' Soft delete, as the rest of the program does, with synced=0 so the sync carries it.
         Executer("UPDATE admission SET is_deleted=1, updated_at=CURRENT_TIMESTAMP, synced=0
                   WHERE is_deleted=0 AND EXISTS (
@@ -32,7 +32,7 @@ Module DB_LOG
     ''' (Effectif), which only the admitting machine increments, so they are recounted to take in the
     ''' pupils admitted since, here or brought by sync.
     ''' </summary>
-    Public Sub ProcessQuery3011()
+    Public Sub RecompterEffectifs()
         Executer(Nothing)
     End Sub
 

@@ -19,7 +19,7 @@ Partial Public Class Form1
         Try
             ' 1 lancer le spinner
             Me.Cursor = Cursors.WaitCursor
-            Await Task.Run(Sub() DB_LOG.ProcessQuery305())
+            Await Task.Run(Sub() DB_LOG.SupprimerAdmissionsEnDouble())
 
             ' After the Await, an Async Sub started from a UI event resumes on the UI thread,
             ' so the Invoke branch only covers calls made from another thread.
@@ -119,7 +119,7 @@ Partial Public Class Form1
         Try
             ' 1 lancer le spinner
             Me.Cursor = Cursors.WaitCursor
-            Await Task.Run(Sub() DB_LOG.ProcessQuery3011())
+            Await Task.Run(Sub() DB_LOG.RecompterEffectifs())
 
             If Me.InvokeRequired Then
                 Me.Invoke(New MethodInvoker(AddressOf Me.ExecuterRemplissageVisuel))
