@@ -1,5 +1,5 @@
 ''' <summary>
-''' J5: the admin's login (password, then fingerprint), and J6-J11: the admin tabs of an admin
+''' The admin's login (password, then fingerprint), and the admin tabs of an admin
 ''' session.
 ''' </summary>
 Public Class AdminTests

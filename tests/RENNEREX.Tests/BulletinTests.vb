@@ -1,7 +1,7 @@
 Imports iTextSharp.text.pdf
 
 ''' <summary>
-''' J34: a primary pupil's bulletin written as an A4 PDF file (BulletinGenerator, a public call).
+''' A primary pupil's bulletin written as an A4 PDF file (BulletinGenerator, a public call).
 ''' </summary>
 Public Class BulletinTests
 

@@ -3,7 +3,7 @@ Imports System.Text.RegularExpressions
 Imports Newtonsoft.Json.Linq
 
 ''' <summary>
-''' J27: messages to parents, with the live spell-check, sent by e-mail and push notification.
+''' Messages to parents, with the live spell-check, sent by e-mail and push notification.
 ''' </summary>
 Public Class CommunicationTests
 

@@ -1,5 +1,5 @@
 ''' <summary>
-''' J2, J3, J4: choice of school, year and cycle (remembered), the school user's login and its rules,
+''' Choice of school, year and cycle (remembered), the school user's login and its rules,
 ''' logout, change of password and photo.
 ''' </summary>
 Public Class ConnexionTests

@@ -1,7 +1,7 @@
 Imports MySql.Data.MySqlClient
 
 ''' <summary>
-''' J35: FrmDemarrage.SynchronizeTable / SynchronizeTableReverse copy the newer rows of a table
+''' FrmDemarrage.SynchronizeTable / SynchronizeTableReverse copy the newer rows of a table
 ''' between a SQLite database and the MySQL server (MariaDB on 127.0.0.1, database rennerex_test).
 ''' </summary>
 Public Class CopieMySqlTests

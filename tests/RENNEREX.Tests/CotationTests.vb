@@ -1,5 +1,5 @@
 ''' <summary>
-''' J15, J20, J21, J22: classes and their courses, marks, conduct marks, deliberation of one pupil
+''' Classes and their courses, marks, conduct marks, deliberation of one pupil
 ''' and of a class (secondary and primary), and the rankings saved to Proclamation.
 ''' The school "Lycée E" (EC0E01) and every id used here start with E.
 ''' </summary>
@@ -61,7 +61,7 @@ Public Class CotationTests
     End Sub
 
     <Fact>
-    Public Sub J15_une_classe_recoit_ses_cours_et_ponderations_et_en_perd_un()
+    Public Sub Une_classe_recoit_ses_cours_et_ponderations_et_en_perd_un()
         Connexion()
         Sql("INSERT OR REPLACE INTO cours_global (idcours, Cours, updated_at, is_deleted) VALUES ('E-G1', 'E-Géographie', datetime('now'), 0), ('E-G2', 'E-Histoire', datetime('now'), 0)")
         Sur(Sub()
@@ -94,7 +94,7 @@ Public Class CotationTests
     End Sub
 
     <Fact>
-    Public Sub J20_les_cotes_saisies_par_periode_se_voient_dans_le_suivi()
+    Public Sub Les_cotes_saisies_par_periode_se_voient_dans_le_suivi()
         Connexion()
         Classe("E-M1", "E-M1", "Sécondaire", {"E-M11", "Amani", "Baraka", "Chris"}, {"E-M12", "Bisimwa", "Kahindo", "Dora"})
         Cours("E-M1", "E-Maths", 20)
@@ -113,7 +113,7 @@ Public Class CotationTests
     End Sub
 
     <Fact>
-    Public Sub J21_les_conduites_se_cotent_dans_l_onglet_discipline()
+    Public Sub Les_conduites_se_cotent_dans_l_onglet_discipline()
         Connexion()
         Classe("E-D1", "E-D1", "Sécondaire", {"E-D11", "Furaha", "Masika", "Grace"})
         ViderMessages()
@@ -133,7 +133,7 @@ Public Class CotationTests
     ''' exam 30+12 = 42/60 = 70 %, 1st semester 85/120 = 70.8 %, year 85/240 = 35.4 %.
     ''' </summary>
     <Fact>
-    Public Sub J22_un_eleve_trouve_par_son_nom_est_delibere()
+    Public Sub Un_eleve_trouve_par_son_nom_est_delibere()
         Connexion()
         Classe("E-P1", "E-P1", "Sécondaire", {"E-P11", "Mbala", "Kéré", "Éric"})
         Cours("E-P1", "E-Maths", 20) : Cours("E-P1", "E-Français", 10)
@@ -164,7 +164,7 @@ Public Class CotationTests
     ''' Français 8 8 16 | 5 5 10: semester 1 104/120 = 86.7 %, semester 2 60/120 = 50 %, year 164/240 = 68.3 %.
     ''' </summary>
     <Fact>
-    Public Sub J22_une_classe_secondaire_est_deliberee_et_classee()
+    Public Sub Une_classe_secondaire_est_deliberee_et_classee()
         Connexion()
         Classe("E-S1", "E-S1", "Sécondaire", {"E-S11", "Kasongo", "Mwamba", "Paul"}, {"E-S12", "Lukusa", "Ngoy", "Marie"})
         Cotes("E-S1", "E-S11", "E-Maths", 20, 14, 16, 30, 12, 18, 28)
@@ -201,7 +201,7 @@ Public Class CotationTests
     ''' Mapendo: trimesters 104/120 = 86.7 %, 59/120 = 49.2 %, 108/120 = 90 %, year 271/360 = 75.3 %.
     ''' </summary>
     <Fact>
-    Public Sub J22_une_classe_primaire_est_deliberee_et_classee()
+    Public Sub Une_classe_primaire_est_deliberee_et_classee()
         Connexion("Primaire")
         Classe("E-R1", "E-R1", "Primaire", {"E-R11", "Zawadi", "Neema", "Eve"}, {"E-R12", "Mapendo", "Furaha", "Ali"})
         Cotes("E-R1", "E-R11", "E-Calcul", 10, 8, 7, 16, 6, 9, 14, 5, 5, 10)

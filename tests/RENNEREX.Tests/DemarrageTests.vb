@@ -1,5 +1,5 @@
 ''' <summary>
-''' J1: the program starts, creates its database and shows the school choice in its window.
+''' The program starts, creates its database and shows the school choice in its window.
 ''' </summary>
 Public Class DemarrageTests
     <Fact>

@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports System.Windows.Forms.DataVisualization.Charting
 
 ''' <summary>
-''' J31: the school's information; J32: the dashboard's statistics and charts.
+''' The school's information; the dashboard's statistics and charts.
 ''' </summary>
 Public Class EcoleTests
 

@@ -1,7 +1,7 @@
 Imports System.Reflection
 
 ''' <summary>
-''' J12, J13, J14, J26: pupils' registration, admission, class transfer, history and lists.
+''' Pupils' registration, admission, class transfer, history and lists.
 ''' </summary>
 Public Class ElevesTests
     ''' <summary>
@@ -90,7 +90,7 @@ Public Class ElevesTests
     End Sub
 
     <Fact>
-    Public Sub J12_deux_eleves_s_inscrivent_photo_du_fichier_ou_de_la_webcam_dossier_empreinte_parent_retrouve()
+    Public Sub Deux_eleves_s_inscrivent_photo_du_fichier_ou_de_la_webcam_dossier_empreinte_parent_retrouve()
         OuvrirSession()
         Classe("PRD21", "D21")
         Recharger("D21")
@@ -170,7 +170,7 @@ Public Class ElevesTests
     End Sub
 
     <Fact>
-    Public Sub J12_un_eleve_recharge_par_la_recherche_est_modifie()
+    Public Sub Un_eleve_recharge_par_la_recherche_est_modifie()
         OuvrirSession()
         Classe("PRD22", "D22")
         Eleve("ED0022", "MBUYI", "M", "PRD22", Annee)
@@ -198,7 +198,7 @@ Public Class ElevesTests
     End Sub
 
     <Fact>
-    Public Sub J12_une_inscription_sans_classe_est_refusee()
+    Public Sub Une_inscription_sans_classe_est_refusee()
         OuvrirSession()
         Afficher(Function() F.T_Inscription)
         ViderMessages()
@@ -213,7 +213,7 @@ Public Class ElevesTests
     End Sub
 
     <Fact>
-    Public Sub J13_un_eleve_trouve_par_son_nom_est_admis_avec_lettre_dossier_et_parcours()
+    Public Sub Un_eleve_trouve_par_son_nom_est_admis_avec_lettre_dossier_et_parcours()
         OuvrirSession()
         Classe("PRD31", "D31A")
         Classe("PRD32", "D31B")
@@ -262,7 +262,7 @@ Public Class ElevesTests
     End Sub
 
     <Fact>
-    Public Sub J13_un_eleve_trouve_par_son_empreinte_est_admis_une_seule_fois()
+    Public Sub Un_eleve_trouve_par_son_empreinte_est_admis_une_seule_fois()
         OuvrirSession()
         Classe("PRD33", "D33A")
         Classe("PRD34", "D33B")
@@ -292,7 +292,7 @@ Public Class ElevesTests
     End Sub
 
     <Fact>
-    Public Sub J14_un_eleve_change_de_classe_et_les_effectifs_suivent()
+    Public Sub Un_eleve_change_de_classe_et_les_effectifs_suivent()
         OuvrirSession()
         Classe("PRD41", "D41A")
         Classe("PRD42", "D41B")
@@ -313,7 +313,7 @@ Public Class ElevesTests
     End Sub
 
     <Fact>
-    Public Sub J13_J14_une_classe_comptee_l_an_passe_compte_ses_eleves_de_cette_annee()
+    Public Sub Une_classe_comptee_l_an_passe_compte_ses_eleves_de_cette_annee()
         OuvrirSession()
         Classe("PRD51", "D51A")
         Classe("PRD52", "D51B")
@@ -344,7 +344,7 @@ Public Class ElevesTests
     End Sub
 
     <Fact>
-    Public Sub J26_parcours_details_et_eleves_par_ecole_et_par_classe()
+    Public Sub Parcours_details_et_eleves_par_ecole_et_par_classe()
         OuvrirSession()
         Classe("PRD61", "D61")
         Eleve("ED0061", "LUBALA", "F", "PRD61", AnneePassee, decision:="Admise")

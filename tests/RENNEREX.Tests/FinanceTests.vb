@@ -1,8 +1,8 @@
 Imports System.Reflection
 
 ''' <summary>
-''' J17 fee types and instalments, J18 a pupil's payment (by name or fingerprint, overpayment
-''' dialog, receipt), J19 the receipt journal and reprint.
+''' Fee types and instalments, a pupil's payment (by name or fingerprint, overpayment
+''' dialog, receipt), the receipt journal and reprint.
 ''' </summary>
 Public Class FinanceTests
     ''' <summary>A fee type and its instalments (name, amount, ...), entered on the fee set-up tab.</summary>

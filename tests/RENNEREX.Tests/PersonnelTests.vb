@@ -1,6 +1,6 @@
 ''' <summary>
-''' J16: a school user creates a staff account and gives it rights (Paramètres tab); J7's blocking
-''' of a school user; J10's audit log of the school users.
+''' A school user creates a staff account and gives it rights (Paramètres tab); the admin's blocking
+''' of a school user; the admin's audit log of the school users.
 ''' </summary>
 Public Class PersonnelTests
     Private Shared Sub SeConnecter(ecole As String, login As String, motDePasse As String, id As String)

@@ -129,7 +129,7 @@ Public Module AidePresence
     End Function
 End Module
 
-''' <summary>J28: the pupil's and the agent's ID cards with their badge.</summary>
+''' <summary>The pupil's and the agent's ID cards with their badge.</summary>
 Public Class CarteTests
     <Fact>
     Public Sub Une_carte_est_faite_pour_un_eleve_et_pour_un_agent()
@@ -163,7 +163,7 @@ Public Class CarteTests
     End Sub
 End Class
 
-''' <summary>J29: agents registered with photo and fingerprints, and updated.</summary>
+''' <summary>Agents registered with photo and fingerprints, and updated.</summary>
 Public Class AgentTests
     <Fact>
     Public Sub Des_agents_sont_enregistres_avec_photo_et_empreintes_puis_mis_a_jour()
@@ -200,7 +200,7 @@ Public Class AgentTests
     End Sub
 End Class
 
-''' <summary>J30: recording arrivals and departures by card, the day list and the absence alerts.</summary>
+''' <summary>Recording arrivals and departures by card, the day list and the absence alerts.</summary>
 Public Class PresenceTests
     ''' <summary>A card scanned at the desk, as the reader's caller does; returns the name and message shown.</summary>
     Private Shared Function Pointer(code As String) As String()

@@ -1,5 +1,5 @@
 ''' <summary>
-''' J23 report cards (and their transfer as a PDF), J24 proclamation list, J25 enrolment, admission,
+''' Report cards (and their transfer as a PDF), the proclamation list, enrolment, admission,
 ''' cash-desk and insolvency reports, each shown in its viewer from the program's own screens.
 ''' </summary>
 Public Class RapportsTests
@@ -63,7 +63,7 @@ Public Class RapportsTests
     End Function
 
     <Fact>
-    Public Sub J23_le_bulletin_d_une_classe_s_affiche_et_se_transfere_en_PDF()
+    Public Sub Le_bulletin_d_une_classe_s_affiche_et_se_transfere_en_PDF()
         Donnees()
         Sql("DELETE FROM bulletin WHERE IdPromotion = 'PRC1S'")
         Assert.Equal("", Cliquer(Function() F.Guna2GradientButton11, Sub() F.copromotion_p.SelectedItem = "7C-RAPS"))
@@ -82,7 +82,7 @@ Public Class RapportsTests
     End Sub
 
     <Fact>
-    Public Sub J23_le_bulletin_d_un_eleve_cherche_par_son_nom()
+    Public Sub Le_bulletin_d_un_eleve_cherche_par_son_nom()
         Donnees()
         Assert.Equal("", Cliquer(Function() F.Guna2GradientButton10, Sub()
                                                                          F.copromotion_p.SelectedItem = "7C-RAPS"
@@ -96,7 +96,7 @@ Public Class RapportsTests
     End Sub
 
     <Fact>
-    Public Sub J23_les_bulletins_primaires_d_une_classe_et_d_un_eleve()
+    Public Sub Les_bulletins_primaires_d_une_classe_et_d_un_eleve()
         Donnees("Primaire")
         Assert.Equal("", Cliquer(Function() F.Guna2GradientButton11, Sub() F.copromotion_p.SelectedItem = "7C-RAPP"))
         Assert.Null(Erreur("ReportViewer1"))
@@ -109,7 +109,7 @@ Public Class RapportsTests
     End Sub
 
     <Fact>
-    Public Sub J24_la_liste_de_proclamation_suit_la_periode_choisie()
+    Public Sub La_liste_de_proclamation_suit_la_periode_choisie()
         Donnees()
         For Each periode In {"Période 1", "1er Semestre", "2è Semestre", "3è Trimestre", "Moyenne annuelle"}
             Assert.Equal("", Cliquer(Function() F.Guna2GradientButton34, Sub() F.CoPeriode_Liste_P.SelectedItem = periode))
@@ -122,7 +122,7 @@ Public Class RapportsTests
     End Sub
 
     <Fact>
-    Public Sub J25_les_listes_d_admission_et_d_inscription()
+    Public Sub Les_listes_d_admission_et_d_inscription()
         Donnees()
         Assert.Equal("", Cliquer(Function() F.BtbRecerch_rapport, Sub()
                                                                      F.R_admission_.Checked = True
@@ -139,7 +139,7 @@ Public Class RapportsTests
     End Sub
 
     <Fact>
-    Public Sub J25_les_rapports_de_caisse_du_jour_du_mois_d_une_periode_et_de_tout()
+    Public Sub Les_rapports_de_caisse_du_jour_du_mois_d_une_periode_et_de_tout()
         Donnees()
         Dim jour = New Date(Now.Year - 1, 11, 3)
         Dim caisse = Function(choix As Func(Of RadioButton), d1 As Date, d2 As Date) As List(Of String)
@@ -160,7 +160,7 @@ Public Class RapportsTests
     End Sub
 
     <Fact>
-    Public Sub J13_la_lettre_d_admission_de_l_eleve_admis()
+    Public Sub La_lettre_d_admission_de_l_eleve_admis()
         Donnees()
         Assert.Equal("", Cliquer(Function() F.Guna2GradientButton16, Sub()
                                                                         F.Lab_IdEleve.Text = "ELC2S"
@@ -172,7 +172,7 @@ Public Class RapportsTests
     End Sub
 
     <Fact>
-    Public Sub J25_la_liste_d_insolvabilite_d_une_classe_pour_un_frais()
+    Public Sub La_liste_d_insolvabilite_d_une_classe_pour_un_frais()
         Donnees()
         ' A third pupil of the class who has paid nothing, for this test only.
         Sql("INSERT OR REPLACE INTO eleve (ideleve, Nom, Postnom, Prenom, Sexe, IdPromotion, IdEcole, Annee_scolaire, is_deleted) VALUES ('ELC3S', 'Zawadi', 'Post', 'Pre', 'F', 'PRC1S', @p0, @p1, 0)", Ecole, Annee)

@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports Newtonsoft.Json.Linq
 
 ''' <summary>
-''' J33, J36: sync with the school server (the stand-in started by tests/run.sh). The other machine
+''' Sync with the school server (the stand-in started by tests/run.sh). The other machine
 ''' that shares the server is played by the program's own client (ApiHelper), as that machine's
 ''' sync would push and pull.
 ''' </summary>
