@@ -258,6 +258,21 @@ Partial Module ChargerForm
 
 
     ''' <summary>
+    ''' Reads on from the current row until the typed name begins with the stored school name,
+    ''' ignoring case and surrounding spaces. With no such row, "École non reconnue" is shown and
+    ''' False is returned.
+    ''' </summary>
+    Private Function LireJusquAEcole(reader As SQLiteDataReader, NomEcole As String) As Boolean
+        Do While Not NomEcole.Trim().ToLower().StartsWith(reader("Nom_Ecole").ToString().Trim().ToLower())
+            If Not reader.Read() Then
+                MsgBox("École non reconnue", vbCritical, "Avertissement")
+                Return False
+            End If
+        Loop
+        Return True
+    End Function
+
+    ''' <summary>
     ''' The school and name labels are cleared first, so a rejected or unknown name leaves them
     ''' empty. Cycle is written only on success. On success the choice form is closed, the UI thread
     ''' waits one second, and then the login screen opens inside Form1.
@@ -282,12 +297,7 @@ Partial Module ChargerForm
                     ' spaces. For example, typing "alpha" when the stored name is "Lycée Alpha"
                     ' passes the LIKE but fails here. Each row returned is compared until one
                     ' matches.
-                    Do While Not NomEcole.Trim().ToLower().StartsWith(reader("Nom_Ecole").ToString().Trim().ToLower())
-                        If Not reader.Read() Then
-                            MsgBox("École non reconnue", vbCritical, "Avertissement")
-                            Return
-                        End If
-                    Loop
+                    If Not LireJusquAEcole(reader, NomEcole) Then Return
                     Dim IdEcoleLu As String = reader("IdEcole").ToString()
 
                     ' Stocker dans les Labels
@@ -325,12 +335,7 @@ Partial Module ChargerForm
                     ' Same rule as in Valider_Ecole: the typed name must match the stored name
                     ' apart from case and surrounding spaces, and each row read is compared until
                     ' one matches.
-                    Do While Not NomEcole.Trim().ToLower().StartsWith(reader("Nom_Ecole").ToString().Trim().ToLower())
-                        If Not reader.Read() Then
-                            MsgBox("École non reconnue", vbCritical, "Avertissement")
-                            Return
-                        End If
-                    Loop
+                    If Not LireJusquAEcole(reader, NomEcole) Then Return
                     Dim IdEcoleLu As String = reader("IdEcole").ToString()
 
                     ' Stocker dans les Labels
@@ -365,12 +370,7 @@ Partial Module ChargerForm
             Using reader As SQLiteDataReader = cmd.ExecuteReader()
                 If reader.Read() Then
                     'verifier si le nom saisi est exactement pareil avec celui recupéré dans la BDD
-                    Do While Not NomEcole.Trim().ToLower().StartsWith(reader("Nom_Ecole").ToString().Trim().ToLower())
-                        If Not reader.Read() Then
-                            MsgBox("École non reconnue", vbCritical, "Avertissement")
-                            Return
-                        End If
-                    Loop
+                    If Not LireJusquAEcole(reader, NomEcole) Then Return
                     Dim IdEcole As String = reader("IdEcole").ToString()
                     tb.Text = IdEcole
 

@@ -148,10 +148,6 @@ Partial Module ChargerForm
     End Sub
     Public Function GetNombrePages(ByVal localReport As Microsoft.Reporting.WinForms.LocalReport) As Integer
         Dim warnings As Microsoft.Reporting.WinForms.Warning() = Nothing
-        Dim streamids As String() = Nothing
-        Dim mimeType As String = ""
-        Dim encoding As String = ""
-        Dim extension As String = ""
 
         Try
             ' On "rend" le rapport pour en extraire les streams (ce qui donne le nombre de pages)

@@ -499,7 +499,7 @@ Partial Module ChargerForm
         Catch ex As Exception
             ' The error is only shown and the answer is ignored. Rows added before the failure
             ' stay in the grid.
-            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.OkOnly Or MsgBoxStyle.Information, "Erreur")
+            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.Information, "Erreur")
         End Try
     End Sub
 
@@ -519,7 +519,7 @@ Partial Module ChargerForm
                 End Using
             End Using
         Catch ex As Exception
-            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.OkOnly Or MsgBoxStyle.Information, "Erreur")
+            MsgBox("Erreur : " & ex.Message, MsgBoxStyle.Information, "Erreur")
         End Try
     End Sub
 

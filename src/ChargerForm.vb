@@ -81,18 +81,18 @@ Partial Module ChargerForm
             sqlCmd.Parameters.AddWithValue("@Idpromotion", promotion)
             sqlCmd.Connection = con
             Using sqlCmd
-            sdr = sqlCmd.ExecuteReader
-            Using sdr
-            While sdr.Read()
+                sdr = sqlCmd.ExecuteReader
+                Using sdr
+                    While sdr.Read()
 
-                ' The name parts are joined with four and then three spaces. This differs from the
-                ' single-space NomComplet built in SQL elsewhere, so any text compared against
-                ' this cell must use the same spacing.
-                dt.Rows.Add(sdr("IdEleve"), sdr("Nom") & "    " & sdr("Postnom") & "   " & sdr("prenom"))
+                        ' The name parts are joined with four and then three spaces. This differs from the
+                        ' single-space NomComplet built in SQL elsewhere, so any text compared against
+                        ' this cell must use the same spacing.
+                        dt.Rows.Add(sdr("IdEleve"), sdr("Nom") & "    " & sdr("Postnom") & "   " & sdr("prenom"))
 
-            End While
-            sdr.Close()
-            End Using
+                    End While
+                    sdr.Close()
+                End Using
             End Using
         Catch ex As Exception
             MsgBox("Erreur : " & ex.Message, vbCritical, "Erreur")
@@ -124,23 +124,23 @@ Partial Module ChargerForm
             sqlCmd.Parameters.AddWithValue("@cycle", Form1.Lab_Cycle.Text)
             sqlCmd.Connection = con
             Using sqlCmd
-            sdr = sqlCmd.ExecuteReader
-            Using sdr
-            While sdr.Read()
+                sdr = sqlCmd.ExecuteReader
+                Using sdr
+                    While sdr.Read()
 
-                ' Ajoutez une ligne avec les données requises
-                dt.Rows.Add(
-                    sdr("IdEleve"),
-                    sdr("NomComplet"),
-                    sdr("Sigle"),
-                    sdr("Contact1"),
-                    sdr("Contact2"),
-                    sdr("Email")
-                )
+                        ' Ajoutez une ligne avec les données requises
+                        dt.Rows.Add(
+                            sdr("IdEleve"),
+                            sdr("NomComplet"),
+                            sdr("Sigle"),
+                            sdr("Contact1"),
+                            sdr("Contact2"),
+                            sdr("Email")
+                        )
 
-            End While
-            sdr.Close()
-            End Using
+                    End While
+                    sdr.Close()
+                End Using
             End Using
         Catch ex As Exception
             MsgBox("Erreur : " & ex.Message, vbCritical, "Erreur")
@@ -170,23 +170,23 @@ Partial Module ChargerForm
             sqlCmd.Parameters.AddWithValue("@cycle", Form1.Lab_Cycle.Text)
             sqlCmd.Connection = con
             Using sqlCmd
-            sdr = sqlCmd.ExecuteReader
-            Using sdr
-            While sdr.Read()
+                sdr = sqlCmd.ExecuteReader
+                Using sdr
+                    While sdr.Read()
 
-                ' Ajoutez une ligne avec les données requises
-                dt.Rows.Add(
-                    sdr("IdEleve"),
-                    sdr("NomComplet"),
-                    sdr("Sigle"),
-                    sdr("Contact1"),
-                    sdr("Contact2"),
-                    sdr("Email")
-                )
+                        ' Ajoutez une ligne avec les données requises
+                        dt.Rows.Add(
+                            sdr("IdEleve"),
+                            sdr("NomComplet"),
+                            sdr("Sigle"),
+                            sdr("Contact1"),
+                            sdr("Contact2"),
+                            sdr("Email")
+                        )
 
-            End While
-            sdr.Close()
-            End Using
+                    End While
+                    sdr.Close()
+                End Using
             End Using
         Catch ex As Exception
             MsgBox("Erreur : " & ex.Message, vbCritical, "Erreur")
@@ -215,23 +215,23 @@ Partial Module ChargerForm
             sqlCmd.Parameters.AddWithValue("@cycle", Form1.Lab_Cycle.Text)
             sqlCmd.Connection = con
             Using sqlCmd
-            sdr = sqlCmd.ExecuteReader
-            Using sdr
-            While sdr.Read()
+                sdr = sqlCmd.ExecuteReader
+                Using sdr
+                    While sdr.Read()
 
-                ' Ajoutez une ligne avec les données requises
-                dt.Rows.Add(
-                    sdr("IdEleve"),
-                    sdr("NomComplet"),
-                    sdr("Sigle"),
-                    sdr("Contact1"),
-                    sdr("Contact2"),
-                    sdr("Email")
-                )
+                        ' Ajoutez une ligne avec les données requises
+                        dt.Rows.Add(
+                            sdr("IdEleve"),
+                            sdr("NomComplet"),
+                            sdr("Sigle"),
+                            sdr("Contact1"),
+                            sdr("Contact2"),
+                            sdr("Email")
+                        )
 
-            End While
-            sdr.Close()
-            End Using
+                    End While
+                    sdr.Close()
+                End Using
             End Using
         Catch ex As Exception
             MsgBox("Erreur : " & ex.Message, vbCritical, "Erreur")
@@ -268,17 +268,17 @@ Partial Module ChargerForm
             sqlCmd.Parameters.AddWithValue("@NomComplet", "%" & NomComplet & "%")
             sqlCmd.Connection = con
             Using sqlCmd
-            sdr = sqlCmd.ExecuteReader
-            Using sdr
-            While sdr.Read()
+                sdr = sqlCmd.ExecuteReader
+                Using sdr
+                    While sdr.Read()
 
-                ' Column order is payment id first, then pupil id, name, description, amount and
-                ' date. The grid columns must follow this order.
-                dt.Rows.Add(sdr("Idpaiement"), sdr("IdEleve"), sdr("NomComplet"), sdr("Description"), sdr("Montant"), sdr("Date_"))
+                        ' Column order is payment id first, then pupil id, name, description, amount and
+                        ' date. The grid columns must follow this order.
+                        dt.Rows.Add(sdr("Idpaiement"), sdr("IdEleve"), sdr("NomComplet"), sdr("Description"), sdr("Montant"), sdr("Date_"))
 
-            End While
-            sdr.Close()
-            End Using
+                    End While
+                    sdr.Close()
+                End Using
             End Using
         Catch ex As Exception
             MsgBox("Erreur : " & ex.Message, vbCritical, "Erreur")

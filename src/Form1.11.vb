@@ -323,64 +323,64 @@ Partial Public Class Form1
                     ' alpha when saved.
                     Using bmpFinal As New Bitmap(bmp.Width, bmp.Height, PixelFormat.Format32bppArgb)
 
-                    ' Paramètres géométriques
-                    Dim centerX As Single = bmp.Width / 2.0F
-                    Dim centerY As Single = bmp.Height / 2.0F
+                        ' Paramètres géométriques
+                        Dim centerX As Single = bmp.Width / 2.0F
+                        Dim centerY As Single = bmp.Height / 2.0F
 
-                    ' RÉGLAGE POUR UN RECTANGLE : 
-                    ' On définit des rayons distincts pour largeur et hauteur
-                    Dim radiusX As Single = bmp.Width / 2.1F  ' Rayon horizontal
-                    Dim radiusY As Single = bmp.Height / 2.1F ' Rayon vertical
+                        ' RÉGLAGE POUR UN RECTANGLE : 
+                        ' On définit des rayons distincts pour largeur et hauteur
+                        Dim radiusX As Single = bmp.Width / 2.1F  ' Rayon horizontal
+                        Dim radiusY As Single = bmp.Height / 2.1F ' Rayon vertical
 
-                    ' L'exposant p définit le degré de "carré" du rectangle
-                    Dim exposant As Double = 4.5
+                        ' L'exposant p définit le degré de "carré" du rectangle
+                        Dim exposant As Double = 4.5
 
-                    For y As Integer = 0 To bmp.Height - 1
-                        For x As Integer = 0 To bmp.Width - 1
-                            Dim pix As Color = bmp.GetPixel(x, y)
+                        For y As Integer = 0 To bmp.Height - 1
+                            For x As Integer = 0 To bmp.Width - 1
+                                Dim pix As Color = bmp.GetPixel(x, y)
 
-                            ' Calcul de la luminosité (Noir et Blanc)
-                            Dim gris As Integer = CInt((pix.R * 0.299) + (pix.G * 0.587) + (pix.B * 0.114))
+                                ' Calcul de la luminosité (Noir et Blanc)
+                                Dim gris As Integer = CInt((pix.R * 0.299) + (pix.G * 0.587) + (pix.B * 0.114))
 
-                            ' --- CALCUL DU CADRE RECTANGULAIRE (Super-Ellipse) ---
-                            ' On normalise les distances selon les deux axes
-                            Dim dx As Double = Math.Abs(x - centerX) / radiusX
-                            Dim dy As Double = Math.Abs(y - centerY) / radiusY
+                                ' --- CALCUL DU CADRE RECTANGULAIRE (Super-Ellipse) ---
+                                ' On normalise les distances selon les deux axes
+                                Dim dx As Double = Math.Abs(x - centerX) / radiusX
+                                Dim dy As Double = Math.Abs(y - centerY) / radiusY
 
-                            ' Formule du rectangle arrondi (Superellipse)
-                            Dim masqueRect As Double = Math.Pow(dx, exposant) + Math.Pow(dy, exposant)
-                            ' This equals 1.0 on the superellipse boundary and grows beyond it.
-                            Dim distanceRect As Double = Math.Pow(masqueRect, 1.0 / exposant)
+                                ' Formule du rectangle arrondi (Superellipse)
+                                Dim masqueRect As Double = Math.Pow(dx, exposant) + Math.Pow(dy, exposant)
+                                ' This equals 1.0 on the superellipse boundary and grows beyond it.
+                                Dim distanceRect As Double = Math.Pow(masqueRect, 1.0 / exposant)
 
-                            ' Gestion de l'opacité et du dégradé externe
-                            Dim alpha As Double = 255
-                            Dim seuil As Double = 0.6 ' Le "fade" commence plus loin pour laisser le logo central
-                            If distanceRect > seuil Then
-                                Dim t As Double = (distanceRect - seuil) / (1.0 - seuil)
-                                ' With the 0.6 threshold, t = (d - 0.6) / 0.4. At d = 0.8: t =
-                                ' 0.5, t^1.5 ≈ 0.354, alpha ≈ 165. Min caps the fade at 1, so
-                                ' alpha never goes negative and Color.FromArgb does not throw
-                                ' outside the boundary.
-                                alpha = 255 * (1.0 - Math.Min(1.0, Math.Pow(t, 1.5)))
-                            End If
+                                ' Gestion de l'opacité et du dégradé externe
+                                Dim alpha As Double = 255
+                                Dim seuil As Double = 0.6 ' Le "fade" commence plus loin pour laisser le logo central
+                                If distanceRect > seuil Then
+                                    Dim t As Double = (distanceRect - seuil) / (1.0 - seuil)
+                                    ' With the 0.6 threshold, t = (d - 0.6) / 0.4. At d = 0.8: t =
+                                    ' 0.5, t^1.5 ≈ 0.354, alpha ≈ 165. Min caps the fade at 1, so
+                                    ' alpha never goes negative and Color.FromArgb does not throw
+                                    ' outside the boundary.
+                                    alpha = 255 * (1.0 - Math.Min(1.0, Math.Pow(t, 1.5)))
+                                End If
 
-                            ' --- SÉCURITÉ ANTI-LIGNES BLANCHES ---
-                            ' On force la transparence absolue tout-autour de l'image (bord de 3 pixels)
-                            If x < 3 OrElse x > bmp.Width - 3 OrElse y < 3 OrElse y > bmp.Height - 3 Then
-                                ' Pixels with x or y below 3, or above the size minus 3, are fully
-                                ' transparent whatever the fade gives.
-                                alpha = 0
-                            End If
+                                ' --- SÉCURITÉ ANTI-LIGNES BLANCHES ---
+                                ' On force la transparence absolue tout-autour de l'image (bord de 3 pixels)
+                                If x < 3 OrElse x > bmp.Width - 3 OrElse y < 3 OrElse y > bmp.Height - 3 Then
+                                    ' Pixels with x or y below 3, or above the size minus 3, are fully
+                                    ' transparent whatever the fade gives.
+                                    alpha = 0
+                                End If
 
-                            ' Application du pixel
-                            bmpFinal.SetPixel(x, y, Color.FromArgb(CInt(alpha), gris, gris, gris))
+                                ' Application du pixel
+                                bmpFinal.SetPixel(x, y, Color.FromArgb(CInt(alpha), gris, gris, gris))
+                            Next
                         Next
-                    Next
 
-                    Using msOut As New MemoryStream()
-                        bmpFinal.Save(msOut, ImageFormat.Png)
-                        Return msOut.ToArray()
-                    End Using
+                        Using msOut As New MemoryStream()
+                            bmpFinal.Save(msOut, ImageFormat.Png)
+                            Return msOut.ToArray()
+                        End Using
                     End Using
                 End Using
             End Using
@@ -663,59 +663,59 @@ Partial Public Class Form1
                 ' Création du support en format 32bpp pour gérer la transparence (ARGB)
                 Using filigrane As New Bitmap(bmp.Width, bmp.Height, PixelFormat.Format32bppArgb)
 
-                ' Calcul du centre et des rayons pour le dégradé
-                Dim centerX As Single = bmp.Width / 2.0F
-                ' The centre sits above the middle: for a height of 250, centerY = 100 instead of
-                ' 125.
-                Dim centerY As Single = bmp.Height / 2.5F ' Légèrement remonté pour le filigrane
-                Dim radiusX As Single = bmp.Width / 2.2F
-                ' radiusY is larger than half the height, so vertically the fade rarely reaches
-                ' full transparency inside the image.
-                Dim radiusY As Single = bmp.Height / 1.8F
-                Dim exposant As Double = 1.8             ' Arrondi plus doux pour le filigrane
+                    ' Calcul du centre et des rayons pour le dégradé
+                    Dim centerX As Single = bmp.Width / 2.0F
+                    ' The centre sits above the middle: for a height of 250, centerY = 100 instead of
+                    ' 125.
+                    Dim centerY As Single = bmp.Height / 2.5F ' Légèrement remonté pour le filigrane
+                    Dim radiusX As Single = bmp.Width / 2.2F
+                    ' radiusY is larger than half the height, so vertically the fade rarely reaches
+                    ' full transparency inside the image.
+                    Dim radiusY As Single = bmp.Height / 1.8F
+                    Dim exposant As Double = 1.8             ' Arrondi plus doux pour le filigrane
 
-                For y As Integer = 0 To bmp.Height - 1
-                    For x As Integer = 0 To bmp.Width - 1
+                    For y As Integer = 0 To bmp.Height - 1
+                        For x As Integer = 0 To bmp.Width - 1
 
-                        ' 1. Récupération et calcul du Noir et Blanc
-                        Dim pix As Color = bmp.GetPixel(x, y)
-                        Dim gris As Integer = CInt((pix.R * 0.299) + (pix.G * 0.587) + (pix.B * 0.114))
+                            ' 1. Récupération et calcul du Noir et Blanc
+                            Dim pix As Color = bmp.GetPixel(x, y)
+                            Dim gris As Integer = CInt((pix.R * 0.299) + (pix.G * 0.587) + (pix.B * 0.114))
 
-                        ' 2. Calcul de la distance pour le dégradé de transparence
-                        Dim dx As Double = Math.Abs(x - centerX) / radiusX
-                        Dim dy As Double = Math.Abs(y - centerY) / radiusY
-                        Dim masqueRect As Double = Math.Pow(dx, exposant) + Math.Pow(dy, exposant)
-                        Dim distanceRect As Double = Math.Pow(masqueRect, 1.0 / exposant)
+                            ' 2. Calcul de la distance pour le dégradé de transparence
+                            Dim dx As Double = Math.Abs(x - centerX) / radiusX
+                            Dim dy As Double = Math.Abs(y - centerY) / radiusY
+                            Dim masqueRect As Double = Math.Pow(dx, exposant) + Math.Pow(dy, exposant)
+                            Dim distanceRect As Double = Math.Pow(masqueRect, 1.0 / exposant)
 
-                        ' 3. Définition de l'opacité avec fade-out externe
-                        Dim alphaBase As Double = 255 * opaciteGlobale
-                        Dim alpha As Double = alphaBase
-                        ' The fade starts closer to the centre than on the passport photo (0.3
-                        ' against 0.6).
-                        Dim seuil As Double = 0.3
+                            ' 3. Définition de l'opacité avec fade-out externe
+                            Dim alphaBase As Double = 255 * opaciteGlobale
+                            Dim alpha As Double = alphaBase
+                            ' The fade starts closer to the centre than on the passport photo (0.3
+                            ' against 0.6).
+                            Dim seuil As Double = 0.3
 
-                        If distanceRect > seuil Then
-                            Dim t As Double = (distanceRect - seuil) / (1.0 - seuil)
-                            alpha = alphaBase * (1.0 - Math.Min(1.0, Math.Pow(t, 1.5)))
-                        End If
+                            If distanceRect > seuil Then
+                                Dim t As Double = (distanceRect - seuil) / (1.0 - seuil)
+                                alpha = alphaBase * (1.0 - Math.Min(1.0, Math.Pow(t, 1.5)))
+                            End If
 
-                        ' Sécurité anti-bords blancs : opacité réduite sur les bords pour un filigrane propre
-                        If x < 5 OrElse x > bmp.Width - 5 OrElse y < 5 OrElse y > bmp.Height - 5 Then
-                            ' Near the edges alpha is capped at 20 % of the base, for example 51 *
-                            ' 0.2 ≈ 10.
-                            alpha = Math.Min(alpha, alphaBase * 0.2)
-                        End If
+                            ' Sécurité anti-bords blancs : opacité réduite sur les bords pour un filigrane propre
+                            If x < 5 OrElse x > bmp.Width - 5 OrElse y < 5 OrElse y > bmp.Height - 5 Then
+                                ' Near the edges alpha is capped at 20 % of the base, for example 51 *
+                                ' 0.2 ≈ 10.
+                                alpha = Math.Min(alpha, alphaBase * 0.2)
+                            End If
 
-                        ' Application du pixel noir et blanc avec transparence
-                        filigrane.SetPixel(x, y, Color.FromArgb(CInt(alpha), gris, gris, gris))
+                            ' Application du pixel noir et blanc avec transparence
+                            filigrane.SetPixel(x, y, Color.FromArgb(CInt(alpha), gris, gris, gris))
+                        Next
                     Next
-                Next
 
-                ' Sauvegarde dans le flux mémoire
-                Using msOut As New MemoryStream()
-                    filigrane.Save(msOut, ImageFormat.Png)
-                    Return msOut.ToArray()
-                End Using
+                    ' Sauvegarde dans le flux mémoire
+                    Using msOut As New MemoryStream()
+                        filigrane.Save(msOut, ImageFormat.Png)
+                        Return msOut.ToArray()
+                    End Using
                 End Using
             End Using
         End Using

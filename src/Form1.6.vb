@@ -183,60 +183,60 @@ Partial Public Class Form1
                   }
             Using fBrush As Brush = New SolidBrush(e.CellStyle.ForeColor)
 
-            Dim x As Single = e.CellBounds.X + 12
-            Dim y As Single = e.CellBounds.Y + (e.CellBounds.Height - font.Height) / 2
+                Dim x As Single = e.CellBounds.X + 12
+                Dim y As Single = e.CellBounds.Y + (e.CellBounds.Height - font.Height) / 2
 
-            Dim remaining As String = value
-            ' Each pass draws the text before the earliest match, then the match on its bubble,
-            ' and continues with the rest. For example, "x Voir les Details" draws "x " and then
-            ' one bubble. The loop ends when no key remains.
-            While remaining.Length > 0
-                Dim minIndex As Integer = Integer.MaxValue
-                Dim matchedKey As String = Nothing
-                Dim matchedBrush As Brush = Nothing
+                Dim remaining As String = value
+                ' Each pass draws the text before the earliest match, then the match on its bubble,
+                ' and continues with the rest. For example, "x Voir les Details" draws "x " and then
+                ' one bubble. The loop ends when no key remains.
+                While remaining.Length > 0
+                    Dim minIndex As Integer = Integer.MaxValue
+                    Dim matchedKey As String = Nothing
+                    Dim matchedBrush As Brush = Nothing
 
-                For Each pair In customActions
-                    Dim idx = remaining.IndexOf(pair.Key, StringComparison.OrdinalIgnoreCase)
-                    If idx >= 0 AndAlso idx < minIndex Then
-                        minIndex = idx
-                        matchedKey = pair.Key
-                        matchedBrush = pair.Value
+                    For Each pair In customActions
+                        Dim idx = remaining.IndexOf(pair.Key, StringComparison.OrdinalIgnoreCase)
+                        If idx >= 0 AndAlso idx < minIndex Then
+                            minIndex = idx
+                            matchedKey = pair.Key
+                            matchedBrush = pair.Value
+                        End If
+                    Next
+
+                    If matchedKey Is Nothing Then
+                        g.DrawString(remaining, font, fBrush, x, y)
+                        Exit While
                     End If
-                Next
 
-                If matchedKey Is Nothing Then
-                    g.DrawString(remaining, font, fBrush, x, y)
-                    Exit While
-                End If
+                    Dim beforeText = remaining.Substring(0, minIndex)
+                    Dim beforeSize = g.MeasureString(beforeText, font)
 
-                Dim beforeText = remaining.Substring(0, minIndex)
-                Dim beforeSize = g.MeasureString(beforeText, font)
+                    g.DrawString(beforeText, font, fBrush, x, y)
+                    x += beforeSize.Width
 
-                g.DrawString(beforeText, font, fBrush, x, y)
-                x += beforeSize.Width
+                    ' The link text is cut from the cell value rather than taken from the key, so the
+                    ' cell's own casing is drawn.
+                    Dim linkText = remaining.Substring(minIndex, matchedKey.Length)
+                    Dim linkSize = g.MeasureString(linkText, font)
 
-                ' The link text is cut from the cell value rather than taken from the key, so the
-                ' cell's own casing is drawn.
-                Dim linkText = remaining.Substring(minIndex, matchedKey.Length)
-                Dim linkSize = g.MeasureString(linkText, font)
+                    ' === Dessine une bulle colorée autour du lien ===
+                    Dim bgWidth As Single = 8
+                    Dim bgHeight As Single = 4
 
-                ' === Dessine une bulle colorée autour du lien ===
-                Dim bgWidth As Single = 8
-                Dim bgHeight As Single = 4
+                    Dim bgRect As New RectangleF(x - bgWidth, e.CellBounds.Y + (e.CellBounds.Height - linkSize.Height) / 2 - bgHeight,
+                             linkSize.Width + bgWidth * 2, linkSize.Height + bgHeight * 2)
 
-                Dim bgRect As New RectangleF(x - bgWidth, e.CellBounds.Y + (e.CellBounds.Height - linkSize.Height) / 2 - bgHeight,
-                         linkSize.Width + bgWidth * 2, linkSize.Height + bgHeight * 2)
+                    Using path As GraphicsPath = GetRoundedRectPath(bgRect, 5)
+                        g.FillPath(matchedBrush, path)
+                    End Using
 
-                Using path As GraphicsPath = GetRoundedRectPath(bgRect, 5)
-                    g.FillPath(matchedBrush, path)
-                End Using
+                    ' === Dessine le texte du lien par-dessus la bulle ===
+                    g.DrawString(linkText, font, fBrush, x, y)
+                    x += linkSize.Width
 
-                ' === Dessine le texte du lien par-dessus la bulle ===
-                g.DrawString(linkText, font, fBrush, x, y)
-                x += linkSize.Width
-
-                remaining = remaining.Substring(minIndex + matchedKey.Length)
-            End While
+                    remaining = remaining.Substring(minIndex + matchedKey.Length)
+                End While
             End Using
 
             e.Paint(e.CellBounds, DataGridViewPaintParts.Border)

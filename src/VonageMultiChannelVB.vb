@@ -31,23 +31,23 @@ Module VonageMultiChannelVB
             ' ===================================
 
             Using smtp As New SmtpClient(smtpHost)
-            smtp.Port = smtpPort
-            ' With port 587, EnableSsl upgrades the connection through STARTTLS.
-            smtp.EnableSsl = My.Settings.SmtpSsl
+                smtp.Port = smtpPort
+                ' With port 587, EnableSsl upgrades the connection through STARTTLS.
+                smtp.EnableSsl = My.Settings.SmtpSsl
 
-            smtp.Credentials = New NetworkCredential(smtpUser, smtpPass)
+                smtp.Credentials = New NetworkCredential(smtpUser, smtpPass)
 
-            Using message As New MailMessage()
-            message.From = New MailAddress(emailFrom, "Scolaris")
-            ' An empty or malformed address throws here, so nothing is sent and the error goes to
-            ' the message box.
-            message.To.Add(toEmail)
-            message.Subject = subject
-            message.Body = body
-            message.IsBodyHtml = False
+                Using message As New MailMessage()
+                    message.From = New MailAddress(emailFrom, "Scolaris")
+                    ' An empty or malformed address throws here, so nothing is sent and the error goes to
+                    ' the message box.
+                    message.To.Add(toEmail)
+                    message.Subject = subject
+                    message.Body = body
+                    message.IsBodyHtml = False
 
-            smtp.Send(message)
-            End Using
+                    smtp.Send(message)
+                End Using
             End Using
 
         Catch ex As Exception

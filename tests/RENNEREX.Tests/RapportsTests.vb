@@ -62,6 +62,16 @@ Public Class RapportsTests
         Return String.Join(" | ", Messages)
     End Function
 
+    ''' <summary>Searches the insolvency list of a class for the whole of the fee "Minerval CS"; returns the messages shown.</summary>
+    Private Shared Function Insolvabilite(classe As String) As String
+        Return Cliquer(Function() F.BtnRechercher_I, Sub()
+                                                        F.RB_ParClasse_I.Checked = True
+                                                        F.CoType_Frais_I.SelectedItem = "Minerval CS"
+                                                        F.RB_Totalite_I.Checked = True
+                                                        F.CoClasse_I.SelectedItem = classe
+                                                    End Sub)
+    End Function
+
     <Fact>
     Public Sub Le_bulletin_d_une_classe_s_affiche_et_se_transfere_en_PDF()
         Donnees()
@@ -178,12 +188,7 @@ Public Class RapportsTests
         Sql("INSERT OR REPLACE INTO eleve (ideleve, Nom, Postnom, Prenom, Sexe, IdPromotion, IdEcole, Annee_scolaire, is_deleted) VALUES ('ELC3S', 'Zawadi', 'Post', 'Pre', 'F', 'PRC1S', @p0, @p1, 0)", Ecole, Annee)
         Sql("INSERT OR REPLACE INTO admission (idadmission, IdEleve, IdPromotion, IdEcole, Date_, Annee_scolaire, Cycle, is_deleted) VALUES ('ADELC3S', 'ELC3S', 'PRC1S', @p0, '2024-09-01', @p1, 'Sécondaire', 0)", Ecole, Annee)
         Try
-            Assert.Equal("", Cliquer(Function() F.BtnRechercher_I, Sub()
-                                                                      F.RB_ParClasse_I.Checked = True
-                                                                      F.CoType_Frais_I.SelectedItem = "Minerval CS"
-                                                                      F.RB_Totalite_I.Checked = True
-                                                                      F.CoClasse_I.SelectedItem = "7C-RAPS"
-                                                                  End Sub))
+            Assert.Equal("", Insolvabilite("7C-RAPS"))
             Assert.Null(Erreur("Report_Insolv"))
             Assert.Equal({"50", "70", "0"}, Colonne("Report_Insolv", "DataSet1", "TotalPaye"))
         Finally
@@ -208,12 +213,7 @@ Public Class RapportsTests
                                                                                                           F.Date_caisse.Value = vide.AddDays(1)
                                                                                                           F.Date_caisse.Value = vide
                                                                                                       End Sub))
-        Assert.Contains("Aucun rapport ne correspond", Cliquer(Function() F.BtnRechercher_I, Sub()
-                                                                                             F.RB_ParClasse_I.Checked = True
-                                                                                             F.CoType_Frais_I.SelectedItem = "Minerval CS"
-                                                                                             F.RB_Totalite_I.Checked = True
-                                                                                             F.CoClasse_I.SelectedItem = "8C-VIDES"
-                                                                                         End Sub))
+        Assert.Contains("Aucun rapport ne correspond", Insolvabilite("8C-VIDES"))
         ' The proclamation list covers the whole school: a school without marks.
         OuvrirSession("Sécondaire", "EC0C01", "Institut Vide C", "USC001", "videc")
         Assert.Contains("Aucun rapport ne correspond", Cliquer(Function() F.Guna2GradientButton34, Sub() F.CoPeriode_Liste_P.SelectedItem = "Période 1"))
