@@ -58,6 +58,7 @@ Public Class SynchronisationManager
             ' Lecture de la dernière date de synchro (Attendue format UTC standard YYYY-MM-DD HH:mm:ss)
             Dim lastSync As DateTime = ChargerDerniereSync()
             Dim tempLatestServerTime As String = ""
+            Dim pullEchoue As Boolean = False
 
             ' 2. Préparation de la colonne synced sur chaque table
             Dim tables As List(Of String) = ObtenirListeTables(sqliteConn)
@@ -92,8 +93,9 @@ Public Class SynchronisationManager
                 Dim serverTimeSuivant As String = SyncTableViaAPI(t, sqliteConn, lastSync, progressBar)
                 ' Every table pulls with the same lastSync loaded at start. The first non-empty
                 ' server_time is kept: a row written on the server during this run, after its
-                ' table was pulled, is newer than it and comes with the next run. If no pull
-                ' succeeds, the cursor stays unchanged.
+                ' table was pulled, is newer than it and comes with the next run. If any pull
+                ' fails (Nothing), the cursor stays unchanged, so that table's rows come next run.
+                If serverTimeSuivant Is Nothing Then pullEchoue = True
                 If String.IsNullOrEmpty(tempLatestServerTime) Then
                     tempLatestServerTime = serverTimeSuivant
                 End If
@@ -107,7 +109,7 @@ Public Class SynchronisationManager
             Next
 
             ' 5. Sauvegarde immuable de la timestamp renvoyée par le backend (Le curseur atomique)
-            If Not String.IsNullOrEmpty(tempLatestServerTime) Then
+            If Not pullEchoue AndAlso Not String.IsNullOrEmpty(tempLatestServerTime) Then
                 ' The cursor is written only once, after every table has been processed. If an
                 ' exception aborts the run, the old cursor is kept and the next run replays from
                 ' it.
@@ -129,7 +131,7 @@ Public Class SynchronisationManager
     ' =========================================================
     Private Shared Function SyncTableViaAPI(tableName As String, sqliteConn As SQLiteConnection, lastSync As DateTime, pb As Guna2ProgressBar) As String
         Dim pk As String = GetPrimaryKey(tableName, sqliteConn)
-        Dim latestServerTime As String = "" ' Variable de capture du curseur de survie (UTC Serveur)
+        Dim latestServerTime As String = Nothing ' Variable de capture du curseur de survie (UTC Serveur) ; Nothing si le pull échoue
 
         If String.IsNullOrEmpty(pk) Then Return ""
 
@@ -213,7 +215,8 @@ Public Class SynchronisationManager
 
                             ' All rows for this table are applied in one transaction, so a single
                             ' failing row rolls back the whole pull for the table. That failure is
-                            ' only logged: success is still set, so there is no retry.
+                            ' logged and keeps the cursor back (Nothing); success is still set, so
+                            ' there is no retry in this run.
                             Using transaction As SQLiteTransaction = sqliteConn.BeginTransaction()
                                 Try
                                     For Each row As Dictionary(Of String, Object) In remoteRows
@@ -222,6 +225,7 @@ Public Class SynchronisationManager
                                     transaction.Commit()
                                 Catch transEx As Exception
                                     transaction.Rollback()
+                                    latestServerTime = Nothing
                                     LogToFile($"❌ Erreur transaction Pull {tableName} : {transEx.Message}")
                                 End Try
                             End Using

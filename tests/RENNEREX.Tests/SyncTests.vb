@@ -171,6 +171,28 @@ Public Class SyncTests
         Assert.Equal("Serveur récent", NomLocal("ELB906"))
         Assert.Equal("Serveur récent", CStr(AuServeur("eleve", "ideleve", "ELB906")("Nom")))
 
+        ' A pull that fails keeps the cursor back, so its rows come with a later sync: here the
+        ' server cannot read its pupils, then sends one with a column this machine lacks yet.
+        Envoyer("eleve", Eleve("ELB909", "Panne", Date.UtcNow))
+        Dim fichier = Path.Combine(Environment.GetEnvironmentVariable("RENNEREX_SERVER_DATA"), "eleve.json")
+        Dim contenu = File.ReadAllText(fichier)
+        File.WriteAllText(fichier, "[")
+        Try
+            Synchroniser(Sub() SyncManager.SyncManuelle_instantane())
+        Finally
+            File.WriteAllText(fichier, contenu)
+        End Try
+        Assert.Null(NomLocal("ELB909"))
+        Dim nouveau = Eleve("ELB910", "Colonne", Date.UtcNow)
+        nouveau("Surnom") = "Kadogo"
+        Envoyer("eleve", nouveau)
+        Synchroniser(Sub() SyncManager.SyncManuelle_instantane())
+        Assert.Null(NomLocal("ELB910"))
+        Sql("ALTER TABLE eleve ADD COLUMN Surnom TEXT")
+        Synchroniser(Sub() SyncManager.SyncManuelle_instantane())
+        Assert.Equal("Panne", NomLocal("ELB909"))
+        Assert.Equal("Colonne", NomLocal("ELB910"))
+
         ' The full sync (inscription tab) clears the cursor and brings the older row too.
         OuvrirSession("Sécondaire", "ECB001", "Lycée Sync", "USB001", "synchro")
         ViderMessages()
