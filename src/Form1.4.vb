@@ -243,7 +243,7 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Loads every active student fingerprint template, from all schools, as (IdEleve, template)
-    ''' pairs. If a row fails, for example a NULL FTemp that cannot be cast to Byte(), the message
+    ''' pairs. A row whose FTemp is NULL or unreadable is left out; if the query fails, the message
     ''' is shown and the rows read before it are still returned.
     ''' </summary>
     Public Function GetAllTemplates() As List(Of Tuple(Of String, Template))
@@ -257,10 +257,14 @@ Partial Public Class Form1
                 Using reader As SQLiteDataReader = cmd.ExecuteReader()
                     While reader.Read()
                         Dim studentId As String = reader("IdEleve").ToString()
-                        Dim blobBytes As Byte() = DirectCast(reader("FTemp"), Byte())
+                        Dim blobBytes As Byte() = TryCast(reader("FTemp"), Byte())
 
                         Dim fpTemplate As New Template()
-                        fpTemplate.DeSerialize(blobBytes)
+                        Try
+                            fpTemplate.DeSerialize(blobBytes)
+                        Catch
+                            Continue While ' an unreadable print leaves only its own owner out
+                        End Try
 
                         templates.Add(New Tuple(Of String, Template)(studentId, fpTemplate))
                     End While
@@ -284,10 +288,14 @@ Partial Public Class Form1
                 Using reader As SQLiteDataReader = cmd.ExecuteReader()
                     While reader.Read()
                         Dim studentId As String = reader("IdEleve").ToString()
-                        Dim blobBytes As Byte() = DirectCast(reader("FTemp"), Byte())
+                        Dim blobBytes As Byte() = TryCast(reader("FTemp"), Byte())
 
                         Dim fpTemplate As New Template()
-                        fpTemplate.DeSerialize(blobBytes)
+                        Try
+                            fpTemplate.DeSerialize(blobBytes)
+                        Catch
+                            Continue While ' an unreadable print leaves only its own owner out
+                        End Try
 
                         templates.Add(New Tuple(Of String, Template)(studentId, fpTemplate))
                     End While
@@ -315,10 +323,14 @@ Partial Public Class Form1
                 Using reader As SQLiteDataReader = cmd.ExecuteReader()
                     While reader.Read()
                         Dim AgentId As String = reader("IdAgent").ToString()
-                        Dim blobBytes As Byte() = DirectCast(reader("FTemp"), Byte())
+                        Dim blobBytes As Byte() = TryCast(reader("FTemp"), Byte())
 
                         Dim fpTemplate As New Template()
-                        fpTemplate.DeSerialize(blobBytes)
+                        Try
+                            fpTemplate.DeSerialize(blobBytes)
+                        Catch
+                            Continue While ' an unreadable print leaves only its own owner out
+                        End Try
                         templates.Add(New Tuple(Of String, Template)(AgentId, fpTemplate))
                     End While
                 End Using

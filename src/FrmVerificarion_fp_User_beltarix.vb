@@ -38,10 +38,14 @@ Public Class FrmVerificarion_fp_User_beltarix
                         Dim userId As String = reader("IdUser").ToString()
 
                         ' ✅ Lecture directe du champ BLOB fp_user
-                        Dim fpBytes As Byte() = DirectCast(reader("fp_user"), Byte())
+                        Dim fpBytes As Byte() = TryCast(reader("fp_user"), Byte())
 
                         Dim fpTemplate As New DPFP.Template()
-                        fpTemplate.DeSerialize(fpBytes)
+                        Try
+                            fpTemplate.DeSerialize(fpBytes)
+                        Catch
+                            Continue While ' an unreadable print leaves only its own user out
+                        End Try
 
                         templatesList.Add(New Tuple(Of String, DPFP.Template)(userId, fpTemplate))
                     End While
@@ -49,8 +53,7 @@ Public Class FrmVerificarion_fp_User_beltarix
             End Using
 
         Catch ex As Exception
-            ' After any failure the list holds only the rows read before it, and is empty if the
-            ' first row fails.
+            ' After a failure of the query the list holds only the rows read before it.
             MsgBox("Erreur récupération templates : " & ex.Message)
         End Try
 

@@ -75,6 +75,9 @@ Public Class AdminTests
 
     <Fact>
     Public Sub Un_admin_se_connecte_par_mot_de_passe_puis_empreinte()
+        ' An admin listed before this one whose stored print cannot be read.
+        CreerAdmin("ADA500", "admin50", "pw50")
+        Sql("UPDATE users SET fp_User = X'00' WHERE iduser = 'ADA500'")
         CreerAdmin("ADA501", "admin5", "pw5", "Recensement", "Reglage", "Historique")
         Enroler("ADA501", "admin5-index")
         ConnecterAdmin("admin5", "pw5", "admin5-index")
