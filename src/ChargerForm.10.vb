@@ -25,7 +25,7 @@ Partial Module ChargerForm
 
             Dim query As String = "
             SELECT e.IdEleve,  
-                   e.nom || ' ' || e.postnom || ' ' || e.prenom AS NomComplet, 
+                   e.nom || ' ' || IFNULL(e.postnom,'') || ' ' || e.prenom AS NomComplet, 
                    e.nom, e.Postnom, e.prenom, p.Sigle
             FROM Eleve e
             INNER JOIN Admission a ON e.IdEleve = a.IdEleve
@@ -97,7 +97,7 @@ Partial Module ChargerForm
             ' admitted in any cycle of the school and year.
             Dim query As String = "
             SELECT e.IdEleve,  
-                   e.nom || ' ' || e.postnom || ' ' || e.prenom AS NomComplet, 
+                   e.nom || ' ' || IFNULL(e.postnom,'') || ' ' || e.prenom AS NomComplet, 
                    e.nom, e.Postnom, e.prenom, e.Sexe, e.photo, p.Sigle
             FROM Eleve e
             INNER JOIN Admission a ON e.IdEleve = a.IdEleve
@@ -163,7 +163,7 @@ Partial Module ChargerForm
 
             Dim query As String = "
             SELECT e.IdEleve,  
-                   e.nom || ' ' || e.postnom || ' ' || e.prenom AS NomComplet , d.Decision
+                   e.nom || ' ' || IFNULL(e.postnom,'') || ' ' || e.prenom AS NomComplet , d.Decision
                   
             FROM Eleve e
             INNER JOIN Admission a ON e.IdEleve = a.IdEleve
@@ -218,7 +218,7 @@ Partial Module ChargerForm
 
         Dim query As String = "
                 SELECT e.IdEleve,  
-                       e.nom || ' ' || e.postnom || ' ' || e.prenom AS NomComplet, d.Decision
+                       e.nom || ' ' || IFNULL(e.postnom,'') || ' ' || e.prenom AS NomComplet, d.Decision
                 FROM Eleve e
                 INNER JOIN Admission a ON e.IdEleve = a.IdEleve
                 INNER JOIN Deliberation d ON a.IdEleve = d.IdEleve

@@ -299,7 +299,7 @@ Partial Module ChargerForm
     JOIN ecole ec
         ON ec.idecole = a.IdEcole
        AND IFNULL(ec.is_deleted,0) = 0
-    WHERE (e.Nom || ' ' || e.Postnom || ' ' || e.Prenom) LIKE @Recherche
+    WHERE (e.Nom || ' ' || IFNULL(e.Postnom,'') || ' ' || e.Prenom) LIKE @Recherche
        OR e.ideleve LIKE @Recherche
     ORDER BY e.Nom, e.Postnom, e.Prenom, e.ideleve, co_ref.Categorie, c.Cours;"
 
@@ -312,8 +312,8 @@ Partial Module ChargerForm
                 cmd_c.Parameters.AddWithValue("@An_sc", annee_scolaire)
                 ' The trimmed text is wrapped in % on both sides, so "Kas" matches any "Nom
                 ' Postnom Prenom" containing it, or any ID containing it. Blank input becomes "%%"
-                ' and matches every admitted pupil. If any name part is NULL, the concatenation is
-                ' NULL and only the ID test can match. SQLite LIKE ignores case for ASCII letters.
+                ' and matches every admitted pupil. A NULL postnom counts as empty; if the nom or
+                ' prenom is NULL, the concatenation is NULL and only the ID test can match. SQLite LIKE ignores case for ASCII letters.
                 cmd_c.Parameters.AddWithValue("@Recherche", "%" & rechercheEleve.Trim() & "%")
 
                 Using da_c As New SQLiteDataAdapter(cmd_c)

@@ -142,12 +142,11 @@ Partial Module ChargerForm
     Public Sub chargerClasseDeliberSQL(ecole As String, promotion As String, Annee_scolaire As String, c1 As Guna.UI2.WinForms.Guna2DataGridView)
         c1.Rows.Clear()
         cc.Connect()
-        ' Here a NULL in any name part makes NomComplet NULL, because this query concatenates the
-        ' parts without IFNULL.
+        ' A pupil with no postnom keeps a name: a NULL postnom counts as empty.
         Dim sql As String = "
         SELECT 
             e.IdEleve,
-            e.nom || ' ' || e.postnom || ' ' || e.prenom AS NomComplet,
+            e.nom || ' ' || IFNULL(e.postnom,'') || ' ' || e.prenom AS NomComplet,
             SUM(IFNULL(c.P1,0)) AS TotalP1,
             SUM(IFNULL(c.P2,0)) AS TotalP2,
             SUM(IFNULL(c.Examen1,0)) AS TotalEx1,
@@ -212,7 +211,7 @@ Partial Module ChargerForm
         Dim sql As String = "
         SELECT 
             e.IdEleve,
-            e.nom || ' ' || e.postnom || ' ' || e.prenom AS NomComplet,
+            e.nom || ' ' || IFNULL(e.postnom,'') || ' ' || e.prenom AS NomComplet,
             SUM(IFNULL(c.P1,0)) AS TotalP1,
             SUM(IFNULL(c.P2,0)) AS TotalP2,
             SUM(IFNULL(c.Examen1,0)) AS TotalEx1,
@@ -335,7 +334,7 @@ Partial Module ChargerForm
         Dim sql As String = $"
         SELECT 
             e.IdEleve,
-            e.nom || ' ' || e.postnom || ' ' || e.prenom AS NomComplet,
+            e.nom || ' ' || IFNULL(e.postnom,'') || ' ' || e.prenom AS NomComplet,
             SUM(IFNULL(c.P1,0)) AS TotalP1,
             SUM(IFNULL(c.P2,0)) AS TotalP2,
             SUM(IFNULL(c.Examen1,0)) AS TotalEx1,
@@ -437,7 +436,7 @@ Partial Module ChargerForm
         Dim sql As String = $"
         SELECT 
             e.IdEleve,
-            e.nom || ' ' || e.postnom || ' ' || e.prenom AS NomComplet,
+            e.nom || ' ' || IFNULL(e.postnom,'') || ' ' || e.prenom AS NomComplet,
             SUM(IFNULL(c.P1,0)) AS TotalP1,
             SUM(IFNULL(c.P2,0)) AS TotalP2,
             SUM(IFNULL(c.Examen1,0)) AS TotalEx1,

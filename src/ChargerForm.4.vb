@@ -35,7 +35,7 @@ Partial Module ChargerForm
         Dim sql As String = $"
         SELECT 
             e.IdEleve,
-            e.nom || ' ' || e.postnom || ' ' || e.prenom AS NomComplet,
+            e.nom || ' ' || IFNULL(e.postnom,'') || ' ' || e.prenom AS NomComplet,
             SUM(IFNULL(c.P1,0)) AS TotalP1,
             SUM(IFNULL(c.P2,0)) AS TotalP2,
             SUM(IFNULL(c.Examen1,0)) AS TotalEx1,
@@ -185,7 +185,7 @@ Partial Module ChargerForm
             Dim sql As String = $"
 SELECT 
     e.IdEleve,
-    e.nom || ' ' || e.postnom || ' ' || e.prenom AS NomEleve,
+    e.nom || ' ' || IFNULL(e.postnom,'') || ' ' || e.prenom AS NomEleve,
     ROUND({pctExpr},1) AS Pourcentage,
 
     -- Rang par promotion avec égalité de pourcentage

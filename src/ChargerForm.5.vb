@@ -121,7 +121,7 @@ Partial Module ChargerForm
     JOIN Ecole ec
         ON ec.IdEcole = a.IdEcole
        AND IFNULL(ec.is_deleted,0) = 0
-    WHERE (e.Nom || ' ' || e.Postnom || ' ' || e.Prenom) LIKE @Recherche
+    WHERE (e.Nom || ' ' || IFNULL(e.Postnom,'') || ' ' || e.Prenom) LIKE @Recherche
        OR e.IdEleve LIKE @Recherche
     ORDER BY c.Cours;"
 
@@ -137,8 +137,8 @@ Partial Module ChargerForm
             cmd.Parameters.AddWithValue("@Idpromotion", promotion)
             cmd.Parameters.AddWithValue("@An_sc", annee_scolaire)
             ' The search is wrapped in % for a partial match. An empty or all-space search becomes
-            ' "%%", which matches every student in the class. If any name part is NULL, the
-            ' concatenated name is NULL and the student can then match only on IdEleve.
+            ' "%%", which matches every student in the class. A NULL postnom counts as empty; if
+            ' the nom or prenom is NULL, the name is NULL and the student matches only on IdEleve.
             cmd.Parameters.AddWithValue("@Recherche", "%" & rechercheEleve.Trim & "%")
 
             Using da As New SQLiteDataAdapter(cmd)
@@ -225,7 +225,7 @@ Partial Module ChargerForm
 
         Dim str As String = "SELECT 
     e.IdEleve,
-    e.nom || ' ' || e.postnom || ' ' || e.prenom AS NomEleve,
+    e.nom || ' ' || IFNULL(e.postnom,'') || ' ' || e.prenom AS NomEleve,
     f.Denom AS Typefrais,
     f.Devise,
     ec.Nom_Ecole,
@@ -324,7 +324,7 @@ ORDER BY p.Sigle, e.IdEleve;
 
         Dim str As String = "SELECT 
     e.IdEleve,
-    e.nom || ' ' || e.postnom || ' ' || e.prenom AS NomEleve,
+    e.nom || ' ' || IFNULL(e.postnom,'') || ' ' || e.prenom AS NomEleve,
     f.Denom AS Typefrais,
     f.Devise,
     ec.Nom_Ecole,
@@ -427,7 +427,7 @@ ORDER BY p.Sigle, e.IdEleve;
         ' allows; every row in a group shares @Tranche, so the value is the same throughout.
         Dim str As String = "SELECT 
     e.IdEleve,
-    e.nom || ' ' || e.postnom || ' ' || e.prenom AS NomEleve,
+    e.nom || ' ' || IFNULL(e.postnom,'') || ' ' || e.prenom AS NomEleve,
     f.Denom AS Typefrais,
     t.Tranche,
     f.Devise,
@@ -534,7 +534,7 @@ ORDER BY p.Sigle, e.IdEleve;
 
         Dim str As String = "SELECT 
     e.IdEleve,
-    e.nom || ' ' || e.postnom || ' ' || e.prenom AS NomEleve,
+    e.nom || ' ' || IFNULL(e.postnom,'') || ' ' || e.prenom AS NomEleve,
     f.Denom AS Typefrais,
     t.Tranche,
     f.Devise,

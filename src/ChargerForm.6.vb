@@ -22,7 +22,7 @@ Partial Module ChargerForm
         Dim sql As String =
        "SELECT 
     pt.Idpaiement       AS IdPaiement,
-    e.nom || ' ' || e.postnom || ' ' || e.prenom AS NomEleve,
+    e.nom || ' ' || IFNULL(e.postnom,'') || ' ' || e.prenom AS NomEleve,
     pt.Description      AS Description,
     pt.Date_            AS Date_,
     pt.Montant          AS Montant,
@@ -120,7 +120,7 @@ ORDER BY pt.Date_, pt.IdEleve, pt.Idpaiement;
         Dim sql As String =
        "SELECT 
     pt.Idpaiement       AS IdPaiement,
-    e.nom || ' ' || e.postnom || ' ' || e.prenom AS NomEleve,
+    e.nom || ' ' || IFNULL(e.postnom,'') || ' ' || e.prenom AS NomEleve,
     pt.Description      AS Description,
     pt.Date_            AS Date_,
     pt.Montant          AS Montant,
@@ -588,7 +588,7 @@ ORDER BY pt.Date_, pt.Idpaiement;
         Dim sql As String =
        "SELECT 
     a.IdAdmission       AS IdAdmission,
-    e.nom || ' ' || e.postnom || ' ' || e.prenom AS NomEleve,   
+    e.nom || ' ' || IFNULL(e.postnom,'') || ' ' || e.prenom AS NomEleve,   
     e.Adresse           As AdresseEleve,
     a.Date_            AS Date_,
     ec.Nom_Ecole        AS Nom_Ecole,

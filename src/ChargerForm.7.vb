@@ -56,14 +56,14 @@ Partial Module ChargerForm
         End With
 
         Dim query As String
-        ' The pupil name is nom, postnom and prenom joined by single spaces. If any part is NULL,
-        ' SQLite makes the whole concatenation NULL. Two pupils with the same full name in the
+        ' The pupil name is nom, postnom and prenom joined by single spaces. A NULL postnom counts
+        ' as empty; if the nom or prenom is NULL, SQLite makes the whole concatenation NULL. Two pupils with the same full name in the
         ' same year and school both come back, one letter each.
         query =
         "SELECT 
     a.IdAdmission       AS IdAdmission,
     a.Cycle             AS Cycle,
-    e.nom || ' ' || e.postnom || ' ' || e.prenom AS NomEleve,  
+    e.nom || ' ' || IFNULL(e.postnom,'') || ' ' || e.prenom AS NomEleve,  
     e.Adresse           AS AdresseEleve,
     a.Date_             AS Date_,
     ec.Nom_Ecole        AS Nom_Ecole,
@@ -179,7 +179,7 @@ ORDER BY a.IdEleve, NomEleve, a.IdAdmission;
 )
 SELECT 
     a.IdAdmission       AS IdAdmission,
-    e.nom || ' ' || e.postnom || ' ' || e.prenom AS NomEleve,  
+    e.nom || ' ' || IFNULL(e.postnom,'') || ' ' || e.prenom AS NomEleve,  
     e.Adresse           AS AdresseEleve,
     a.Date_             AS Date_,
     ec.Nom_Ecole        AS Nom_Ecole,
@@ -289,7 +289,7 @@ ORDER BY a.IdEleve, NomEleve, a.IdPromotion;
 )
 SELECT 
     a.IdAdmission       AS IdAdmission,
-    e.nom || ' ' || e.postnom || ' ' || e.prenom AS NomEleve,  
+    e.nom || ' ' || IFNULL(e.postnom,'') || ' ' || e.prenom AS NomEleve,  
     e.Adresse           AS AdresseEleve,
     e.Date_             AS Date_,
     ec.Nom_Ecole        AS Nom_Ecole,
@@ -397,7 +397,7 @@ WITH Totaux AS (
 )
 SELECT 
     a.IdAdmission       AS IdAdmission,
-    e.nom || ' ' || e.postnom || ' ' || e.prenom AS NomEleve,  
+    e.nom || ' ' || IFNULL(e.postnom,'') || ' ' || e.prenom AS NomEleve,  
     e.Adresse           AS AdresseEleve,
     a.Date_             AS Date_,
     ec.Nom_Ecole        AS Nom_Ecole,
@@ -504,7 +504,7 @@ ORDER BY a.IdEleve, NomEleve;
     WHERE IFNULL(e.is_deleted,0) = 0
 )
 SELECT 
-    e.nom || ' ' || e.postnom || ' ' || e.prenom AS NomEleve,  
+    e.nom || ' ' || IFNULL(e.postnom,'') || ' ' || e.prenom AS NomEleve,  
     e.Adresse           AS AdresseEleve,
     e.Date_             AS Date_,
     ec.Nom_Ecole        AS Nom_Ecole,
@@ -600,7 +600,7 @@ ORDER BY e.IdEleve, NomEleve;
         query =
         "SELECT 
     pt.Idpaiement       AS IdPaiement,
-    e.nom || ' ' || e.postnom || ' ' || e.prenom AS NomEleve,
+    e.nom || ' ' || IFNULL(e.postnom,'') || ' ' || e.prenom AS NomEleve,
     pt.Description      AS Description,
     pt.Date_            AS Date_,
     pt.Montant          AS Montant,

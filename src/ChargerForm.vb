@@ -107,7 +107,7 @@ Partial Module ChargerForm
             Dim sqlCmd As New SQLiteCommand
             Dim sdr As SQLiteDataReader
             Dim sql As String = "
-        SELECT e.IdEleve, e.nom || ' ' || e.postnom || ' ' || e.prenom AS NomComplet, e.Contact1, e.Contact2, e.Email, p.Sigle
+        SELECT e.IdEleve, e.nom || ' ' || IFNULL(e.postnom,'') || ' ' || e.prenom AS NomComplet, e.Contact1, e.Contact2, e.Email, p.Sigle
         FROM Eleve e
             LEFT JOIN admission a ON e.IdEleve = a.IdEleve
             LEFT JOIN promotion p ON a.Idpromotion = p.Idpromotion
@@ -155,7 +155,7 @@ Partial Module ChargerForm
             Dim sqlCmd As New SQLiteCommand
             Dim sdr As SQLiteDataReader
             Dim sql As String = "
-        SELECT e.IdEleve, e.nom || ' ' || e.postnom || ' ' || e.prenom AS NomComplet, e.Contact1, e.Contact2, e.Email, p.Sigle
+        SELECT e.IdEleve, e.nom || ' ' || IFNULL(e.postnom,'') || ' ' || e.prenom AS NomComplet, e.Contact1, e.Contact2, e.Email, p.Sigle
         FROM Eleve e
             LEFT JOIN admission a ON e.IdEleve = a.IdEleve
             LEFT JOIN promotion p ON a.Idpromotion = p.Idpromotion
@@ -201,7 +201,7 @@ Partial Module ChargerForm
             Dim sqlCmd As New SQLiteCommand
             Dim sdr As SQLiteDataReader
             Dim sql As String = "
-        SELECT e.IdEleve, e.nom || ' ' || e.postnom || ' ' || e.prenom AS NomComplet, e.Contact1, e.Contact2, e.Email, p.Sigle
+        SELECT e.IdEleve, e.nom || ' ' || IFNULL(e.postnom,'') || ' ' || e.prenom AS NomComplet, e.Contact1, e.Contact2, e.Email, p.Sigle
         FROM Eleve e
             LEFT JOIN admission a ON e.IdEleve = a.IdEleve
             LEFT JOIN promotion p ON a.Idpromotion = p.Idpromotion
@@ -251,7 +251,7 @@ Partial Module ChargerForm
             Dim sqlCmd As New SQLiteCommand
             Dim sdr As SQLiteDataReader
             Dim sql As String = "
-        SELECT e.IdEleve, e.nom || ' ' || e.postnom || ' ' || e.prenom AS NomComplet, p.Idpaiement, p.Description, p.montant, p.Date_
+        SELECT e.IdEleve, e.nom || ' ' || IFNULL(e.postnom,'') || ' ' || e.prenom AS NomComplet, p.Idpaiement, p.Description, p.montant, p.Date_
         FROM Eleve e
             LEFT JOIN admission a ON e.IdEleve = a.IdEleve
             LEFT JOIN paiement p ON a.IdEleve = p.IdEleve

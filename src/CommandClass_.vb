@@ -2008,8 +2008,8 @@ Public Class CommandClass_
                                           WHERE   IdEcole=@IdEcole 
                                                    AND Annee_scolaire=@An_sc                                                 
                                                      AND IdPromotion=@IdPromotion 
-                                                     AND IdUtilisateur=@IdUtilisateur 
-                                                    AND  Date_=@Date_  
+                                                     AND Nom=@Nom 
+                                                    AND  cycle=@cycle  
                                                     AND is_deleted=0"
 
                 Using updateCmd As New SQLiteCommand(update, con)
@@ -2022,6 +2022,8 @@ Public Class CommandClass_
                         .AddWithValue("@IdPromotion", IdPromotion)
                         .AddWithValue("@IdUtilisateur", IdUtilisateur)
                         .AddWithValue("@Date_", Date_)
+                        .AddWithValue("@Nom", Nom)
+                        .AddWithValue("@cycle", Cycle)
                     End With
                     updateCmd.ExecuteNonQuery()
                     MsgBox("Votre transfert a été effectué", MsgBoxStyle.Information, "Info")
@@ -2469,7 +2471,7 @@ Public Class CommandClass_
     p.TypePersonne as [Type],
     -- Récupération du Nom
     CASE 
-        WHEN p.TypePersonne = 'ELEVE' THEN (SELECT Nom || ' ' || Postnom || ' ' || Prenom FROM eleve WHERE ideleve = p.Identifiant)
+        WHEN p.TypePersonne = 'ELEVE' THEN (SELECT Nom || ' ' || IFNULL(Postnom,'') || ' ' || Prenom FROM eleve WHERE ideleve = p.Identifiant)
         WHEN p.TypePersonne = 'AGENT' THEN (SELECT Nom || ' ' || Postnom || ' ' || Prenom FROM agent WHERE idagent = p.Identifiant)
     END AS [Nom Complet],
     -- AJOUT INDISPENSABLE DU SEXE
@@ -2522,13 +2524,13 @@ Public Class CommandClass_
             query = "
             SELECT 
                 e.ideleve as [ID], 
-                e.Nom || ' ' || e.Postnom || ' ' || e.Prenom as [Nom Complet], 
+                e.Nom || ' ' || IFNULL(e.Postnom,'') || ' ' || e.Prenom as [Nom Complet], 
                 p.Denommination as [Classe],
                 (
                     SELECT COUNT(DISTINCT date_formatee) 
                     FROM (
                         -- Ici on simule les jours de l'école (jours où au moins 1 personne a badgé)
-                        SELECT DISTINCT Date_ as date_formatee FROM presence WHERE IdEcole = @idEcole AND strftime('%m', Date_) = strftime('%m', 'now')
+                        SELECT DISTINCT Date_ as date_formatee FROM presence WHERE IdEcole = @idEcole AND strftime('%Y-%m', Date_) = strftime('%Y-%m', 'now')
                     ) AS jours_ecole
                     WHERE date_formatee NOT IN (SELECT Date_ FROM presence WHERE Identifiant = e.ideleve)
                 ) AS [Absences Mois]
@@ -2548,7 +2550,7 @@ Public Class CommandClass_
                 (
                     SELECT COUNT(DISTINCT date_formatee) 
                     FROM (
-                        SELECT DISTINCT Date_ as date_formatee FROM presence WHERE IdEcole = @idEcole AND strftime('%m', Date_) = strftime('%m', 'now')
+                        SELECT DISTINCT Date_ as date_formatee FROM presence WHERE IdEcole = @idEcole AND strftime('%Y-%m', Date_) = strftime('%Y-%m', 'now')
                     ) AS jours_ecole
                     WHERE date_formatee NOT IN (SELECT Date_ FROM presence WHERE Identifiant = ag.idagent)
                 ) AS [Absences Mois]
@@ -2580,7 +2582,7 @@ Public Class CommandClass_
             query = "
             SELECT 
                 e.ideleve as [ID], 
-                e.Nom || ' ' || e.Postnom || ' ' || e.Prenom as [Nom Complet], 
+                e.Nom || ' ' || IFNULL(e.Postnom,'') || ' ' || e.Prenom as [Nom Complet], 
                 p.Denommination as [Classe/Service],
                 (
                     SELECT COUNT(DISTINCT Date_) 

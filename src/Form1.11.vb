@@ -554,8 +554,8 @@ Partial Public Class Form1
         Dim idTrouve As String = Nothing
         If String.IsNullOrWhiteSpace(nomRecherche) Then Return Nothing
 
-        ' If any of the three name parts is NULL, the concatenation is NULL and the student never
-        ' matches. SQLite's LIKE ignores case only for ASCII letters. Without ORDER BY, which of
+        ' A NULL postnom counts as empty; if the nom or prenom is NULL, the concatenation is NULL
+        ' and the student never matches. SQLite's LIKE ignores case only for ASCII letters. Without ORDER BY, which of
         ' several matches comes back is not fixed.
         Dim sql As String = "
         SELECT e.IdEleve
@@ -565,7 +565,7 @@ Partial Public Class Form1
           AND a.Annee_scolaire = @An_sc 
           AND a.is_deleted = 0 
           AND e.is_deleted = 0
-          AND (e.nom || ' ' || e.postnom || ' ' || e.prenom) LIKE @Search
+          AND (e.nom || ' ' || IFNULL(e.postnom,'') || ' ' || e.prenom) LIKE @Search
         LIMIT 1"
         Try
             ' Utilisation de SQLiteConnection et SQLiteCommand

@@ -37,7 +37,9 @@ Public Class SyncManager
     End Sub
     Public Shared Sub SyncManuelle_close_form()
         syncEnCours = False
-        Task.Run(Function() InitSync_close_form())
+        ' Started on the caller's (UI) thread: the waiting window it opens needs that thread's
+        ' message loop, and the Awaits come back to it to close the window.
+        Dim fermeture As Task = InitSync_close_form()
     End Sub
 
     Public Shared Sub NettoyerServeurAutomatique()

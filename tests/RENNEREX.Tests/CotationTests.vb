@@ -171,6 +171,7 @@ Public Class CotationTests
         Cotes("E-S1", "E-S11", "E-Français", 10, 6, 7, 12, 9, 8, 16)
         Cotes("E-S1", "E-S12", "E-Maths", 20, 18, 18, 36, 10, 10, 20)
         Cotes("E-S1", "E-S12", "E-Français", 10, 8, 8, 16, 5, 5, 10)
+        Sql("UPDATE eleve SET Postnom = NULL WHERE IdEleve = 'E-S12'") ' no postnom stored
         ViderMessages()
         Sur(Sub()
                 Montrer(F.T_Deliberation_Sec)
@@ -190,6 +191,7 @@ Public Class CotationTests
             If periode = "2è Semestre" Then Assert.Equal("A achevé le 2è Semestre avec 75.8%", decision("E-S11"))
         Next
         Assert.Equal({"E-S11", "Kasongo Mwamba Paul", "66.7", "76.7", "70", "70.8", "70", "86.7", "73.3", "75.8", "73.3"}, Sur(Function() Cellules(F.dtgv_procl, 0)))
+        Assert.Equal("Lukusa  Marie", Sur(Function() Cellules(F.dtgv_procl, 1))(1))
         Assert.Equal("Réussite annuelle avec 68.3%", decision("E-S12"))
         Assert.Equal({"2è/2", "1er/2", "1er/2"}, {rang("Semestre1", "E-S11"), rang("Semestre2", "E-S11"), rang("FinAnnee", "E-S11")})
         Assert.Equal({"1er/2", "2è/2", "2è/2"}, {rang("Semestre1", "E-S12"), rang("Semestre2", "E-S12"), rang("FinAnnee", "E-S12")})

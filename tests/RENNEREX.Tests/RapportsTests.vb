@@ -83,10 +83,14 @@ Public Class RapportsTests
         Programme.Reponse = DialogResult.Yes
         Try
             Assert.Contains("Transfert effectué", Cliquer(Function() F.Guna2GradientButton22))
+            ' Transferred again on a later day: the class's bulletin is replaced.
+            Sql("UPDATE bulletin SET Date_ = '01/01/2000', Page = 0 WHERE IdPromotion = 'PRC1S'")
+            Cliquer(Function() F.Guna2GradientButton11, Sub() F.copromotion_p.SelectedItem = "7C-RAPS")
+            Assert.Contains("Transfert effectué", Cliquer(Function() F.Guna2GradientButton22))
         Finally
             Programme.Reponse = DialogResult.OK
         End Try
-        Dim b = Sql("SELECT Bulletin, Page FROM bulletin WHERE IdPromotion = 'PRC1S' AND IdEcole = @p0", Ecole).Rows(0)
+        Dim b = Sql("SELECT Bulletin, Page FROM bulletin WHERE IdPromotion = 'PRC1S' AND IdEcole = @p0", Ecole).Rows.Cast(Of DataRow).Single()
         Assert.Equal("%PDF", Text.Encoding.ASCII.GetString(CType(b("Bulletin"), Byte()), 0, 4))
         Assert.Equal(1L, b("Page"))
     End Sub
