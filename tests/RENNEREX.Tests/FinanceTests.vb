@@ -112,6 +112,8 @@ Public Class FinanceTests
         OuvrirSession()
         CreerFrais("Minerval F18", "300", "1ère Tranche", "100", "2è Tranche", "200")
         CreerEleve("F-E18", "Mumbere", "Dieudonne")
+        ' A pupil's print read before this one that holds no template.
+        Sql("INSERT OR REPLACE INTO fp_eleve (idfp, IdEleve, FTemp, FingerMask, IdEcole, updated_at, is_deleted) VALUES ('F-E17', 'F-E17', NULL, 1, 'EC0001', datetime('now'), 0)")
         EnregistrerEmpreinte("F-E18", "f-e18-index")
         Sur(Sub()
                 Montrer(F.VerificationControl2)
