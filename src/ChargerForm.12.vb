@@ -313,7 +313,8 @@ Partial Module ChargerForm
                 ' The trimmed text is wrapped in % on both sides, so "Kas" matches any "Nom
                 ' Postnom Prenom" containing it, or any ID containing it. Blank input becomes "%%"
                 ' and matches every admitted pupil. A NULL postnom counts as empty; if the nom or
-                ' prenom is NULL, the concatenation is NULL and only the ID test can match. SQLite LIKE ignores case for ASCII letters.
+                ' prenom is NULL, the concatenation is NULL and only the ID test can match. SQLite
+                ' LIKE ignores case for ASCII letters.
                 cmd_c.Parameters.AddWithValue("@Recherche", "%" & rechercheEleve.Trim() & "%")
 
                 Using da_c As New SQLiteDataAdapter(cmd_c)

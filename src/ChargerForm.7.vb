@@ -57,8 +57,9 @@ Partial Module ChargerForm
 
         Dim query As String
         ' The pupil name is nom, postnom and prenom joined by single spaces. A NULL postnom counts
-        ' as empty; if the nom or prenom is NULL, SQLite makes the whole concatenation NULL. Two pupils with the same full name in the
-        ' same year and school both come back, one letter each.
+        ' as empty; if the nom or prenom is NULL, SQLite makes the whole concatenation NULL. Two
+        ' pupils with the same full name in the same year and school both come back, one letter
+        ' each.
         query =
         "SELECT 
     a.IdAdmission       AS IdAdmission,

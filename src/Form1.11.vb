@@ -555,8 +555,8 @@ Partial Public Class Form1
         If String.IsNullOrWhiteSpace(nomRecherche) Then Return Nothing
 
         ' A NULL postnom counts as empty; if the nom or prenom is NULL, the concatenation is NULL
-        ' and the student never matches. SQLite's LIKE ignores case only for ASCII letters. Without ORDER BY, which of
-        ' several matches comes back is not fixed.
+        ' and the student never matches. SQLite's LIKE ignores case only for ASCII letters.
+        ' Without ORDER BY, which of several matches comes back is not fixed.
         Dim sql As String = "
         SELECT e.IdEleve
         FROM Eleve e

@@ -131,7 +131,7 @@ Public Class SynchronisationManager
     ' =========================================================
     Private Shared Function SyncTableViaAPI(tableName As String, sqliteConn As SQLiteConnection, lastSync As DateTime, pb As Guna2ProgressBar) As String
         Dim pk As String = GetPrimaryKey(tableName, sqliteConn)
-        Dim latestServerTime As String = Nothing ' Variable de capture du curseur de survie (UTC Serveur) ; Nothing si le pull échoue
+        Dim latestServerTime As String = Nothing ' Variable de capture du curseur de survie (UTC Serveur)
 
         If String.IsNullOrEmpty(pk) Then Return ""
 

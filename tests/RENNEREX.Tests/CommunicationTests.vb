@@ -19,7 +19,7 @@ Public Class CommunicationTests
         Sur(Sub() F.Menu_.SelectedTab = F.T_communication)
     End Sub
 
-    Private Shared ReadOnly Property Serveur As String
+    Friend Shared ReadOnly Property Serveur As String
         Get
             Return Environment.GetEnvironmentVariable("RENNEREX_SERVER_DATA")
         End Get

@@ -174,7 +174,7 @@ Public Class SyncTests
         ' A pull that fails keeps the cursor back, so its rows come with a later sync: here the
         ' server cannot read its pupils, then sends one with a column this machine lacks yet.
         Envoyer("eleve", Eleve("ELB909", "Panne", Date.UtcNow))
-        Dim fichier = Path.Combine(Environment.GetEnvironmentVariable("RENNEREX_SERVER_DATA"), "eleve.json")
+        Dim fichier = Path.Combine(CommunicationTests.Serveur, "eleve.json")
         Dim contenu = File.ReadAllText(fichier)
         File.WriteAllText(fichier, "[")
         Try
